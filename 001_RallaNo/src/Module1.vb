@@ -1,0 +1,579 @@
+Imports System.Runtime.InteropServices
+Imports System.Text
+Imports System.IO
+Imports System.Text.Encoding
+
+Module Module1
+    Public Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
+    Public Declare Sub Sleep Lib "kernel32.dll" (ByVal WaitTime As Integer)
+    Public Declare Auto Function SetForegroundWindow Lib "user32.dll" (ByVal Hwnd As IntPtr) As Boolean
+    Public Declare Sub dmm_RegVolume Lib "dmm_volume.dll" (ByVal code As String)
+    Public Declare Auto Function dmm_SetVolume Lib "dmm_volume.dll" (ByVal chanel As Integer, ByVal value As Integer) As Integer
+    Public Declare Auto Function dmm_GetVolume Lib "dmm_volume.dll" (ByVal chanel As Integer) As Integer
+    Public Declare Auto Function dmm_SetMute Lib "dmm_volume.dll" (ByVal chanel As Integer, ByVal value As Boolean) As Boolean
+    Public Declare Auto Function dmm_GetMute Lib "dmm_volume.dll" (ByVal chanel As Integer) As Boolean
+    Public Declare Auto Function dmm_SetSelect Lib "dmm_volume.dll" (ByVal chanel As Integer, ByVal value As Boolean) As Boolean
+    Public Declare Auto Function dmm_GetSelect Lib "dmm_volume.dll" (ByVal chanel As Integer) As Boolean
+    Public Declare Auto Function dmm_IsSoundCard Lib "dmm_volume.dll" () As Boolean
+
+    ''' <summary>
+    ''' One shared dialog instance is used by ShowAsk and ShowRequest. Captions, widths and
+    ''' positions carry over between calls unless ResetDialogue sets them again.
+    ''' </summary>
+    Public Dialogue As New Request    'Create the dialog
+
+    Public ComputerName As String
+
+    Public DefaultLanguage As String
+
+    Public saverep As String
+    Public Temp As Integer
+    Public ScaleW As Double
+    Public ScaleH As Double
+    Public IsXP As Boolean
+    Public ShutDown As Boolean
+
+    Public Function ScaleUp(ByVal Dimension As Integer, ByVal IsHeight As Boolean) As Integer
+        'Widescreen support
+        If IsHeight = False Then
+            ' Assigning a Double to an Integer rounds to the nearest value, with halves going to
+            ' the even number. For example, 75 × 1.25 = 93.75 becomes 94.
+            Dimension = Dimension * ScaleW
+        Else
+            Dimension = Dimension * ScaleH
+        End If
+        Return Dimension
+    End Function
+    Public Function GetText(ByVal LineNo As Integer)
+        Dim TheText As String = ""
+        ' Matches only these exact upper-case names with their accents. Any other language name
+        ' returns "".
+        If DefaultLanguage = "FRANÇAIS" Then
+            TheText = Start_Form.ListBox_FR.Items(LineNo)
+        ElseIf DefaultLanguage = "ENGLISH" Then
+            TheText = Start_Form.ListBox_EN.Items(LineNo)
+        ElseIf DefaultLanguage = "ITALIANO" Then
+            TheText = Start_Form.ListBox_IT.Items(LineNo)
+        ElseIf DefaultLanguage = "ESPAÑOL" Then
+            TheText = Start_Form.ListBox_ES.Items(LineNo)
+        ElseIf DefaultLanguage = "DEUTSCH" Then
+            TheText = Start_Form.ListBox_DE.Items(LineNo)
+        ElseIf DefaultLanguage = "ENGLISH_US" Then
+            ' US English reuses the English list and swaps spellings. Replace is case-sensitive,
+            ' so each capitalised form needs its own entry.
+            TheText = Start_Form.ListBox_EN.Items(LineNo)
+            TheText = TheText.Replace("Marking", "Grading")
+            TheText = TheText.Replace("marking", "grading")
+            TheText = TheText.Replace("Marks", "Grades")
+            TheText = TheText.Replace("licence", "license")
+            TheText = TheText.Replace("dialogue", "dialog")
+            TheText = TheText.Replace("programme", "program")
+        End If
+        ' "#" in a list entry marks a line break, so a literal "#" cannot be shown.
+        TheText = TheText.Replace("#", vbNewLine)
+        Return TheText
+    End Function
+    Public Function GetVolText(ByVal LineNo As Integer, Optional ItemNo As Integer = 0, Optional IsDefaultLanguage As Boolean = False)
+        Dim TheText As String = ""
+        If DefaultLanguage = "FRANÇAIS" Then
+            TheText = Volume_Setup.ListBox_FR.Items(LineNo)
+        ElseIf DefaultLanguage = "ITALIANO" Then
+            TheText = Volume_Setup.ListBox_IT.Items(LineNo)
+        ElseIf DefaultLanguage = "ESPAÑOL" Then
+            TheText = Volume_Setup.ListBox_ES.Items(LineNo)
+        ElseIf DefaultLanguage = "DEUTSCH" Then
+            TheText = Volume_Setup.ListBox_DE.Items(LineNo)
+        Else
+            TheText = Volume_Setup.ListBox_EN.Items(LineNo)
+        End If
+        TheText = TheText.Replace("#", vbNewLine)
+        ' The English list for this form uses "dialog", so only British English gets "dialogue".
+        ' ENGLISH_US keeps the list spelling.
+        If DefaultLanguage = "ENGLISH" Then
+            TheText = TheText.Replace("dialog", "dialogue")
+        End If
+        Return TheText
+    End Function
+    Public Sub StartRecord()
+        ' saverep must end with a path separator, because "machines\" is appended to it directly.
+        If File.Exists(saverep & "machines\" & ComputerName & "\" & Temp & ".wav") Then
+            File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".wav")
+        End If
+        ' The old file for the current number is deleted first, then the number moves on, so the
+        ' new take is saved under Temp + 1. EndRecord and PlayRecord build the same path from
+        ' Temp, so nothing may change Temp between StartRecord, EndRecord and PlayRecord.
+        Temp += 1
+        ' The alias "nouveau" ties this open to the set, record, stop, save and close commands.
+        ' The alias is only released by the close in EndRecord.
+        mciSendString("open new type waveAudio alias nouveau buffer 6 wait", Nothing, 0, 0)
+        ' The rates must agree: 44100 samples per second × 1 channel × 2 bytes = 88200 bytes per
+        ' second, and alignment 2 is the bytes in one sample frame.
+        mciSendString("set nouveau bitspersample 16 channels 1 samplespersec 44100 bytespersec 88200 alignment 2 wait", Nothing, 0, 0)
+        ' Without "wait" this call returns at once and recording runs on until EndRecord stops the
+        ' alias.
+        mciSendString("record nouveau", Nothing, 0, 0)
+    End Sub
+    Public Sub EndRecord()
+        Dim SaveCursor As Cursor = Cursor.Current
+        Cursor.Current = Cursors.WaitCursor
+        ' Recording must be stopped before saving. The close afterwards frees the alias so the
+        ' next StartRecord can open it again.
+        mciSendString("stop nouveau wait", Nothing, 0, 0)
+        mciSendString("save nouveau " & saverep & "machines\" & ComputerName & "\" & Temp & ".wav" & " wait", Nothing, 0, 0)
+        mciSendString("close nouveau wait", Nothing, 0, 0)
+        Cursor.Current = SaveCursor
+    End Sub
+    Public Sub PlayRecord()
+        ' WaitToComplete blocks the calling thread until playback ends.
+        My.Computer.Audio.Play(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", AudioPlayMode.WaitToComplete)
+    End Sub
+    Public Function ShowAsk(ByVal Question As String, Optional ByVal ButtonText2 As String = "", Optional ByVal Answer As String = "", Optional ByVal ShowCheckBox As Boolean = False, Optional IsPassword As Boolean = False)
+        ' Returns Nothing while the shared dialog is already showing, so a second caller cannot
+        ' rebuild it underneath the first.
+        If Dialogue.Visible Then Return Nothing
+        ' Caps the label at 255 scaled pixels wide. The 10000 height is high enough that only the
+        ' width limit matters in practice.
+        Dim MaxSize As New Point(ScaleUp(255, False), ScaleUp(10000, True)) 'El tamaño especificado por el usuario
+        ResetDialogue()
+        Dialogue.Label1.MaximumSize = MaxSize
+        Dialogue.TextBox1.Show()
+        If IsPassword Then
+            ' ChrW(9679) is the black circle "●" used to mask the password.
+            Dialogue.TextBox1.PasswordChar = ChrW(9679)
+        Else
+            Dialogue.TextBox1.PasswordChar = ""
+        End If
+        Dialogue.Label1.Text = Question
+        ' Comparing a String to Nothing is also true for "", so an empty Answer leaves the box
+        ' empty.
+        If Not Answer = Nothing Then Dialogue.TextBox1.Text = Answer
+        Dialogue.Button1.Text = "&OK"
+        Dialogue.Button2.Show()
+        If Not ButtonText2 = Nothing Then
+            Dialogue.Button2.Text = ButtonText2
+        Else
+            Dialogue.Button2.Text = "&Cancel"
+        End If
+        Dialogue.Button3.Hide()
+        '/---- Split These Part -----/
+        Dim div As Integer
+        If Dialogue.Button1.Width > Dialogue.Button2.Width Then
+            div = Dialogue.Button1.Width
+            Dialogue.Button2.Width = div
+        Else
+            div = Dialogue.Button2.Width
+            Dialogue.Button1.Width = div
+        End If
+        ' Label1 already holds the question text, so its width here reflects that text.
+        If Dialogue.Label1.Width > Dialogue.TextBox1.Width Then
+            Dialogue.Width = Dialogue.Label1.Width + ScaleUp(30, False)
+            Dialogue.Label1.Left = ScaleUp(15, False)
+        Else
+            Dialogue.Width = ScaleUp(290, False)
+            Dialogue.Label1.Left = Dialogue.TextBox1.Left
+        End If
+        Dialogue.TextBox1.Show()
+        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(90, True) + Request.Button1.Height + Dialogue.TextBox1.Height
+        Dialogue.TextBox1.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
+        Dialogue.Button1.Top = Dialogue.TextBox1.Bottom + ScaleUp(15, True)
+        Dialogue.Button2.Top = Dialogue.TextBox1.Bottom + ScaleUp(15, True)
+        If ShowCheckBox Then
+            Dialogue.Height = Dialogue.Height + ScaleUp(15, True)
+        Else
+            Dialogue.CheckBox1.Hide()
+        End If
+        ' Button1 ends 7 px left of the centre and Button2 starts 15 px after it. Example with
+        ' width 290 and buttons 75 wide: dif = 145 - 7 - 75 = 63, so Button2.Left = 153.
+        Dim dif As Integer = Dialogue.Width / 2
+        dif = dif - ScaleUp(7, False) - Dialogue.Button1.Width
+        ' When the captions are too wide the question text is replaced by this message, but the
+        ' dialog is still laid out and shown.
+        If dif < ScaleUp(5, False) Then
+            Dialogue.Label1.Text = "ERROR: one or more captions too long."
+        End If
+        Dialogue.Button1.Left = dif
+        Dialogue.Button2.Left = Dialogue.Button1.Left + Dialogue.Button1.Width + ScaleUp(15, False)
+        Dialogue.Button3.Left = Dialogue.Button2.Left + Dialogue.Button2.Width + ScaleUp(15, False)
+        ' Preselects any preset answer so that typing replaces it.
+        If Not Dialogue.TextBox1.Text = Nothing Then
+            Dialogue.TextBox1.SelectionStart = 0
+            Dialogue.TextBox1.SelectionLength = Dialogue.TextBox1.Text.Length
+        End If
+        If ShowCheckBox Then
+            Dialogue.CheckBox1.Top = Dialogue.Button1.Bounds.Bottom + ScaleUp(15, True)
+            Dialogue.CheckBox1.Show()
+            Dialogue.Height += ScaleUp(50, True)
+        End If
+        Dialogue.ShowDialog()
+        If Dialogue.DialogResult = Windows.Forms.DialogResult.OK Then
+            Answer = Dialogue.TextBox1.Text
+        ElseIf Dialogue.DialogResult = DialogResult.Yes Then
+            Answer = "Cancel"
+        Else
+            Answer = "Cancel"
+        End If
+        ' The box is unticked here so the next use of the shared dialog starts clear.
+        If Dialogue.CheckBox1.Checked Then
+            Dialogue.CheckBox1.Checked = False
+            Dialogue.CheckBox1.Hide()
+            Answer += ";"
+        End If
+        Return Answer
+    End Function
+    Public Function ShowRequest(ByVal Question As String,
+                            Optional ByVal text1 As String = "",
+                            Optional ByVal text2 As String = "",
+                            Optional ByVal text3 As String = "", _
+                            Optional ByVal ShowCheckBox As Boolean = False,
+                            Optional Custom As Byte = 0)
+        ' Custom 1 places the dialog near the top-left corner and not topmost. Custom 2 centres it
+        ' and keeps it topmost. Any other value centres it and leaves it not topmost.
+        If Custom = 1 Then
+            Dialogue.StartPosition = FormStartPosition.Manual
+            Dialogue.Left = ScaleUp(20, False)
+            Dialogue.Top = ScaleUp(20, True)
+            Dialogue.TopMost = False
+        ElseIf Custom = 2 Then
+            Dialogue.StartPosition = FormStartPosition.CenterScreen
+            Dialogue.TopMost = True
+        Else
+            Dialogue.StartPosition = FormStartPosition.CenterScreen
+            Dialogue.TopMost = False
+        End If
+        ' Same guard as in ShowAsk. The position and TopMost settings above have already been
+        ' applied by this point.
+        If Dialogue.Visible Then Return Nothing
+        ' Initialize the MaximumSize property of the first
+        ' Label control with the size that we want.
+        Dim MaxSize As New Point(ScaleUp(350, False), ScaleUp(10000, True)) 'El tamaño especificado por el usuario
+        ResetDialogue()
+        Dialogue.TextBox1.Hide()
+        Dialogue.Label1.MaximumSize = MaxSize
+        Dialogue.Label1.Text = Question
+        If Not text1 = Nothing Then
+            Dialogue.Button1.Text = text1
+        Else
+            Dialogue.Button1.Text = "&OK"
+        End If
+        Dim button2shows As Boolean
+        Dim button3shows As Boolean
+        If Not text2 = Nothing Then
+            Dialogue.Button2.Show()
+            Dialogue.Button2.Text = text2
+        Else
+            Dialogue.Button2.Hide()
+            button2shows = True
+        End If
+        If Not text3 = Nothing Then
+            button3shows = True
+            Dialogue.Button3.Show()
+            Dialogue.Button3.Text = text3
+        Else
+            Dialogue.Button3.Hide()
+        End If
+        '/---- Split These Parts -----/
+        Dim div As Integer
+        If Not button3shows Then
+            If Dialogue.Button1.Width > Dialogue.Button2.Width Then
+                div = Dialogue.Button1.Width
+                Dialogue.Button2.Width = div
+            Else
+                div = Dialogue.Button2.Width
+                Dialogue.Button1.Width = div
+            End If
+        Else
+            ' These are strict comparisons, so when two buttons tie for widest, the widths are
+            ' left as they are.
+            If Dialogue.Button1.Width > Dialogue.Button2.Width And Dialogue.Button1.Width > Dialogue.Button3.Width Then
+                div = Dialogue.Button1.Width
+                Dialogue.Button2.Width = div
+                Dialogue.Button3.Width = div
+            ElseIf Dialogue.Button2.Width > Dialogue.Button1.Width And Dialogue.Button2.Width > Dialogue.Button3.Width Then
+                div = Dialogue.Button2.Width
+                Dialogue.Button1.Width = div
+                Dialogue.Button3.Width = div
+            ElseIf Dialogue.Button3.Width > Dialogue.Button1.Width And Dialogue.Button3.Width > Dialogue.Button2.Width Then
+                div = Dialogue.Button3.Width
+                Dialogue.Button1.Width = div
+                Dialogue.Button2.Width = div
+            End If
+        End If
+        ' Provisional positions, used only to measure the span of the visible buttons. The buttons
+        ' are moved again once the dialog width is known.
+        Dialogue.Button2.Left = Dialogue.Button1.Bounds.Right + ScaleUp(15, False)
+        Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
+
+        Dim leftt As Integer
+        Dim rightt As Integer
+        If Not text3 = Nothing Then
+            leftt = Dialogue.Button1.Left
+            rightt = Dialogue.Button3.Bounds.Right
+        ElseIf Not text2 = Nothing Then
+            leftt = Dialogue.Button1.Left
+            rightt = Dialogue.Button2.Bounds.Right
+        Else
+            leftt = Dialogue.Button1.Left
+            rightt = Dialogue.Button1.Bounds.Right
+        End If
+        Dialogue.Width = rightt - leftt + ScaleUp(30, False)
+        If Dialogue.Width < Dialogue.Label1.Width + 30 Then
+            Dialogue.Width = Dialogue.Label1.Width + ScaleUp(30, False)
+        End If
+        Dim diff As Integer = rightt - leftt
+        ' This centres the button row. Example with ScaleW = 1: span 170 and width 300 give x =
+        ' 150 - 85 = 65.
+        Dim x As Integer = Dialogue.Width / 2
+        Dim z As Integer = diff / 2
+        x = x - z
+        Dialogue.Button1.Left = x
+        Dialogue.Button2.Left = Dialogue.Button1.Bounds.Right + ScaleUp(15, False)
+        Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
+
+        Dialogue.Label1.Left = (Dialogue.Width - Dialogue.Label1.Width) / 2
+        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(75, True) + Request.Button1.Height
+        Dialogue.Button1.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
+        Dialogue.Button2.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
+        Dialogue.Button3.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
+        If ShowCheckBox Then
+            Dialogue.CheckBox1.Top = Dialogue.Button1.Bounds.Bottom + ScaleUp(15, True)
+            Dialogue.CheckBox1.Show()
+            Dialogue.Height += ScaleUp(50, True)
+        End If
+        Dialogue.ShowDialog()
+        Dim Answer As String
+        ' The answer is the caption of the pressed button, including any "&" accelerator. Callers
+        ' must compare against the text they passed in, e.g. "&OK". OK maps to Button1, Yes to
+        ' Button2, No to Button3, and anything else to "Cancel".
+        If Dialogue.DialogResult = Windows.Forms.DialogResult.OK Then
+            Answer = Dialogue.Button1.Text
+        ElseIf Dialogue.DialogResult = DialogResult.Yes Then
+            Answer = Dialogue.Button2.Text
+        ElseIf Dialogue.DialogResult = DialogResult.No Then
+            Answer = Dialogue.Button3.Text
+        Else
+            Answer = "Cancel"
+        End If
+        ' A ticked check box adds ";" to the end of the answer, so callers must test for or strip
+        ' that suffix.
+        If Dialogue.CheckBox1.Checked Then
+            Dialogue.CheckBox1.Hide()
+            Answer += ";"
+        End If
+        Return Answer
+    End Function
+    ''' <summary>
+    ''' Restores the default captions and a 75 × 23 layout. The lefts of 15, 105 and 195 leave a 15
+    ''' px gap between buttons.
+    ''' </summary>
+    Public Sub ResetDialogue()
+        Dialogue.TextBox1.Text = Nothing
+        Dialogue.Label1.Text = Nothing
+
+        Dialogue.Button1.Text = "&Yes"
+        Dialogue.Button1.Width = ScaleUp(75, False)
+        Dialogue.Button1.Height = ScaleUp(23, True)
+        Dialogue.Button1.Left = ScaleUp(15, False)
+        Dialogue.Button1.Top = ScaleUp(90, True)
+
+        Dialogue.Button2.Text = "&No"
+        Dialogue.Button2.Width = ScaleUp(75, False)
+        Dialogue.Button2.Height = ScaleUp(23, True)
+        Dialogue.Button2.Left = ScaleUp(105, False)
+        Dialogue.Button2.Top = ScaleUp(90, True)
+
+        Dialogue.Button3.Text = "&Cancel"
+        Dialogue.Button3.Width = ScaleUp(75, False)
+        Dialogue.Button3.Height = ScaleUp(23, True)
+        Dialogue.Button3.Left = ScaleUp(195, False)
+        Dialogue.Button3.Top = ScaleUp(90, True)
+    End Sub
+    Public Function ReadThisFile(ByVal FileName As String, Optional IsDefault As Boolean = False)
+        Dim data As String = ""
+        Dim ENdefault As System.Text.Encoding
+        Try
+            ' UTF-8 is the default; IsDefault switches to the system ANSI code page. This
+            ' StreamReader constructor still honours a byte order mark if the file has one.
+            If IsDefault = False Then ENdefault = UTF8 Else ENdefault = Encoding.Default
+            Dim fs As New FileStream(FileName, FileMode.Open, FileAccess.Read)
+            Dim s As New StreamReader(fs, ENdefault)
+            data = s.ReadToEnd()
+            fs.Close()
+            s.Close()
+            Return data
+        Catch e As IOException
+            Return Nothing
+        End Try
+    End Function
+    Public Function WriteThisFile(ByVal FileName As String, Optional Contents As String = "")
+        Try
+            ' Encoding.UTF8 writes a byte order mark at the start of the file.
+            Dim ENdefault As System.Text.Encoding = UTF8
+            ' The delete is required, because FileMode.CreateNew throws IOException when the file
+            ' already exists.
+            If File.Exists(FileName) Then File.Delete(FileName)
+            Dim fs As New FileStream(FileName, FileMode.CreateNew, FileAccess.Write)
+            Dim s As New StreamWriter(fs, ENdefault)
+            s.Write(Contents)
+            s.Close()
+            fs.Close()
+            Return 1
+        Catch e As IOException
+            ShowRequest(GetText(31), "&OK")
+            Return 0
+        End Try
+    End Function
+    Public Function WriteThisFile2(ByVal FileName As String, Optional Contents As String = "")
+        Try
+            ' ASCII encoding writes any character above 127 as "?".
+            Dim ENdefault As System.Text.Encoding = ASCII
+            If File.Exists(FileName) Then File.Delete(FileName)
+            Dim fs As New FileStream(FileName, FileMode.CreateNew, FileAccess.Write)
+            Dim s As New StreamWriter(fs, ENdefault)
+            s.Write(Contents)
+            s.Close()
+            fs.Close()
+            Return 1
+        Catch e As IOException
+            ShowRequest(GetText(31), "&OK")
+            Return 0
+        End Try
+    End Function
+    Public Class IniFile
+        ' API functions
+        Private Declare Ansi Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+        Private Declare Ansi Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpstring As String, ByVal lpFileName As String) As Integer
+        Private Declare Ansi Function GetPrivateProfileInt Lib "kernel32.dll" Alias "GetPrivateProfileIntA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal nDefault As Integer, ByVal lpFileName As String) As Integer
+        ''' <summary>
+        ''' This is WritePrivateProfileStringA again, declared with integer arguments so that zero
+        ''' can be passed for section, key and value. With all three null, the call flushes the
+        ''' cached file to disk.
+        ''' </summary>
+        Private Declare Ansi Function FlushPrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As Integer, ByVal lpKeyName As Integer, ByVal lpstring As Integer, ByVal lpFileName As String) As Integer
+        ' Private Variables
+        Private strFilename As String      ' Stores complete file and path
+        ''' <summary>Create a new instance of a class based on an INI file.</summary>
+        ''' <param name="Filename">The complete path and filename to your .INI file.</param>
+        Public Sub New(ByVal Filename As String)
+            strFilename = Filename
+        End Sub
+        ''' <summary>Get the complete path and filename of the .INI file.</summary>
+        ''' <value>Filename and path or its empty if this class was created with out specifying a file.</value>
+        Public ReadOnly Property FileName() As String
+            Get
+                Return strFilename
+            End Get
+        End Property
+        ''' <summary>Get a String value from the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to retrieve.</param>
+        ''' <param name="Default">If the key is not found, this will be returned.</param>
+        ''' <returns>Value is returned as a string.</returns>
+        Public Function GetString(ByVal Section As String, ByVal Key As String, ByVal [Default] As String) As String
+            Dim Result As Integer
+            Dim ResultINI As String
+            ' Values longer than 255 characters come back truncated by the API.
+            Dim sb As New StringBuilder(256)
+            Result = GetPrivateProfileString(Section, Key, [Default], sb, sb.Capacity, strFilename)
+            If Result > 0 Then
+                ResultINI = Left(sb.ToString, Result)
+            End If
+            ' Returns the buffer contents, which is Default when the key is missing.
+            Return sb.ToString
+        End Function
+        ''' <summary>Get an Integer value from the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to retrieve.</param>
+        ''' <param name="Default">If the key is not found, this will be returned.</param>
+        ''' <returns>Value is returned as an Integer.</returns>
+        Public Function GetInteger(ByVal Section As String, ByVal Key As String, ByVal [Default] As Integer) As Integer
+            ' A missing key returns Default.
+            Return GetPrivateProfileInt(Section, Key, [Default], strFilename)
+        End Function
+        ''' <summary>Get a Boolean value from the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to retrieve.</param>
+        ''' <param name="Default">If the key is not found, this will be returned.</param>
+        ''' <returns>Value is returned as a Boolean.</returns>
+        ''' <remarks>Nonzero numbers are returned as True, anything else is returned as False.</remarks>
+        Public Function GetBoolean(ByVal Section As String, ByVal Key As String, ByVal [Default] As Boolean) As Boolean
+            Return (GetPrivateProfileInt(Section, Key, CInt([Default]), strFilename) <> 0)
+        End Function
+        ''' <summary>Write any String value to the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to update.</param>
+        ''' <param name="Value">Key's contents.</param>
+        ''' <remarks>Section will be created if it doesn't exist.</remarks>
+        Public Sub WriteString(ByVal Section As String, ByVal Key As String, ByVal Value As String)
+            WritePrivateProfileString(Section, Key, Value, strFilename)
+            Flush()
+        End Sub
+        ''' <summary>Write any Integer value to the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to update.</param>
+        ''' <param name="Value">Key's contents.</param>
+        ''' <remarks>Section will be created if it doesn't exist.</remarks>
+        Public Sub WriteInteger(ByVal Section As String, ByVal Key As String, ByVal Value As Integer)
+            WriteString(Section, Key, CStr(Value))
+            Flush()
+        End Sub
+        ''' <summary>Write any Boolean value to the .INI file.</summary>
+        ''' <param name="Section">Section header (without square brackets).</param>
+        ''' <param name="Key">Key to update.</param>
+        ''' <param name="Value">Key's contents.</param>
+        ''' <remarks>Section will be created if it doesn't exist.</remarks>
+        Public Sub WriteBoolean(ByVal Section As String, ByVal Key As String, ByVal Value As Boolean)
+            ' CInt(True) is -1, so True is written as "-1". GetBoolean treats any nonzero value as
+            ' True, so the two methods agree.
+            WriteString(Section, Key, CStr(CInt(Value)))
+            Flush()
+        End Sub
+        ' Private Function to flush the .INI file to disk
+        Private Sub Flush()
+            'Stores all the cache in the specified .INI
+            FlushPrivateProfileString(0, 0, 0, strFilename)
+        End Sub
+    End Class
+    ''' <summary>
+    ''' Meant for a Using block. The wait cursor is shown on construction and cleared on Dispose.
+    ''' Nested instances share one flag, so the inner Dispose clears it for the outer one.
+    ''' </summary>
+    Public Class HourGlass
+        Implements IDisposable
+
+        <DllImport("user32.dll")> _
+        Private Shared Function SendMessage(ByVal hWnd As IntPtr, _
+                                            ByVal msg As Integer, _
+                                            ByVal wp As IntPtr, _
+                                            ByVal lp As IntPtr) As IntPtr
+        End Function
+
+
+        Public Shared Property Enabled() As Boolean
+            Get
+                Return Windows.Forms.Application.UseWaitCursor
+            End Get
+            Set(ByVal value As Boolean)
+                Const WM_SETCURSOR As Integer = &H20
+                ' Returns early when nothing changes, so no extra WM_SETCURSOR is sent.
+                If value = Application.UseWaitCursor Then Return
+                Application.UseWaitCursor = value
+                Dim f As Form = Form.ActiveForm
+                If (Not f Is Nothing) AndAlso f.Handle <> IntPtr.Zero Then
+                    ' lParam 1 is the HTCLIENT hit-test code. Sending WM_SETCURSOR makes the
+                    ' active form redraw the cursor now rather than on the next mouse move.
+                    SendMessage(f.Handle, WM_SETCURSOR, _
+                                f.Handle, CType(1, IntPtr))
+                End If
+            End Set
+        End Property
+
+        Public Sub New()
+            Enabled = True
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Enabled = False
+        End Sub
+    End Class
+
+End Module
