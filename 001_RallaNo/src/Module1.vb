@@ -15,6 +15,7 @@ Module Module1
     Public Declare Auto Function dmm_SetSelect Lib "dmm_volume.dll" (ByVal chanel As Integer, ByVal value As Boolean) As Boolean
     Public Declare Auto Function dmm_GetSelect Lib "dmm_volume.dll" (ByVal chanel As Integer) As Boolean
     Public Declare Auto Function dmm_IsSoundCard Lib "dmm_volume.dll" () As Boolean
+    Public Declare Function GetKeyState Lib "user32.dll" (ByVal nVirtKey As Integer) As Short
 
     ''' <summary>
     ''' One shared dialog instance is used by ShowAsk and ShowRequest. Captions, widths and
@@ -33,7 +34,17 @@ Module Module1
     Public IsXP As Boolean
     Public ShutDown As Boolean
 
-    Public Function ScaleUp(ByVal Dimension As Integer, ByVal IsHeight As Boolean) As Integer
+    Public language, ClassName, Student, CurrentYear, CurrentFolderName, MyExerciseFolder, FilesHome, ExName As String
+    Public GradeSystem, DeviceRequired, OpenPersoFolder As String
+    Public ProgDataFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
+    Public TheSeparator As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+    Public UseLanguage, CloseStart, QuitExercise, Tested, Replay, Transitioning, ToLeft As Boolean
+    Public ExerciseStarted, ExerciseFinished, IsVideo, PlayerReady, CefInit, AMPlayerRun, ASPlayerRun, ISPlayerRun As Boolean
+    Public WinVerNo, Attempts, Previews, Dtype, R2L, ActionCode, CharPos, LastWindowState, TheLeft, TheTop As Integer
+    Public PercentDone As Integer
+    Public RecStart, PauseStart, PauseLength As Long
+
+    Public Function ScaleUp(ByVal Dimension As Integer, Optional ByVal IsHeight As Boolean = True) As Integer
         'Widescreen support
         If IsHeight = False Then
             ' Assigning a Double to an Integer rounds to the nearest value, with halves going to
@@ -44,24 +55,28 @@ Module Module1
         End If
         Return Dimension
     End Function
-    Public Function GetText(ByVal LineNo As Integer)
+    Public Function GetText(ByVal LineNo As Integer, Optional ItemNo As Integer = 0, Optional IsDefaultLanguage As Boolean = False)
         Dim TheText As String = ""
+        ' The exercise's language is used when it is on the list; answer-file names always use
+        ' DefaultLanguage.
+        Dim TheLanguage As String = DefaultLanguage
+        If UseLanguage And Not IsDefaultLanguage Then TheLanguage = language
         ' Matches only these exact upper-case names with their accents. Any other language name
         ' returns "".
-        If DefaultLanguage = "FRANÇAIS" Then
-            TheText = Start_Form.ListBox_FR.Items(LineNo)
-        ElseIf DefaultLanguage = "ENGLISH" Then
-            TheText = Start_Form.ListBox_EN.Items(LineNo)
-        ElseIf DefaultLanguage = "ITALIANO" Then
-            TheText = Start_Form.ListBox_IT.Items(LineNo)
-        ElseIf DefaultLanguage = "ESPAÑOL" Then
-            TheText = Start_Form.ListBox_ES.Items(LineNo)
-        ElseIf DefaultLanguage = "DEUTSCH" Then
-            TheText = Start_Form.ListBox_DE.Items(LineNo)
-        ElseIf DefaultLanguage = "ENGLISH_US" Then
+        If TheLanguage = "FRANÇAIS" Then
+            TheText = Start.ListBox_FR.Items(LineNo)
+        ElseIf TheLanguage = "ENGLISH" Then
+            TheText = Start.ListBox_EN.Items(LineNo)
+        ElseIf TheLanguage = "ITALIANO" Then
+            TheText = Start.ListBox_IT.Items(LineNo)
+        ElseIf TheLanguage = "ESPAÑOL" Then
+            TheText = Start.ListBox_ES.Items(LineNo)
+        ElseIf TheLanguage = "DEUTSCH" Then
+            TheText = Start.ListBox_DE.Items(LineNo)
+        ElseIf TheLanguage = "ENGLISH_US" Then
             ' US English reuses the English list and swaps spellings. Replace is case-sensitive,
             ' so each capitalised form needs its own entry.
-            TheText = Start_Form.ListBox_EN.Items(LineNo)
+            TheText = Start.ListBox_EN.Items(LineNo)
             TheText = TheText.Replace("Marking", "Grading")
             TheText = TheText.Replace("marking", "grading")
             TheText = TheText.Replace("Marks", "Grades")
@@ -69,6 +84,8 @@ Module Module1
             TheText = TheText.Replace("dialogue", "dialog")
             TheText = TheText.Replace("programme", "program")
         End If
+        ' A list entry holds the items of its line separated by tabs.
+        If TheText <> "" Then TheText = Split(TheText, vbTab)(ItemNo)
         ' "#" in a list entry marks a line break, so a literal "#" cannot be shown.
         TheText = TheText.Replace("#", vbNewLine)
         Return TheText
@@ -76,15 +93,15 @@ Module Module1
     Public Function GetVolText(ByVal LineNo As Integer, Optional ItemNo As Integer = 0, Optional IsDefaultLanguage As Boolean = False)
         Dim TheText As String = ""
         If DefaultLanguage = "FRANÇAIS" Then
-            TheText = Volume_Setup.ListBox_FR.Items(LineNo)
+            TheText = RecordingHelp.ListBox_FR.Items(LineNo)
         ElseIf DefaultLanguage = "ITALIANO" Then
-            TheText = Volume_Setup.ListBox_IT.Items(LineNo)
+            TheText = RecordingHelp.ListBox_IT.Items(LineNo)
         ElseIf DefaultLanguage = "ESPAÑOL" Then
-            TheText = Volume_Setup.ListBox_ES.Items(LineNo)
+            TheText = RecordingHelp.ListBox_ES.Items(LineNo)
         ElseIf DefaultLanguage = "DEUTSCH" Then
-            TheText = Volume_Setup.ListBox_DE.Items(LineNo)
+            TheText = RecordingHelp.ListBox_DE.Items(LineNo)
         Else
-            TheText = Volume_Setup.ListBox_EN.Items(LineNo)
+            TheText = RecordingHelp.ListBox_EN.Items(LineNo)
         End If
         TheText = TheText.Replace("#", vbNewLine)
         ' The English list for this form uses "dialog", so only British English gets "dialogue".
@@ -404,10 +421,12 @@ Module Module1
             Return Nothing
         End Try
     End Function
-    Public Function WriteThisFile(ByVal FileName As String, Optional Contents As String = "")
+    Public Function WriteThisFile(ByVal FileName As String, Optional Contents As String = "", Optional IsDefault As Boolean = False)
         Try
-            ' Encoding.UTF8 writes a byte order mark at the start of the file.
+            ' Encoding.UTF8 writes a byte order mark at the start of the file; IsDefault switches
+            ' to the system ANSI code page.
             Dim ENdefault As System.Text.Encoding = UTF8
+            If IsDefault Then ENdefault = Encoding.Default
             ' The delete is required, because FileMode.CreateNew throws IOException when the file
             ' already exists.
             If File.Exists(FileName) Then File.Delete(FileName)
@@ -575,5 +594,151 @@ Module Module1
             Enabled = False
         End Sub
     End Class
+    Public Sub LoadXML()
+        ' texts.xml holds, for each language, one Line per text number with its items; a list
+        ' entry keeps the items of a line separated by tabs, at the index of its number.
+        Dim Texts As XDocument = XDocument.Parse(ReadThisFile(Application.StartupPath & "\texts.xml"))
+        For Each Lang As XElement In Texts.Root.<Language>
+            Dim TheList As ListBox = Nothing
+            Select Case Lang.@Name
+                Case "FRANÇAIS" : TheList = Start.ListBox_FR
+                Case "ENGLISH" : TheList = Start.ListBox_EN
+                Case "ITALIANO" : TheList = Start.ListBox_IT
+                Case "ESPAÑOL" : TheList = Start.ListBox_ES
+                Case "DEUTSCH" : TheList = Start.ListBox_DE
+            End Select
+            TheList.Items.Clear()
+            For Each TheLine As XElement In Lang.<Line>
+                TheList.Items.Add(String.Join(vbTab, TheLine.<Item>.Select(Function(x) x.Value)))
+            Next
+        Next
+    End Sub
+    Public Function LanguageIsOnList() As Boolean
+        Return language = "FRANÇAIS" Or language = "ENGLISH" Or language = "ITALIANO" Or language = "ESPAÑOL" Or language = "DEUTSCH"
+    End Function
+    ''' <summary>
+    ''' A check number drawn from the text and the key comes first, then each byte of the text
+    ''' shifted by the key's bytes in turn, all in hexadecimal so that the result fits in a text
+    ''' file. psDecrypt returns "0" when the check does not match, as with a wrong key.
+    ''' </summary>
+    Public Function psEncrypt(ByVal Text As String, ByVal Key As String)
+        Dim Data() As Byte = UTF8.GetBytes(Text & "")
+        Dim KeyBytes() As Byte = UTF8.GetBytes("k" & Key)
+        Dim Result As New StringBuilder(CipherCheck(Data, KeyBytes).ToString("X4"))
+        For i As Integer = 0 To Data.Length - 1
+            Result.Append(((CInt(Data(i)) + KeyBytes(i Mod KeyBytes.Length) + i) Mod 256).ToString("X2"))
+        Next
+        Return Result.ToString
+    End Function
+    Public Function psDecrypt(ByVal Text As String, ByVal Key As String)
+        Text = (Text & "").Trim
+        If Text.Length < 4 Or Text.Length Mod 2 = 1 Then Return "0"
+        Dim KeyBytes() As Byte = UTF8.GetBytes("k" & Key)
+        Dim Data((Text.Length - 4) \ 2 - 1) As Byte
+        Try
+            For i As Integer = 0 To Data.Length - 1
+                Data(i) = (Global.System.Convert.ToInt32(Text.Substring(4 + i * 2, 2), 16) - KeyBytes(i Mod KeyBytes.Length) - i Mod 256 + 512) Mod 256
+            Next
+            If Global.System.Convert.ToInt32(Text.Substring(0, 4), 16) <> CipherCheck(Data, KeyBytes) Then Return "0"
+        Catch ex As FormatException
+            Return "0"
+        End Try
+        Return UTF8.GetString(Data)
+    End Function
+    Private Function CipherCheck(ByVal Data() As Byte, ByVal KeyBytes() As Byte) As Integer
+        Dim Check As Integer = 7
+        For i As Integer = 0 To Data.Length - 1
+            Check = (Check * 31 + Data(i)) Mod 65521
+        Next
+        For i As Integer = 0 To KeyBytes.Length - 1
+            Check = (Check * 37 + KeyBytes(i)) Mod 65521
+        Next
+        Return Check
+    End Function
+    Public Sub PauseRecord()
+        mciSendString("pause nouveau", Nothing, 0, 0)
+    End Sub
+    Public Sub ResumeRecord()
+        mciSendString("resume nouveau", Nothing, 0, 0)
+    End Sub
+    ''' <summary>
+    ''' Runs the encoder (Branelio.ini [Settings] Encoder, else lame.exe beside the program) on the
+    ''' WAV file and follows its progress lines in PercentDone, which ends at 100 in any case.
+    ''' </summary>
+    Public Sub ConvertToMP3(ByVal WavPath As String, ByVal Mp3Path As String)
+        PercentDone = 0
+        Dim p As New IniFile(Application.StartupPath & "\Branelio.ini")
+        Dim Encoder As New Process
+        Encoder.StartInfo.FileName = p.GetString("Settings", "Encoder", Application.StartupPath & "\lame.exe")
+        ' The encoder is another program, so it gets the paths with this system's separator.
+        Encoder.StartInfo.Arguments = """" & WavPath.Replace("\", Path.DirectorySeparatorChar) & """ """ & Mp3Path.Replace("\", Path.DirectorySeparatorChar) & """"
+        Encoder.StartInfo.UseShellExecute = False
+        Encoder.StartInfo.CreateNoWindow = True
+        Encoder.StartInfo.RedirectStandardError = True
+        Dim ProgressLine As New RegularExpressions.Regex("(\d+)/(\d+)\s+\((\d+)%\)\|\s*(\S+)/\s*(\S+)\|\s*(\S+)/\s*(\S+)\|\s*([\d.]+)x\|\s*(\S+)")
+        Try
+            Encoder.Start()
+            ' The progress line is rewritten after each carriage return.
+            Dim TheLine As New StringBuilder
+            Dim c As Integer = Encoder.StandardError.Read()
+            Do Until c = -1
+                If c = 13 Or c = 10 Then
+                    Dim m As RegularExpressions.Match = ProgressLine.Match(TheLine.ToString)
+                    If m.Success Then PercentDone = New LameProgress(m).PercentDone
+                    TheLine.Length = 0
+                Else
+                    TheLine.Append(ChrW(c))
+                End If
+                c = Encoder.StandardError.Read()
+            Loop
+            Encoder.WaitForExit()
+        Catch ex As ComponentModel.Win32Exception
+        End Try
+        PercentDone = 100
+    End Sub
+    Public Sub ClearMyFile()
+        ' Removes this computer's login marker, which tells other computers whom it holds.
+        If Not Directory.Exists(saverep & "users") Then Exit Sub
+        For Each MyFile As String In Directory.GetFiles(saverep & "users", ComputerName & "-*.nin")
+            File.Delete(MyFile)
+        Next
+    End Sub
+    Public Function RandomNumber(ByVal Max As Integer) As Integer
+        Static Generator As New Random
+        Return Generator.Next(Max)
+    End Function
+    Public Function SecondsToMinSec(ByVal Seconds As Integer) As String
+        Return Format(Seconds \ 60, "00") & ":" & Format(Seconds Mod 60, "00")
+    End Function
+    ''' <summary>
+    ''' Exercise files are split into lines and comma-separated fields, so a field writes a line
+    ''' break as "¶" and a comma as "‚" (low quotation mark); this gives the text to display.
+    ''' </summary>
+    Public Function restoreCRLF(ByVal Text As String) As String
+        Return Text.Replace("¶", vbCrLf).Replace("‚", ",")
+    End Function
+    Public Function RecNameFromImageName(ByVal Name As String) As String
+        ' The prompt sounds are named after the picture or web page, without its folders, address
+        ' and extension.
+        Dim Parts() As String = Name.Trim.Split("\"c, "/"c)
+        Return Path.GetFileNameWithoutExtension(Parts(Parts.GetUpperBound(0)))
+    End Function
+    Public Function GetSolHenTotal(ByVal Lines() As String) As String
+        ' sol.hen holds a mark on lines 9, 19, 29, ..., after two leading characters.
+        Dim Total As Double = 0
+        For i As Integer = 9 To Lines.GetUpperBound(0) Step 10
+            If Lines(i).Trim.Length > 2 Then Total += Val(Lines(i).Trim.Substring(2))
+        Next
+        Return CStr(Total)
+    End Function
+    Public Sub ShowLanguageTools()
+        ' The address of each language's web tools is a setting: Branelio.ini [LangTools].
+        Dim TheLanguage As String = DefaultLanguage
+        If UseLanguage Then TheLanguage = language
+        Dim p As New IniFile(Application.StartupPath & "\Branelio.ini")
+        LangTool.Show()
+        LangTool.Timer_Progress.Enabled = True
+        LangTool.WebBrowser1.Navigate(p.GetString("LangTools", TheLanguage, "about:blank"))
+    End Sub
 
 End Module

@@ -20,7 +20,7 @@ Public Class UserSelectList
         If ChooseMixer = True Then
             ' FormClosing runs before FormClosed clears ChooseMixer, so the mixer index is passed
             ' back here. It is -1 if nothing was picked.
-            Volume_Setup.Label_Test.Text = ListBox_UserSelect.SelectedIndex
+            Volume_Controls.Label_Test.Text = ListBox_UserSelect.SelectedIndex
         End If
 
     End Sub
@@ -33,7 +33,7 @@ Public Class UserSelectList
     Private Sub Timer_Request_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Request.Tick
         Timer_Request.Enabled = False
         If TextBox_Request.Text <> Nothing Then
-            If Volume_Setup.Visible = True Then
+            If Volume_Controls.Visible = True Then
                 ' Only the first line is shown.
                 ShowRequest(TextBox_Request.Lines(0), "&OK", "", "", False, 2)
             Else
@@ -46,7 +46,7 @@ Public Class UserSelectList
     Private Sub ListBox_UserSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_UserSelect.Click
         If ChooseDefaultLanguage = True Then
             DefaultLanguage = ListBox_UserSelect.SelectedItem
-            Start_Form.Label_Test.Text = DefaultLanguage
+            Start.Label_Test.Text = DefaultLanguage
             Me.Close()
         ElseIf ChooseMixer = True Then
             Me.Close()

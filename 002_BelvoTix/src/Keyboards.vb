@@ -36,7 +36,6 @@ Public Class Keyboards
         ' characters and the caret lands at 6.
         Pad.RichTextBox_Pad.Select(CharPos + 1 + space, 0)
         CharPos = CharPos + 1 + space
-        CharPos = CharPos + 1 + space
     End Sub
 
     Private Sub Keyboards_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

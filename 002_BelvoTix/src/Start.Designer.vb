@@ -52,6 +52,11 @@ Partial Class Start
         Me.ListBox2 = New System.Windows.Forms.ListBox()
         Me.ListBox3 = New System.Windows.Forms.ListBox()
         Me.ListBox4 = New System.Windows.Forms.ListBox()
+        Me.ListBox_FR = New System.Windows.Forms.ListBox()
+        Me.ListBox_EN = New System.Windows.Forms.ListBox()
+        Me.ListBox_IT = New System.Windows.Forms.ListBox()
+        Me.ListBox_ES = New System.Windows.Forms.ListBox()
+        Me.ListBox_DE = New System.Windows.Forms.ListBox()
         Me.Button_Quit = New System.Windows.Forms.Button()
         Me.Timer_CloseStarter = New System.Windows.Forms.Timer(Me.components)
         Me.Button_Record = New System.Windows.Forms.Button()
@@ -413,6 +418,36 @@ Partial Class Start
         Me.ListBox4.TabIndex = 221
         Me.ListBox4.Visible = False
         '
+        'ListBox_FR
+        '
+        Me.ListBox_FR.Name = "ListBox_FR"
+        Me.ListBox_FR.TabIndex = 230
+        Me.ListBox_FR.Visible = False
+        '
+        'ListBox_EN
+        '
+        Me.ListBox_EN.Name = "ListBox_EN"
+        Me.ListBox_EN.TabIndex = 231
+        Me.ListBox_EN.Visible = False
+        '
+        'ListBox_IT
+        '
+        Me.ListBox_IT.Name = "ListBox_IT"
+        Me.ListBox_IT.TabIndex = 232
+        Me.ListBox_IT.Visible = False
+        '
+        'ListBox_ES
+        '
+        Me.ListBox_ES.Name = "ListBox_ES"
+        Me.ListBox_ES.TabIndex = 233
+        Me.ListBox_ES.Visible = False
+        '
+        'ListBox_DE
+        '
+        Me.ListBox_DE.Name = "ListBox_DE"
+        Me.ListBox_DE.TabIndex = 234
+        Me.ListBox_DE.Visible = False
+        '
         'Button_Quit
         '
         Me.Button_Quit.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(191, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -681,6 +716,11 @@ Partial Class Start
         Me.Controls.Add(Me.SpeechLines)
         Me.Controls.Add(Me.Speech)
         Me.Controls.Add(Me.ListBox4)
+        Me.Controls.Add(Me.ListBox_FR)
+        Me.Controls.Add(Me.ListBox_EN)
+        Me.Controls.Add(Me.ListBox_IT)
+        Me.Controls.Add(Me.ListBox_ES)
+        Me.Controls.Add(Me.ListBox_DE)
         Me.Controls.Add(Me.ListBox3)
         Me.Controls.Add(Me.ListBox2)
         Me.Controls.Add(Me.ListBox1)
@@ -735,6 +775,11 @@ Partial Class Start
     Friend WithEvents ListBox2 As ListBox
     Friend WithEvents ListBox3 As ListBox
     Friend WithEvents ListBox4 As ListBox
+    Friend WithEvents ListBox_FR As ListBox
+    Friend WithEvents ListBox_EN As ListBox
+    Friend WithEvents ListBox_IT As ListBox
+    Friend WithEvents ListBox_ES As ListBox
+    Friend WithEvents ListBox_DE As ListBox
     Friend WithEvents Button_Quit As Button
     Friend WithEvents Timer_CloseStarter As Timer
     Friend WithEvents Button_Record As Button
