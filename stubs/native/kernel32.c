@@ -9,6 +9,7 @@
 struct spot {
     long head, body, end, ins;  /* header line, first body line, end of section, after last non-blank line */
     long key, keyend, next;     /* key line start, end of its text, start of the line after it */
+    long name, namelen;         /* the key's name as the file spells it */
     long val, vallen;           /* the value, blanks trimmed */
 };
 
@@ -69,7 +70,7 @@ static void find(const char *buf, long len, const char *section, const char *key
                 ;
             if (!key || !same(buf + t, a - t, key))
                 continue;
-            s->key = ls, s->keyend = le, s->next = next;
+            s->key = ls, s->keyend = le, s->next = next, s->name = t, s->namelen = a - t;
             for (a = b + 1; a < le && (buf[a] == ' ' || buf[a] == '\t'); a++)
                 ;
             for (b = le; b > a && (buf[b - 1] == ' ' || buf[b - 1] == '\t'); b--)
@@ -177,7 +178,7 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
         cut = s.key, skip = s.next - s.key;
     } else if (s.key >= 0) {
         cut = s.key, skip = s.keyend - s.key;
-        snprintf(line, sizeof line, "%s=%s", key, value);
+        snprintf(line, sizeof line, "%.*s=%s", (int)s.namelen, buf + s.name, value);
     } else if (s.body >= 0) {
         cut = s.ins, skip = 0;
         snprintf(line, sizeof line, "%s%s=%s\r\n", cut > 0 && buf[cut - 1] != '\n' ? "\r\n" : "", key, value);

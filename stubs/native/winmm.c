@@ -52,7 +52,7 @@ static int save(const char *file)
 }
 
 /* Returns 0 or an MCI error number, as mciSendString does. */
-int mciSendStringA(const char *command, char *ret, unsigned retlen, void *callback)
+int mciSendStringA(const char *command, char *ret, unsigned retlen, int callback)
 {
     char cmd[4096], *verb, *name, *rest, *w, *v, *end;
 

@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, then runs the tests under Mono and Xvfb.
+set -e
+root=$(cd "$(dirname "$0")/.." && pwd)
+bash "$root/stubs/install.sh"
+dotnet build -nologo "$root/tests/BelvoTix.Tests/BelvoTix.Tests.vbproj"
+out=$root/tests/BelvoTix.Tests/bin/Debug/net48
+bash "$root/stubs/native/build.sh" "$out"
+cd "$out"
+PATH=$root/stubs/bin:$PATH MONO_IOMAP=all STANDIN_LOG=$out/standins.log \
+    xvfb-run -a -s "-screen 0 1280x1024x24" mono nunit3-console.exe BelvoTix.Tests.dll --inprocess --noresult "$@"
