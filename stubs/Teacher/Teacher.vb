@@ -126,7 +126,7 @@ Module Program
         IO.File.WriteAllText(IO.Path.Combine(Folder, FileName), Contents)
     End Sub
 
-    ' A 44.1 kHz 16-bit mono WAV file: a tone of the given frequency, or silence for 0.
+    ' A 44.1 kHz 16-bit mono WAV file: a tone of the given frequency.
     Sub MakeWav(ByVal FileName As String, ByVal Seconds As Integer, ByVal Frequency As Integer)
         Dim Samples As Integer = 44100 * Seconds
         Using w As New IO.BinaryWriter(IO.File.Create(FileName))

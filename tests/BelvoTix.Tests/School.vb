@@ -98,13 +98,13 @@ Friend Module School
         Dim Folder As String = Path.Combine(Path.GetTempPath(), "school-" & Guid.NewGuid.ToString("N").Substring(0, 8)) & "/"
         Directory.CreateDirectory(Folder & "machines/PC1")
         Directory.CreateDirectory(Folder & "users")
-        File.WriteAllText(Folder & "grade.dat", "1")
+        File.WriteAllText(Folder & "grade.dat", "00")
         File.WriteAllText(Folder & "start.dat", "ENGLISH")
         WriteSettings(Folder)
         LoadXML()
         saverep = Folder : ComputerName = "PC1" : DefaultLanguage = "ENGLISH"
         ScaleW = 1 : ScaleH = 1 : WinVerNo = 8 : UseLanguage = False : CloseStart = False
-        language = "ENGLISH" : ClassName = "3A" : GradeSystem = "1"
+        language = "ENGLISH" : ClassName = "3A" : GradeSystem = "00"
         CallPrivate(Forms.Start, "GetCurrentYear")
         CallPrivate(Forms.Start, "NewYear")
         Directory.CreateDirectory(Folder & "ENGLISH/" & CurrentYear & "/classes/3A")

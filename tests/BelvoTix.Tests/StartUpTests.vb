@@ -32,7 +32,7 @@ Public Class StartUpTests
         File.Delete(Folder & "grade.dat")
         WriteSettings(Folder)
         StartShows(Function() GetText(2, 1))
-        File.WriteAllText(Folder & "grade.dat", "1")
+        File.WriteAllText(Folder & "grade.dat", "00")
         WriteSettings(Folder, Nothing)
         StartShows(Function() GetText(40))
     End Sub

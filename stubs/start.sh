@@ -1,0 +1,24 @@
+#!/usr/bin/env bash
+# Starts the program here with what it needs from stubs/: builds it and the teacher's stand-in,
+# puts the native Windows stand-ins beside it, lays out a demo shared folder for this computer
+# (SHARE, default ~/branelio-share), points the shipped Branelio.ini at it, seeds the computer
+# name in Mono's registry, then runs it under Mono (under Xvfb when no display is set).
+set -e
+root=$(cd "$(dirname "$0")/.." && pwd)
+bash "$root/stubs/install.sh"
+dotnet build -nologo -v q "$root/stubs/Teacher/Teacher.vbproj"
+out=$root/002_BelvoTix/src/bin/Debug/net48
+bash "$root/stubs/native/build.sh" "$out"
+share=${SHARE:-$HOME/branelio-share}
+host=$(hostname)
+reg=/etc/mono/registry/LocalMachine/system/currentcontrolset/control/computername/computername
+mkdir -p "$reg"
+printf '<values>\n<value name="computername"\ntype="string">%s</value>\n</values>\n' "$host" > "$reg/values.xml"
+mono "$root/stubs/Teacher/bin/Debug/net48/Teacher.exe" layout "$share" "$host"
+sed -i "s|^Common=.*|Common=$share/\r|" "$out/Branelio.ini"
+export PATH=$root/stubs/bin:$PATH MONO_IOMAP=all
+cd "$out"
+if [ -z "$DISPLAY" ]; then
+    exec xvfb-run -a -s "-screen 0 1280x1024x24" mono BelvoTix.exe
+fi
+exec mono BelvoTix.exe
