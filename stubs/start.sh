@@ -21,6 +21,6 @@ if [ -z "$DISPLAY" ]; then
 fi
 mono "$root/stubs/Teacher/bin/Debug/net48/Teacher.exe" layout "$share" "$host"
 sed -i "s|^Common=.*|Common=$share/\r|" "$out/Branelio.ini"
-export PATH=$root/stubs/bin:$PATH MONO_IOMAP=all
+export PATH=$root/stubs/bin:$PATH MONO_IOMAP=all ALSA_CONFIG_PATH=$root/stubs/asound.conf
 cd "$out"
 exec mono BelvoTix.exe

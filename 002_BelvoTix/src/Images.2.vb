@@ -85,6 +85,8 @@ Partial Public Class Images
                 ' A zero type is treated as 1.
                 If Dtype = 0 Then Dtype = 1
             End If
+            ' Line 8 is "<label>,<folder>" as in Audio_Video: the folder of the pictures and prompt sounds.
+            If x = 8 Then FilesHome = saverep & language & "\teachers\" & TableCrans(1).Trim
 
             '===================================================================================================
             ' Les données sur chaque cours sont filtrées ici. 

@@ -108,7 +108,8 @@ Partial Public Class Images
         Dim thePicturePath As String = Pdetails(Nombre - 1, 0)
         thePicturePath = thePicturePath.TrimStart()
         ' No separator is added, so FilesHome and the stored path together must form a valid path.
-        Dim sFilePath As String = FilesHome & thePicturePath
+        ' The picture decoder gets the path with this system's separator, as the encoder does in ConvertToMP3.
+        Dim sFilePath As String = (FilesHome & thePicturePath).Replace("\", IO.Path.DirectorySeparatorChar)
         PictureBox1.ImageLocation = sFilePath
         PictureBox1.Load()
 
@@ -271,11 +272,11 @@ Partial Public Class Images
                     TheTime = Pdetails(Nombre - 1, 3)
                     CounterDisplay.Text = SecondsToMinSec(TheTime)
                     ' A non-empty limit for the next phase picks the text that names that phase;
-                    ' otherwise the final text is used.
+                    ' otherwise the text of the step after it is used.
                     If Pdetails(Nombre - 1, 4) <> vbNullString Then
                         DisplayTimeLeft(GetText(86, 0) & " " & GetText(47, 0))
                     Else
-                        DisplayTimeLeft(GetText(106, 0) & " " & GetText(47, 0))
+                        DisplayTimeLeft(GetText(115, 0) & " " & GetText(47, 0))
                     End If
                 ElseIf PhaseNumber = 2 Then
                     TheTime = Pdetails(Nombre - 1, 4)
@@ -294,6 +295,7 @@ Partial Public Class Images
                     Pad.Height = ScaleUp(390)
                     Pad.Owner = Me
                     Pad.NoConfirmation = True
+                    Pad.FileToSave = MyExerciseFolder & "\" & GetText(116, 0, True) & " " & Nombre & ".rtf"
                     Pad.Opacity = 1.0
                     Pad.Show()
                 End If
