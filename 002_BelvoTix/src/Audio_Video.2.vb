@@ -60,7 +60,8 @@ Partial Public Class Audio_Video
             e.Cancel = True
             GoTo EndSub
         End If
-        If Directory.Exists(MyExerciseFolder) Then
+        ' Back (Transition) has already asked before closing.
+        If Directory.Exists(MyExerciseFolder) And Not Transitioning Then
             If ExerciseFinished = False Then
                 Dim quit As String = ShowRequest(GetText(11, 0, False), GetText(82, 0, False), GetText(13, 0, False), "", False, 0)
                 ' Only the answer equal to GetText(82) lets the close go on; any other answer

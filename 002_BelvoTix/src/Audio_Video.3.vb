@@ -17,8 +17,9 @@ Partial Public Class Audio_Video
 
         Marker.Left = PositionFromTime(GetTrigger(Counter, 1))
 
-        ' Counter is zero-based, so TriggerTotal - 1 is the last trigger.
-        If ExerciseStarted And Counter = TriggerTotal - 1 Then
+        ' Counter is the number of the trigger acted on (GetTrigger counts from 1), so TriggerTotal is
+        ' the last trigger.
+        If ExerciseStarted And Counter = TriggerTotal Then
             ExerciseFinished = True
             'Should be at the last action now...
         End If

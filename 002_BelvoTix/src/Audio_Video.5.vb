@@ -437,7 +437,7 @@ Partial Public Class Audio_Video
             Stopped = False
             MyPos = EndPos - 2000
             Marker.Left = PositionFromTime(MyPos)
-            Button_ChangePos.Left = MyPos - ScaleUp(30, False)
+            Button_ChangePos.Left = Marker.Left - ScaleUp(30, False)
             Browser.ExecuteScriptAsync("tbfunction_htmlVideoControl('screen', 'seek', " & CStr(MyPos) & ");tbfunction_htmlVideoControl('screen', 'pause')")
         End If
 

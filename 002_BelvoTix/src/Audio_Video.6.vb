@@ -452,6 +452,7 @@ Partial Public Class Audio_Video
         Dim RecEnd As Long = System.Environment.TickCount
         ' Time spent paused is excluded from the recording length.
         Dim RecLength As Long = RecEnd - RecStart - PauseLength
+        PauseLength = 0
         ' A TimesAllowed of -1 means unlimited attempts. Otherwise each stop uses up one attempt.
         If TimesAllowed <> -1 Then TimesAllowed -= 1
         If TimesAllowed = -1 Or TimesAllowed > 0 Then
@@ -481,6 +482,7 @@ Partial Public Class Audio_Video
                 Cursor = Cursors.Default
                 Application.UseWaitCursor = True
 
+                PercentDone = 0 : Timer_Loading.Start()
                 BackgroundWorker_PlayRecord.RunWorkerAsync()
 
             End If

@@ -460,7 +460,7 @@ Partial Public Class Audio_Video
         Panel_Player.Hide()
         Dim Response As String
         If TimesAllowed > 0 Then
-            Response = ShowRequest(GetText(35, 0, False) & " " & GetText(121, 0, False) & TimesAllowed & " " & GetText(6, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0)
+            Response = ShowRequest(GetText(35, 0, False) & " " & GetText(121, 0, False) & " " & TimesAllowed & " " & GetText(6, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0)
         Else
             Response = ShowRequest(GetText(35, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0)
         End If

@@ -164,8 +164,8 @@ Partial Public Class Audio_Video
         Me.Refresh()
     End Sub
     Private Sub BackgroundWorker_PlayRecord_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker_PlayRecord.DoWork
-        ' TaskNo 3 only converts the temporary WAV on the worker thread. The completion handler
-        ' then starts Timer_Loading, which plays the result.
+        ' TaskNo 3 only converts the temporary WAV on the worker thread, while Timer_Loading shows
+        ' the progress and then plays the result.
         If TaskNo = 3 Then
             ConvertToMP3(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", saverep & "machines\" & ComputerName & "\" & Temp & ".mp3")
         Else
@@ -249,8 +249,6 @@ Partial Public Class Audio_Video
                 FromStart = False
                 StartPlayer()
             End If
-        Else
-            Timer_Loading.Start()
         End If
         ' This runs for every task, so each worker run must set TaskNo again.
         TaskNo = 0
