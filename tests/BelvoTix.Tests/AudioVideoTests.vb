@@ -112,22 +112,6 @@ Public Class AudioVideoTests
         Return Directory.GetDirectories(Share & "ENGLISH/" & CurrentYear & "/classes/3A/MARTIN Paul").Single()
     End Function
 
-    ''' <summary>The length of a real MP3 (an ID3 tag or an MPEG frame sync first), from its frames.</summary>
-    Private Function Mp3Seconds(FileName As String) As Double
-        Dim b() As Byte = File.ReadAllBytes(FileName)
-        Assert.That(Text.Encoding.ASCII.GetString(b, 0, 3) = "ID3" Or (b(0) = &HFF And (b(1) And &HE0) = &HE0), FileName)
-        Dim Seconds As Double
-        Using s As New MemoryStream(b)
-            NAudio.Wave.Id3v2Tag.ReadTag(s)
-            Dim Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
-            Do While Frame IsNot Nothing
-                Seconds += Frame.SampleCount / Frame.SampleRate
-                Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
-            Loop
-        End Using
-        Return Seconds
-    End Function
-
     Private Function Ready(av As Audio_Video) As Boolean
         Return WaitFor(Function() av.Button_Start2.Enabled And Not av.Panel_Progress.Visible, 10)
     End Function
@@ -330,11 +314,6 @@ Public Class AudioVideoTests
         Assert.That(PadText, [Is].EqualTo("Replay me True"))
         Assert.That(Log, Has.No.Member("light").And.No.Member("doors Get ready to speak."))
         Assert.That(Directory.GetFiles(AttemptFolder()).Length, [Is].EqualTo(2))
-    End Sub
-
-    ''' <summary>Start as the program leaves it when it opens an exercise: loaded, then hidden.</summary>
-    Private Sub StartLoaded()
-        GetType(Form).GetEvent("Load").RemoveEventHandler(Forms.Start, [Delegate].CreateDelegate(GetType(EventHandler), Forms.Start, "Start_Load"))
     End Sub
 
     <Test>

@@ -90,19 +90,6 @@ Public Class ImagesTests
         Return MyExerciseFolder & "\" & GetText(116, 0, True) & " " & N & ".rtf"
     End Function
 
-    ''' <summary>The length of a real MP3, from its frames.</summary>
-    Private Shared Function Seconds(Mp3File As String) As Double
-        Dim Total As Double
-        Using s As Stream = File.OpenRead(Mp3File)
-            Dim Frame As NAudio.Wave.Mp3Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
-            Do While Frame IsNot Nothing
-                Total += Frame.SampleCount / Frame.SampleRate
-                Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
-            Loop
-        End Using
-        Return Total
-    End Function
-
     Private Shared Function IsReadOnlyWith(RtfFile As String, Text As String) As Boolean
         Return File.GetAttributes(RtfFile).HasFlag(FileAttributes.ReadOnly) And File.ReadAllText(RtfFile).Contains(Text)
     End Function
@@ -132,7 +119,7 @@ Public Class ImagesTests
         Assert.That(Seen, [Is].EqualTo({Door(1, 71), GetText(86) & " " & GetText(47), Door(1, 86), GetText(115) & " " & GetText(47),
                                         Door(1, 115), GetText(38) & " " & GetText(47)}))
         Assert.That(MyExerciseFolder, Does.Contain("Pics-02_"))
-        Assert.That(Seconds(Answer86(1)), [Is].GreaterThan(0.5))
+        Assert.That(Mp3Seconds(Answer86(1)), [Is].GreaterThan(0.5))
         Assert.That(IsReadOnlyWith(Answer116(1), "A red house."), [Is].True)
     End Sub
 
@@ -201,7 +188,7 @@ Public Class ImagesTests
         Answer(GetText(117))
         Im.Button_Next.PerformClick()
         Assert.That(WaitFor(Function() Forms.Pad.Visible), [Is].True)
-        Assert.That(Seconds(Answer86(1)), [Is].GreaterThan(0.5))
+        Assert.That(Mp3Seconds(Answer86(1)), [Is].GreaterThan(0.5))
         Forms.Pad.RichTextBox_Pad.Text = "It is big."
         Forms.Pad.Button_ClosePad.PerformClick()
         Assert.That(WaitFor(Function() Im.Buttons1.Visible), [Is].True)
@@ -235,7 +222,7 @@ Public Class ImagesTests
         Assert.That(WaitFor(Function() Im.Buttons1.Visible), [Is].True)
         Assert.That(Web.Visible, [Is].False)
         Assert.That(Im.Width, [Is].EqualTo(Wide))
-        Assert.That(Seconds(Answer86(1)), [Is].GreaterThan(0.5))
+        Assert.That(Mp3Seconds(Answer86(1)), [Is].GreaterThan(0.5))
     End Sub
 
     <Test>

@@ -110,4 +110,28 @@ Friend Module School
         Directory.CreateDirectory(Folder & "ENGLISH/" & CurrentYear & "/classes/3A")
         Return Folder
     End Function
+
+    ''' <summary>
+    ''' Start as Start_Load leaves it once the licence check has passed: showing it again (Back from an
+    ''' exercise) does not run Start_Load a second time, as in the program.
+    ''' </summary>
+    Public Sub StartLoaded()
+        GetType(Form).GetEvent("Load").RemoveEventHandler(Forms.Start, [Delegate].CreateDelegate(GetType(EventHandler), Forms.Start, "Start_Load"))
+    End Sub
+
+    ''' <summary>The length of a real MP3 (an ID3 tag or an MPEG frame sync first), from its frames.</summary>
+    Public Function Mp3Seconds(FileName As String) As Double
+        Dim b() As Byte = File.ReadAllBytes(FileName)
+        Assert.That(Text.Encoding.ASCII.GetString(b, 0, 3) = "ID3" Or (b(0) = &HFF And (b(1) And &HE0) = &HE0), FileName)
+        Dim Seconds As Double
+        Using s As New MemoryStream(b)
+            NAudio.Wave.Id3v2Tag.ReadTag(s)
+            Dim Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
+            Do While Frame IsNot Nothing
+                Seconds += Frame.SampleCount / Frame.SampleRate
+                Frame = NAudio.Wave.Mp3Frame.LoadFromStream(s)
+            Loop
+        End Using
+        Return Seconds
+    End Function
 End Module

@@ -23,8 +23,7 @@ Public Class StartTests
         OpenPersoFolder = Folder & "documents"
         Tested = False
         TheStart = Forms.Start
-        Dim Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        RemoveHandler TheStart.Load, [Delegate].CreateDelegate(GetType(EventHandler), TheStart, GetType(Start).GetMethod("Start_Load", Flags))
+        StartLoaded()
         CallPrivate(TheStart, "SetButtons")
         TheStart.Show()
     End Sub
