@@ -56,12 +56,6 @@ Partial Public Class RecordingHelp
     End Sub
 
     Private Sub RecordingHelp_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' A volume window hidden at opacity 0 is closed and set back to full opacity, so it is
-        ' visible when next shown.
-        If Volume_Controls.Opacity = 0.0 Then
-            Volume_Controls.Close()
-            Volume_Controls.Opacity = 1.0
-        End If
         ' Errors while closing the volume window's help windows are swallowed, so the volume
         ' window below is still closed.
         Try
@@ -69,6 +63,12 @@ Partial Public Class RecordingHelp
             Volume_Controls.VolWindow.SendClose()
         Catch ex As Exception
         End Try
+        ' A volume window hidden at opacity 0 is closed and set back to full opacity, so it is
+        ' visible when next shown.
+        If Volume_Controls.Opacity = 0.0 Then
+            Volume_Controls.Close()
+            Volume_Controls.Opacity = 1.0
+        End If
         ' This runs on every path, so the volume window always closes and is left at full opacity.
         Volume_Controls.Close()
         Volume_Controls.Opacity = 1.0
@@ -99,6 +99,7 @@ Partial Public Class RecordingHelp
 
         Me.Text = GetVolText(126)
         SetLabels()
+        If WinVerNo = 5 Then Panel_Help.Hide() : Panel_XPHelp2.Show()
     End Sub
 
     ''' <summary>

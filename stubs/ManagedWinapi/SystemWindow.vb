@@ -22,18 +22,19 @@ Namespace ManagedWinapi.Windows
             End Get
         End Property
 
-        ' The window just above this one; here the form opened after it stands above it.
+        ' The window just above this one; here the form opened after it stands above it. With none
+        ' above, a window with no handle, as the library gives, that nothing can close.
         Public ReadOnly Property WindowAbove As SystemWindow
             Get
                 Dim Windows = AllToplevelWindows
                 Dim i As Integer = Array.FindIndex(Windows, Function(w) w.Window Is Window)
-                Return If(i >= 0 AndAlso i < Windows.Length - 1, Windows(i + 1), Nothing)
+                Return If(i >= 0 AndAlso i < Windows.Length - 1, Windows(i + 1), New SystemWindow(Nothing))
             End Get
         End Property
 
         ' Asks the window to close, as WM_CLOSE does.
         Public Sub SendClose()
-            Window.Close()
+            If Window IsNot Nothing Then Window.Close()
         End Sub
     End Class
 

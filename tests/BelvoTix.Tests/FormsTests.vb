@@ -1,0 +1,78 @@
+''' <summary>
+''' The forms' resources (issue 7): every form builds from its .resx, opens and closes; the
+''' keyboards' buttons carry their characters; RecordingHelp's text lists keep their numbers.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class FormsTests
+
+    <SetUp>
+    Public Sub NewDay()
+        NewSchool()
+    End Sub
+
+    ''' <summary>
+    ''' Each of the program's forms (its default instances, as the code uses them) is built anew
+    ''' from its resources, opens with its own Load code and closes with its own closing code.
+    ''' Start is left to StartUpTests: it opens on the licence check, which closes it.
+    ''' </summary>
+    <Test>
+    Public Sub EveryFormOpensAndCloses()
+        Dim Opened As New List(Of String)
+        MyExerciseFolder = Nothing : QuitExercise = False
+        For Each p In Forms.GetType.GetProperties.Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType) And x.PropertyType IsNot GetType(Start))
+            p.SetValue(Forms, Nothing)
+            Dim f As Form = p.GetValue(Forms)
+            If TypeOf f Is WebTool Then CType(f, WebTool).AllowClose = True
+            If TypeOf f Is Pad Then CType(f, Pad).NoConfirmation = True
+            f.Show()
+            Transitioning = True
+            If f.Visible Then Opened.Add(f.Name)
+            f.Close()
+            Assert.That(f.Visible, [Is].False, f.Name)
+        Next
+        Transitioning = False
+        Assert.That(Opened, [Is].EquivalentTo({"Audio_Video", "Exercise_Viewer", "Help", "Images", "Images2", "Keyboards", "LangTool", "Pad",
+                                                "RecordingHelp", "Request", "Teacher_Console", "UserSelectList", "Volume_Controls", "WebTool"}))
+    End Sub
+
+    <Test>
+    Public Sub KeyboardButtonsCarryTheirCharactersOnTheirPanels()
+        ' Two-letter names give their second letter; the others are named for their mark.
+        Dim Marks As New Dictionary(Of String, String) From {
+            {"ELGuillemet", "«"}, {"ERGuillemet", "»"}, {"ELICommas", ChrW(&H201C)}, {"ERICommas", ChrW(&H201D)}, {"IQMark", "¿"}, {"NQMark", "?"},
+            {"IExclamation", "¡"}, {"NExclamation", "!"}, {"ILGuillemet", "«"}, {"IRGuillemet", "»"}, {"ILICommas", ChrW(&H201C)}, {"IRICommas", ChrW(&H201D)},
+            {"DSS", "ß"}, {"DLICommas", ChrW(&H201E)}, {"DRICommas", ChrW(&H201C)}, {"DLSIComma", ChrW(&H201A)}, {"DRSIComma", ChrW(&H2018)}, {"DLGuillemet", "»"},
+            {"DRGuillemet", "«"}, {"DLSGuillemet", "›"}, {"DRSGuillemet", "‹"}, {"FLGuillemet", "«"}, {"FRGuillemet", "»"},
+            {"FCadratin", "—"}, {"FColon", ":"}, {"FSemicolon", ";"}, {"FQuestionMark", "?"}, {"FExclamationMark", "!"}}
+        Dim K = Forms.Keyboards
+        Dim Count As Integer = 0
+        For Each Panel As Panel In {K.Panel_D, K.Panel_E, K.Panel_F, K.Panel_I}
+            Dim Keys = Panel.Controls.OfType(Of Button).ToList
+            For Each b In Keys
+                Dim Expected As String = If(b.Name.Length = 2, Char.ToLower(b.Name(1)).ToString, Marks(b.Name))
+                Assert.That(b.Text, [Is].EqualTo(Expected), b.Name)
+                Assert.That(New Rectangle(Point.Empty, Panel.Size).Contains(b.Bounds), b.Name)
+                Assert.That(Keys.Where(Function(o) o IsNot b AndAlso o.Bounds.IntersectsWith(b.Bounds)), [Is].Empty, b.Name)
+            Next
+            Assert.That(K.ClientSize.Width >= Panel.Width And K.ClientSize.Height >= Panel.Height, Panel.Name)
+            Count += Keys.Count
+        Next
+        Assert.That(Count, [Is].EqualTo(60))
+    End Sub
+
+    <Test>
+    Public Sub RecordingHelpListsKeepTheirNumbers()
+        Dim R = Forms.RecordingHelp
+        Dim Lists = {R.ListBox_FR, R.ListBox_EN, R.ListBox_IT, R.ListBox_ES, R.ListBox_DE}
+        Dim Languages = {"FRANÇAIS", "ENGLISH", "ITALIANO", "ESPAÑOL", "DEUTSCH"}
+        Dim Titles = {"Aide", "Help", "Aiuto", "Ayuda", "Hilfe"}
+        For i As Integer = 0 To 4
+            DefaultLanguage = Languages(i)
+            Assert.That(Lists(i).Items(0), [Is].EqualTo(Languages(i)))
+            Assert.That(Lists(i).Items.Count, [Is].EqualTo(R.ListBox_EN.Items.Count))
+            ' Item 126 is the window's title.
+            Assert.That(GetVolText(126), [Is].EqualTo(Titles(i)))
+        Next
+        DefaultLanguage = "ENGLISH"
+    End Sub
+End Class
