@@ -29,7 +29,9 @@ Partial Public Class Audio_Video
 
             ' SkipTrigger is set when the preceding action already started a timed task. Clearing
             ' it on any non-task action stops a stale flag from suppressing a later task trigger.
+            ' Repetition likewise holds only for the task after its type-7 trigger.
             If Not ActionType = 4 And Not ActionType = 5 Then
+                Repetition = False
                 If Preview Then
                     UseABoolean = False
 

@@ -299,11 +299,11 @@ Partial Public Class Images
                             CountDown = 0
                         End If
                         If IO.File.Exists(FilesHome & p) Then
+                            ' When a prompt plays, here or in WebTool, it takes one tick of the
+                            ' lead time (32 becomes 31). The timer is stopped here, and the
+                            ' countdown only goes on once it is enabled again.
+                            CountDown -= 1
                             If WebTool.Visible = False Then
-                                ' When a prompt plays, it takes one tick of the lead time (32
-                                ' becomes 31). The timer is stopped here, and the countdown only
-                                ' goes on once it is enabled again.
-                                CountDown -= 1
                                 StartSoundPlayer2(FilesHome & p)
                             Else
                                 WebTool.FileToPlay = FilesHome & p

@@ -372,6 +372,7 @@ Public Class Pad
         LeftRight.Text = CStr(GetText(53, 0, False))
         OpenDefaultPage.Text = CStr(GetText(57, 0, False))
         SelectionOnly.Text = CStr(GetText(95, 0, False))
+        CompleteText.Text = CStr(GetText(14, 0, False))
     End Sub
 
     'Open a language website to clarify certain points of grammar, read translation dictionaries and display participles

@@ -10,8 +10,8 @@ Partial Public Class RecordingHelp
         ' Each Next moves one page width (635 scaled) to the right. Moving only while Pos is below
         ' 6350 caps the scroll at ten steps: from 5715 one more click gives 6350, and further
         ' clicks do nothing.
-        If Pos < ScaleUp(6350) Then
-            Pos = Pos + ScaleUp(635)
+        If Pos < ScaleUp(6350, False) Then
+            Pos = Pos + ScaleUp(635, False)
         End If
     End Sub
 
@@ -23,7 +23,7 @@ Partial Public Class RecordingHelp
         ' Back stops once Pos reaches 0. It never goes negative only while Pos stays a whole
         ' multiple of the page step.
         If Pos > 0 Then
-            Pos = Pos - ScaleUp(635)
+            Pos = Pos - ScaleUp(635, False)
         End If
     End Sub
 

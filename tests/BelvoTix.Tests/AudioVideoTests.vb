@@ -291,7 +291,9 @@ Public Class AudioVideoTests
 
     <Test>
     Public Sub ReplayPlaysTheRecordingsAndShowsTheWrittenAnswersInTheirPlaces()
-        Dim av = Open("audio", "audio.wav", 2000, 1, "2", 1, "300,1,Speak,1000", "400,4,1000,1,1", "900,1,Write,,", "1000,5,2,", "1500,1,End,,")
+        ' A question (type 6) after a repetition (type 7) is answered in the next trigger's recording.
+        Dim av = Open("audio", "audio.wav", 3000, 1, "2", 1, "300,7,Speak,1000", "400,4,1000,1,1", "1800,6,cue,500,Answer", "1900,4,1000,2,1",
+                      "2200,1,Write,,", "2300,5,3,", "2700,1,End,,")
         Assert.That(Ready(av))
         Later(Function() Forms.Pad.Visible And Forms.Pad.Modal,
               Sub()
@@ -310,10 +312,11 @@ Public Class AudioVideoTests
         av.Button_Replay.PerformClick()
         Assert.That(Replay And Not av.Button_Start2.Enabled)
         Assert.That(WaitFor(Function() Not Replay And av.Button_Start2.Enabled, 15))
-        InOrder("text Speak Playing", "player Paused", "sound " & GetText(86, 0, True) & " 1.mp3", "player Playing", "text Write Playing", "player Paused", "pad", "player Playing", "player Stopped")
+        InOrder("text Speak Playing", "player Paused", "sound " & GetText(86, 0, True) & " 1.mp3", "player Playing", "text Answer Paused", "sound cue.mp3",
+                "sound " & GetText(86, 0, True) & " 2.mp3", "player Playing", "text Write Playing", "player Paused", "pad", "player Playing", "player Stopped")
         Assert.That(PadText, [Is].EqualTo("Replay me True"))
         Assert.That(Log, Has.No.Member("light").And.No.Member("doors Get ready to speak."))
-        Assert.That(Directory.GetFiles(AttemptFolder()).Length, [Is].EqualTo(2))
+        Assert.That(Directory.GetFiles(AttemptFolder()).Length, [Is].EqualTo(3))
     End Sub
 
     <Test>

@@ -200,6 +200,8 @@ Public Class ImagesTests
         OpenExercise("2", 1, {"lesson1.mp3"}, "https://www.example.org/lesson.html,web,,1,xxxx,,Read.,Say.,")
         Dim Im = Forms.Images
         Dim Wide As Integer = Im.Width
+        Dim Clock As New List(Of String)
+        AddHandler Im.CounterDisplay.TextChanged, Sub() Clock.Add(Im.CounterDisplay.Text)
         Press(Im.Button_Start2)
         Dim Web = Forms.WebTool
         Assert.That(WaitFor(Function() Web.Visible), [Is].True)
@@ -211,6 +213,7 @@ Public Class ImagesTests
         Assert.That(Im.Button_Volume3.Enabled, [Is].True)
         Assert.That(Web.Text, [Is].EqualTo("DOCUMENT 1 - " & GetText(86) & " - www.example.org/lesson.html"))
         Assert.That(Forms.Images2.Label1.Text, [Is].EqualTo("Say."))
+        Assert.That(Clock, [Is].EqualTo({"00:01", "00:00"}), "the 1 s observation clock")
         Im.Button_Record.PerformClick()
         WaitFor(Function() False, 1)
         RecStart -= 15000

@@ -93,7 +93,7 @@ Public Class ToolTests
         Forms.Teacher_Console.Show()
         Dim P = Forms.Pad
         P.Show()
-        Assert.That(P.Police.Enabled, [Is].True)
+        Assert.That({P.Police.Enabled, P.CompleteText.Text = GetText(14)}, [Is].EqualTo({True, True}))
         P.RichTextBox_Pad.Text = "Marked work"
         WhenShown(AddressOf CommonDialog, Sub(f)
                                                P.FontDialog1.Font = New Font(FontFamily.GenericSerif, 20)
@@ -313,10 +313,12 @@ Public Class ToolTests
         Dim R = Forms.RecordingHelp
         Assert.That({R.Visible, R.Panel_Help.Visible, V.VolWindow.Title}, [Is].EqualTo({True, True, "Sound"}))
         Assert.That({R.Text, R.Label2.Text}, [Is].EqualTo({GetVolText(126), GetVolText(60)}))
+        ' The pages run sideways: a page is a width (ScaleW, not ScaleH).
+        ScaleW = 1.1
         R.Button_Next1.PerformClick() : R.Button_Next2.PerformClick()
-        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 1270, 2), [Is].True)
+        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 1396, 2), [Is].True)
         R.Button_Back3.PerformClick()
-        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 635, 2), [Is].True)
+        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 698, 2), [Is].True)
         R.Button_Next10.PerformClick()
         Assert.That({R.IsDisposed, V.IsDisposed, Sound.IsDisposed}, [Is].EqualTo({True, True, True}))
         ' Windows XP has its own pages.
@@ -326,7 +328,7 @@ Public Class ToolTests
         Assert.That({R.Panel_XPHelp2.Visible, R.Panel_Help.Visible}, [Is].EqualTo({True, False}))
         Assert.That(R.Label_XR1.Text, [Is].EqualTo(GetVolText(75)))
         R.Button_XRNext1.PerformClick() : R.Button_XRNext2.PerformClick()
-        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 1270, 2), [Is].True)
+        Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 1396, 2), [Is].True)
         R.Button_XRGoStart.PerformClick()
         Assert.That(WaitFor(Function() R.HorizontalScroll.Value = 0, 2), [Is].True)
     End Sub
