@@ -161,6 +161,7 @@ Module Module1
             Dialogue.TextBox1.PasswordChar = ""
         End If
         Dialogue.Label1.Text = Question
+        Dialogue.Label1.MinimumSize = Dialogue.Label1.GetPreferredSize(MaxSize)
         ' Comparing a String to Nothing is also true for "", so an empty Answer leaves the box
         ' empty.
         If Not Answer = Nothing Then Dialogue.TextBox1.Text = Answer
@@ -267,6 +268,8 @@ Module Module1
         Dialogue.TextBox1.Hide()
         Dialogue.Label1.MaximumSize = MaxSize
         Dialogue.Label1.Text = Question
+        ' At least the size of the text wrapped at MaxSize's width, so that every line shows.
+        Dialogue.Label1.MinimumSize = Dialogue.Label1.GetPreferredSize(MaxSize)
         If Not text1 = Nothing Then
             Dialogue.Button1.Text = text1
         Else
@@ -385,6 +388,7 @@ Module Module1
     Public Sub ResetDialogue()
         Dialogue.TextBox1.Text = Nothing
         Dialogue.Label1.Text = Nothing
+        Dialogue.Label1.MinimumSize = Nothing
 
         Dialogue.Button1.Text = "&Yes"
         Dialogue.Button1.Width = ScaleUp(75, False)

@@ -398,7 +398,7 @@ Public Class Start
             If Audio_Video.TopMost = False Then Audio_Video.TopMost = True : Audio_Video.TopMost = False
         End If
         Timer_Animation.Stop() : Timer_Label_Click.Stop() : Me.Opacity = 0
-        Me.Hide() : Me.ShowInTaskbar = False : FrontDoor.Hide()
+        Me.Hide() : FrontDoor.Hide()
     End Sub
 
     Private Sub Timer_Label_Click_Tick(sender As Object, e As EventArgs) Handles Timer_Label_Click.Tick

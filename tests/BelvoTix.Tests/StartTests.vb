@@ -293,6 +293,11 @@ Public Class StartTests
         Assert.That(WaitFor(Function() File.Exists(OpenPersoFolder & "/Branelio Documents/Greetings/words.txt")), [Is].True)
         Assert.That(Forms.Audio_Video.Visible And Forms.Audio_Video.Text = "Médiacours - Greetings", [Is].True)
         Assert.That(TheStart.Visible, [Is].False)
+        ' Nor is it on the display: no window mapped there under its title (from after "Médiacours - ",
+        ' as xdotool matches ASCII names here).
+        Dim Title As String = TheStart.Text.Substring(TheStart.Text.IndexOf("- ") + 2)
+        Dim Mapped = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name """ & Title & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Assert.That(Mapped.StandardOutput.ReadToEnd, [Is].Empty)
         CallPrivate(Forms.Audio_Video, "Button_Back_Click", Nothing, EventArgs.Empty)
         Assert.That(WaitFor(Function() TheStart.Visible And Not Application.OpenForms.OfType(Of Audio_Video).Any), [Is].True)
     End Sub

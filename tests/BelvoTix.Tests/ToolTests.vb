@@ -337,9 +337,13 @@ Public Class ToolTests
 
     <Test>
     Public Sub RequestAnswersWithThePressedCaptionOrCancel()
+        ' A long text shows whole, on every line it takes; a short one after it on one line.
+        Answer("&OK")
+        ShowRequest(GetText(183))
+        Assert.That(Dialogue.Label1.Height, [Is].GreaterThanOrEqualTo(2 * Dialogue.Label1.Font.Height))
         Answer("&OK")
         Assert.That(ShowRequest("One"), [Is].EqualTo("&OK"))
-        Assert.That({Dialogue.Button2.Visible, Dialogue.Button3.Visible}, [Is].EqualTo({False, False}))
+        Assert.That({Dialogue.Button2.Visible, Dialogue.Button3.Visible, Dialogue.Label1.Height < 2 * Dialogue.Label1.Font.Height}, [Is].EqualTo({False, False, True}))
         Answer("&No")
         Assert.That(ShowRequest("Two", "&Yes", "&No"), [Is].EqualTo("&No"))
         Answer("&Later")
