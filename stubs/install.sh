@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Installs what running the program here needs and this machine lacks: Mono (the .NET Framework
 # runtime), Xvfb (a display), the LAME encoder, and gcc with the X11 headers for the native
-# stand-ins in stubs/native, and xdotool, with which the tests hold keys down on the display.
+# stand-ins in stubs/native, and xdotool, with which the tests hold keys down on the display and
+# find the windows mapped there.
 need=""
 command -v mono >/dev/null || need="$need mono-devel"
 command -v xvfb-run >/dev/null || need="$need xvfb xauth"
