@@ -1204,6 +1204,7 @@ Partial Class Images
         Me.Label1.Padding = New System.Windows.Forms.Padding(3)
         Me.Label1.Size = New System.Drawing.Size(414, 35)
         Me.Label1.TabIndex = 19
+        Me.Label1.UseCompatibleTextRendering = True
         Me.Label1.Visible = False
         '
         'Button_Base

@@ -35,6 +35,32 @@ Public Class FormsTests
                                                 "RecordingHelp", "Request", "Teacher_Console", "UserSelectList", "Volume_Controls", "WebTool"}))
     End Sub
 
+    ''' <summary>
+    ''' The exercise windows' text labels, built under the text rendering that My.Application sets,
+    ''' hold every line of a one-line and a two-line text inside their border and padding (Mono
+    ''' draws no line that does not fit whole).
+    ''' </summary>
+    <Test>
+    Public Sub ExerciseTextLabelsHoldEveryLineOfTheirText()
+        Application.SetCompatibleTextRenderingDefault(False)
+        Try
+            For Each Name As String In {"Images", "Images2", "Audio_Video"}
+                Dim p = Forms.GetType.GetProperty(Name)
+                p.SetValue(Forms, Nothing)
+                Dim f As Form = p.GetValue(Forms)
+                Dim Label1 As Label = f.Controls.Find("Label1", True)(0)
+                For Each Text As String In {"Look at the house.", "Listen to the greeting.¶Hello‚ how are you?"}
+                    CallPrivate(f, "FitText", Text)
+                    Dim Needed As Size = TextRenderer.MeasureText(Label1.Text, Label1.Font, New Size(Label1.ClientSize.Width - Label1.Padding.Horizontal, 0), TextFormatFlags.WordBreak)
+                    Assert.That(Label1.ClientSize.Height - Label1.Padding.Vertical, [Is].AtLeast(Needed.Height), Name & ": " & Text)
+                Next
+                p.SetValue(Forms, Nothing)
+            Next
+        Finally
+            Application.SetCompatibleTextRenderingDefault(True)
+        End Try
+    End Sub
+
     <Test>
     Public Sub KeyboardButtonsCarryTheirCharactersOnTheirPanels()
         ' Two-letter names give their second letter; the others are named for their mark.
