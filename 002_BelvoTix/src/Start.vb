@@ -639,6 +639,16 @@ Public Class Start
         LinkLabel_Video.Text = ProtectMe
     End Sub
 
+    ''' <summary>
+    ''' Keeps a wrapping label at least its size wrapped inside its MaximumSize and border, so that
+    ''' Mono shows every line.
+    ''' </summary>
+    Private Sub Label_Message_TextChanged(sender As Object, e As EventArgs) Handles Label_Message.TextChanged
+        sender.UseCompatibleTextRendering = True
+        sender.MinimumSize = Nothing
+        sender.MinimumSize = sender.GetPreferredSize(sender.MaximumSize - sender.Size + sender.ClientSize)
+    End Sub
+
     Private Sub GetExercises()
         If Tested = False Then
             LightOff.Show() : Button_Quit2.Show() : Button_Record.Show() : Button_Volume.Show()

@@ -42,23 +42,56 @@ Public Class FormsTests
     ''' </summary>
     <Test>
     Public Sub ExerciseTextLabelsHoldEveryLineOfTheirText()
-        Application.SetCompatibleTextRenderingDefault(False)
-        Try
-            For Each Name As String In {"Images", "Images2", "Audio_Video"}
-                Dim p = Forms.GetType.GetProperty(Name)
-                p.SetValue(Forms, Nothing)
-                Dim f As Form = p.GetValue(Forms)
+        OnNewFormsUnderDefaultRendering({"Images", "Images2", "Audio_Video"},
+            Sub(Name, f)
                 Dim Label1 As Label = f.Controls.Find("Label1", True)(0)
                 For Each Text As String In {"Look at the house.", "Listen to the greeting.¶Hello‚ how are you?"}
                     CallPrivate(f, "FitText", Text)
                     Dim Needed As Size = TextRenderer.MeasureText(Label1.Text, Label1.Font, New Size(Label1.ClientSize.Width - Label1.Padding.Horizontal, 0), TextFormatFlags.WordBreak)
                     Assert.That(Label1.ClientSize.Height - Label1.Padding.Vertical, [Is].AtLeast(Needed.Height), Name & ": " & Text)
                 Next
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Check on each named form, new, under the text rendering that My.Application sets.
+    ''' </summary>
+    Private Sub OnNewFormsUnderDefaultRendering(Names As String(), Check As Action(Of String, Form))
+        Application.SetCompatibleTextRenderingDefault(False)
+        Try
+            For Each Name As String In Names
+                Dim p = Forms.GetType.GetProperty(Name)
+                p.SetValue(Forms, Nothing)
+                Check(Name, p.GetValue(Forms))
                 p.SetValue(Forms, Nothing)
             Next
         Finally
             Application.SetCompatibleTextRenderingDefault(True)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Wrapping labels (AutoSize with a MaximumSize), under the text rendering that My.Application
+    ''' sets, hold their text wrapped at their maximum width: RecordingHelp's pages, and the
+    ''' exercise windows' hover hint after ShowInstructions3.
+    ''' </summary>
+    <Test>
+    Public Sub WrappingLabelsHoldTheirTextWrappedAtTheirMaximumWidth()
+        OnNewFormsUnderDefaultRendering({"RecordingHelp", "Images", "Audio_Video"},
+            Sub(Name, f)
+                If Name = "RecordingHelp" Then f.Show() Else CallPrivate(f, "ShowInstructions3", "Listen to the recording again, then answer the question.", 10, 10)
+                Dim Names = If(Name = "RecordingHelp", Enumerable.Range(1, 10).Select(Function(i) "Label" & i).Concat(Enumerable.Range(1, 7).SelectMany(Function(i) {"Label_XP" & i, "Label_XR" & i})), {"Instructions"})
+                For Each L As Label In Names.Select(Function(n) f.Controls.Find(n, True)(0))
+                    ' The text drawn at the label's width takes as many lines as at its maximum width, and fits.
+                    Using g = L.CreateGraphics()
+                        Dim Lines = g.MeasureString(L.Text, L.Font, L.MaximumSize.Width - L.Width + L.ClientSize.Width).Height
+                        Dim Here = g.MeasureString(L.Text, L.Font, L.ClientSize.Width).Height
+                        Assert.That(Here, [Is].EqualTo(Lines), Name & "." & L.Name)
+                        Assert.That(L.ClientSize.Height, [Is].AtLeast(Here), Name & "." & L.Name)
+                    End Using
+                Next
+                f.Close()
+            End Sub)
     End Sub
 
     <Test>
