@@ -161,7 +161,7 @@ Module Module1
             Dialogue.TextBox1.PasswordChar = ""
         End If
         Dialogue.Label1.Text = Question
-        Dialogue.Label1.MinimumSize = Dialogue.Label1.GetPreferredSize(MaxSize)
+        FitWrappedLines(Dialogue.Label1)
         ' Comparing a String to Nothing is also true for "", so an empty Answer leaves the box
         ' empty.
         If Not Answer = Nothing Then Dialogue.TextBox1.Text = Answer
@@ -268,8 +268,7 @@ Module Module1
         Dialogue.TextBox1.Hide()
         Dialogue.Label1.MaximumSize = MaxSize
         Dialogue.Label1.Text = Question
-        ' At least the size of the text wrapped at MaxSize's width, so that every line shows.
-        Dialogue.Label1.MinimumSize = Dialogue.Label1.GetPreferredSize(MaxSize)
+        FitWrappedLines(Dialogue.Label1)
         If Not text1 = Nothing Then
             Dialogue.Button1.Text = text1
         Else
@@ -388,7 +387,6 @@ Module Module1
     Public Sub ResetDialogue()
         Dialogue.TextBox1.Text = Nothing
         Dialogue.Label1.Text = Nothing
-        Dialogue.Label1.MinimumSize = Nothing
 
         Dialogue.Button1.Text = "&Yes"
         Dialogue.Button1.Width = ScaleUp(75, False)
@@ -721,6 +719,15 @@ Module Module1
     Public Function restoreCRLF(ByVal Text As String) As String
         Return Text.Replace("¶", vbCrLf).Replace("‚", ",")
     End Function
+    ''' <summary>
+    ''' Keeps a wrapping label (AutoSize, with a MaximumSize) at least its text's size wrapped inside
+    ''' its MaximumSize and border, so that Mono shows every line.
+    ''' </summary>
+    Public Sub FitWrappedLines(ByVal TheLabel As Label)
+        TheLabel.UseCompatibleTextRendering = True
+        TheLabel.MinimumSize = Nothing
+        TheLabel.MinimumSize = TheLabel.GetPreferredSize(TheLabel.MaximumSize - TheLabel.Size + TheLabel.ClientSize)
+    End Sub
     Public Function RecNameFromImageName(ByVal Name As String) As String
         ' The prompt sounds are named after the picture or web page, without its folders, address
         ' and extension.

@@ -428,14 +428,8 @@ Partial Public Class Audio_Video
         Instructions_Shadow.Show()
     End Sub
 
-    ''' <summary>
-    ''' Keeps a wrapping label at least its size wrapped inside its MaximumSize and border, so that
-    ''' Mono shows every line.
-    ''' </summary>
     Private Sub WrappingLabel_TextChanged(sender As Object, e As EventArgs) Handles Instructions.TextChanged, Label_ShowMessage.TextChanged
-        sender.UseCompatibleTextRendering = True
-        sender.MinimumSize = Nothing
-        sender.MinimumSize = sender.GetPreferredSize(sender.MaximumSize - sender.Size + sender.ClientSize)
+        FitWrappedLines(sender)
     End Sub
 
     Private Sub Shared_MouseDown(sender As Object, e As EventArgs) Handles Button_Help2.MouseDown, Button_Quit.MouseDown, Button_Play.MouseDown, Button_Pause.MouseDown, Button_GoStart.MouseDown, Button_GoEnd.MouseDown, Button_Start1.MouseDown, Button_Start2.MouseDown, Button_PauseRecord.MouseDown, Button_Replay.MouseDown, Button_Volume.MouseDown, Button_Back.MouseDown

@@ -129,14 +129,8 @@ Partial Public Class Images
         Instructions_Shadow.Show()
     End Sub
 
-    ''' <summary>
-    ''' Keeps a wrapping label at least its size wrapped inside its MaximumSize and border, so that
-    ''' Mono shows every line.
-    ''' </summary>
     Private Sub WrappingLabel_TextChanged(sender As Object, e As EventArgs) Handles Instructions.TextChanged, Label_ShowMessage.TextChanged, TimeDisplay.TextChanged
-        sender.UseCompatibleTextRendering = True
-        sender.MinimumSize = Nothing
-        sender.MinimumSize = sender.GetPreferredSize(sender.MaximumSize - sender.Size + sender.ClientSize)
+        FitWrappedLines(sender)
     End Sub
 
     ''' <summary>

@@ -99,10 +99,8 @@ Partial Public Class RecordingHelp
 
         Me.Text = GetVolText(126)
         SetLabels()
-        ' Each page's text is at least its size wrapped inside its MaximumSize and border, so that Mono shows every line.
         For Each L As Label In {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label9, Label10, Label_XP1, Label_XP2, Label_XP3, Label_XP4, Label_XP5, Label_XP6, Label_XP7, Label_XR1, Label_XR2, Label_XR3, Label_XR4, Label_XR5, Label_XR6, Label_XR7}
-            L.UseCompatibleTextRendering = True
-            L.MinimumSize = L.GetPreferredSize(L.MaximumSize - L.Size + L.ClientSize)
+            FitWrappedLines(L)
         Next
         If WinVerNo = 5 Then Panel_Help.Hide() : Panel_XPHelp2.Show()
     End Sub

@@ -639,14 +639,8 @@ Public Class Start
         LinkLabel_Video.Text = ProtectMe
     End Sub
 
-    ''' <summary>
-    ''' Keeps a wrapping label at least its size wrapped inside its MaximumSize and border, so that
-    ''' Mono shows every line.
-    ''' </summary>
     Private Sub Label_Message_TextChanged(sender As Object, e As EventArgs) Handles Label_Message.TextChanged
-        sender.UseCompatibleTextRendering = True
-        sender.MinimumSize = Nothing
-        sender.MinimumSize = sender.GetPreferredSize(sender.MaximumSize - sender.Size + sender.ClientSize)
+        FitWrappedLines(sender)
     End Sub
 
     Private Sub GetExercises()
