@@ -136,7 +136,8 @@ Module Module1
         ' Recording must be stopped before saving. The close afterwards frees the alias so the
         ' next StartRecord can open it again.
         mciSendString("stop nouveau wait", Nothing, 0, 0)
-        mciSendString("save nouveau " & saverep & "machines\" & ComputerName & "\" & Temp & ".wav" & " wait", Nothing, 0, 0)
+        ' The file name is quoted, so a shared folder whose path has spaces still takes the save.
+        mciSendString("save nouveau """ & saverep & "machines\" & ComputerName & "\" & Temp & ".wav"" wait", Nothing, 0, 0)
         mciSendString("close nouveau wait", Nothing, 0, 0)
         Cursor.Current = SaveCursor
     End Sub
@@ -191,7 +192,7 @@ Module Module1
             Dialogue.Label1.Left = Dialogue.TextBox1.Left
         End If
         Dialogue.TextBox1.Show()
-        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(90, True) + Request.Button1.Height + Dialogue.TextBox1.Height
+        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(90, True) + Dialogue.Button1.Height + Dialogue.TextBox1.Height
         Dialogue.TextBox1.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
         Dialogue.Button1.Top = Dialogue.TextBox1.Bottom + ScaleUp(15, True)
         Dialogue.Button2.Top = Dialogue.TextBox1.Bottom + ScaleUp(15, True)
@@ -349,7 +350,7 @@ Module Module1
         Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
 
         Dialogue.Label1.Left = (Dialogue.Width - Dialogue.Label1.Width) / 2
-        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(75, True) + Request.Button1.Height
+        Dialogue.Height = Dialogue.Label1.Height + ScaleUp(75, True) + Dialogue.Button1.Height
         Dialogue.Button1.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
         Dialogue.Button2.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
         Dialogue.Button3.Top = Dialogue.Label1.Bottom + ScaleUp(15, True)
@@ -373,8 +374,9 @@ Module Module1
             Answer = "Cancel"
         End If
         ' A ticked check box adds ";" to the end of the answer, so callers must test for or strip
-        ' that suffix.
+        ' that suffix. The box is unticked here so the next use of the shared dialog starts clear.
         If Dialogue.CheckBox1.Checked Then
+            Dialogue.CheckBox1.Checked = False
             Dialogue.CheckBox1.Hide()
             Answer += ";"
         End If

@@ -6,8 +6,7 @@ Partial Public Class Audio_Video
     ''' <summary>
     ''' Runs the trigger at index Counter. Field 1 is its time and field 2 its action type. Fields
     ''' 3–5 vary by type: the time limit is field 3 for a recording task but field 4 for a writing
-    ''' task. The empty Catch swallows any exception, so a bad field silently abandons the rest of
-    ''' the action.
+    ''' task. An exception (a bad field, a missing answer file) is shown, and playback resumes.
     ''' </summary>
     Private Sub DoAction()
 
@@ -224,7 +223,10 @@ Partial Public Class Audio_Video
             End If
 
         Catch ex As Exception
-
+            ' A missing answer file or a bad field is reported, and the media goes on.
+            ShowRequest(ex.Message, "&OK")
+            FromStart = False
+            StartPlayer()
         End Try
 
     End Sub
@@ -331,6 +333,8 @@ Partial Public Class Audio_Video
                         ElseIf ActionType = 6 Then
                             StartCountdown(GetTrigger(Counter, 4), True, False)
 
+                        ElseIf ActionType = 7 Then
+                            StartCountdown(GetTrigger(Counter, 4), False, True)
                         End If
 
                         SkipTrigger = True

@@ -10,7 +10,8 @@ Partial Public Class Audio_Video
                 Dim CurrentSecs As Long = Environment.TickCount
                 ' While the player is paused the countdown steps on the system tick count,
                 ' otherwise on the media position, so StartTime holds a value from whichever clock
-                ' ran last.
+                ' ran last. A StartTime more than a second past the position comes from the tick
+                ' count, so a player resumed during the countdown steps on at once.
                 If MyCountDown <> -5000 And CurrentSecs > StartTime Then
                     MyCountDown = MyCountDown - 1000
                     If MyCountDown > -1 Then
@@ -24,7 +25,7 @@ Partial Public Class Audio_Video
             Else
                 ' MSecs still holds the position read on the previous tick here, because it is
                 ' refreshed only further down.
-                If MyCountDown <> -5000 And MSecs > StartTime Then
+                If MyCountDown <> -5000 And (MSecs > StartTime Or StartTime > MSecs + 1000) Then
                     MyCountDown = MyCountDown - 1000
                     If MyCountDown > -1 Then
                         SecsCount = MyCountDown / 1000

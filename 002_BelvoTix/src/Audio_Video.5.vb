@@ -29,7 +29,8 @@ Partial Public Class Audio_Video
         If MyCountDown > 0 Then
             ' While paused, the wall clock drives the countdown. While playing, media time (MSecs)
             ' drives it, so it freezes if the media stalls. Either way it moves at most 1000 ms
-            ' per tick, and only after StartTime passes.
+            ' per tick, and only after StartTime passes, or at once when a StartTime from the
+            ' wall clock lies more than a second past the media time (playback resumed).
             If MyStatus = "paused" Then
                 Dim tc As Long = Environment.TickCount
                 If MyCountDown <> -5000 And tc > StartTime Then
@@ -42,7 +43,7 @@ Partial Public Class Audio_Video
                     ' shows 2 and the next step waits until TickCount passes 51000.
                     StartTime = tc + 1000
                 End If
-            ElseIf MyCountDown <> -5000 And MSecs > StartTime Then
+            ElseIf MyCountDown <> -5000 And (MSecs > StartTime Or StartTime > MSecs + 1000) Then
                 MyCountDown = MyCountDown - 1000
                 If MyCountDown > -1 Then mySeconds = CInt(MyCountDown / 1000)
                 CountDown.Text = CStr(mySeconds)
@@ -534,7 +535,7 @@ Partial Public Class Audio_Video
         '*****************************************************************************************************
         Moving = False
         Button_ChangePos.Cursor = Cursors.WaitCursor
-        newX = ScaleUp(Marker.Left, False)
+        newX = Marker.Left
         MSecs = TimeFromPosition(newX)
         ' A position at or outside the clip bounds is treated as going back to the start.
         If MSecs <= StartPos Or MSecs >= EndPos Then

@@ -91,6 +91,8 @@ Partial Public Class Audio_Video
             ' Overwrite is on, so an earlier imported MP3 with the same number is replaced.
             File.Copy(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3", True)
             File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".wav")
+            Label_ShowMessage.Hide()
+            Label_ShowMessage_Shadow.Hide()
         End If
         Me.Cursor = Cursors.Default
         Button_StopRecord.Cursor = Cursors.Hand
@@ -108,9 +110,9 @@ Partial Public Class Audio_Video
             extratext = GetText(15)
             extratext = extratext.Replace("$", CStr(Attempts))
         End If
-        ' The singular form is tried whenever either count is 1. Replace does nothing if the exact
+        ' The singular form is used when the count shown is 1. Replace does nothing if the exact
         ' phrase isn't in the text. French and German are left unchanged.
-        If Attempts = 1 Or Previews = 1 Then
+        If (InStr(sender.name, "1") > 0 And Previews = 1) Or (InStr(sender.name, "1") = 0 And Attempts = 1) Then
             If InStr(mylanguage, "ENGLISH") > 0 Then
                 extratext = extratext.Replace("1 times", "once")
             ElseIf mylanguage = "ITALIANO" Then

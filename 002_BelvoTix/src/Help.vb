@@ -94,9 +94,8 @@ Public Class Help
     Private Sub Label_Docs_Click(sender As Object, e As EventArgs) Handles Label_Docs.Click
         OpenFileDialog1.Title = GetText(21, 1, False)
         OpenFileDialog1.InitialDirectory = OpenPersoFolder & "\Branelio Documents\" & ExName
-        OpenFileDialog1.ShowDialog()
-        ' After a cancel, FileName keeps its last value, "*.*" at first. Any error from Start is
-        ' caught and ignored.
+        ' A cancelled dialog opens nothing. Any error from Start is caught and ignored.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim wkey As String = OpenFileDialog1.FileName
         Try
             Process.Start(wkey)

@@ -79,9 +79,9 @@ Partial Public Class Images
             Txt = GetText(15, 0, False)
             Txt = Txt.Replace("$", Attempts)
         End If
-        If Attempts = 1 Or Previews = 1 Then
-            ' English turns "1 times" into "once", and Italian and Spanish switch the plural word
-            ' to the singular.
+        If (InStr(sender.name, "1") > 0 And Previews = 1) Or (InStr(sender.name, "1") = 0 And Attempts = 1) Then
+            ' When the count shown is 1, English turns "1 times" into "once", and Italian and
+            ' Spanish switch the plural word to the singular.
             If InStr(Repl, "ENGLISH") > 0 Then
                 Txt = Txt.Replace("1 times", "once")
             ElseIf Repl = "ITALIANO" Then

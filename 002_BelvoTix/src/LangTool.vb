@@ -15,11 +15,11 @@ Public Class LangTool
     End Sub
 
     Private Sub WebBrowser1_CanGoBackChanged(sender As Object, e As EventArgs) Handles WebBrowser1.CanGoBackChanged
-        WebBack.Enabled = True
+        WebBack.Enabled = WebBrowser1.CanGoBack
     End Sub
 
     Private Sub WebBrowser1_CanGoForwardChanged(sender As Object, e As EventArgs) Handles WebBrowser1.CanGoForwardChanged
-        WebForward.Enabled = True
+        WebForward.Enabled = WebBrowser1.CanGoForward
     End Sub
 
     Private Sub WebTool_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -37,14 +37,14 @@ Public Class LangTool
         ' The width fills the primary screen. The height leaves a ScaleUp margin of 30 or 40 below
         ' the screen height.
         Me.Width = Screen.PrimaryScreen.Bounds.Width
-        If CInt(WinVerNo) > 5 Then
+        If Module1.WinVerNo > 5 Then
             Me.Height = (Screen.PrimaryScreen.Bounds.Height - ScaleUp(40, True))
         Else
             Me.Height = (Screen.PrimaryScreen.Bounds.Height - ScaleUp(30, True))
         End If
         WebBrowser1.Width = Screen.PrimaryScreen.Bounds.Width
         WebBrowser1.Width = (Screen.PrimaryScreen.Bounds.Width - ScaleUp(30, False))
-        If CInt(WinVerNo) > 5 Then
+        If Module1.WinVerNo > 5 Then
             ' The browser starts at y = 26, below the 24-pixel menu, so its height margin is
             ' larger than the form's.
             WebBrowser1.Height = (Screen.PrimaryScreen.Bounds.Height - ScaleUp(80, True))

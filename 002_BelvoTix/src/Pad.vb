@@ -184,6 +184,8 @@ Public Class Pad
                 If RichTextBox_Pad.Text = Nothing Then
                     Dim Answer As String = CStr(ShowRequest(GetText(122, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0))
                     If Not Answer = GetText(117, 0, False) Then
+                        ' Declined: the pad stays open and is shown again.
+                        e.Cancel = True : Opacity = 1
                         RichTextBox_Pad.Focus()
                         Exit Sub
                     End If
@@ -442,7 +444,7 @@ Public Class Pad
         Audio_Video.Label_WritingTimeSeconds.Text = CStr(GetText(1, 0, False))
 
         Audio_Video.Writing_Counter.Left = Audio_Video.Label_WritingTime.Left + Audio_Video.Label_WritingTime.Width
-        Audio_Video.Label_Seconds.Left = Audio_Video.Label_WritingTime.Left + Audio_Video.Label_WritingTime.Width + Audio_Video.Writing_Counter.Left
+        Audio_Video.Label_WritingTimeSeconds.Left = Audio_Video.Writing_Counter.Left + Audio_Video.Writing_Counter.Width
 
         Audio_Video.Label_WritingTime.Show()
         Audio_Video.Writing_Counter.Show()

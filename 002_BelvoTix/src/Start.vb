@@ -252,7 +252,7 @@ Public Class Start
                 Try : MonChemin = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) : Catch ex As Exception : MonChemin = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) : End Try
                 Dim MyDisk As String = MonChemin.Substring(0, 3)
                 Dim MyWinName As String = Environment.UserName
-                OpenPersoFolder = MyDisk & "Users\" & MyWinName & "\AppData\Roaming\Microsoft\Windows\Libraries\Documents.library-ms"
+                OpenPersoFolder = MyDisk & "Users\" & MyWinName & "\Documents"
             Else : OpenPersoFolder = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
             End If
 
@@ -648,7 +648,7 @@ Public Class Start
             LightOff.Show() : Button_Quit2.Show() : Button_Record.Show() : Button_Volume.Show()
             Button_Record.Enabled = True : ListBox_Subjects.Enabled = False
             Label_Click.Text = GetText(133)
-            Button_Picture.Show() : Timer_Animation.Stop() : Timer_Label_Click.Start() : Me.Refresh()
+            Button_Picture.Show() : Timer_Animation.Stop() : Bcounter = 0 : Timer_Label_Click.Start() : Me.Refresh()
             Exit Sub
         End If
 
@@ -758,7 +758,8 @@ Public Class Start
         Dim DeviceName As String = p2.GetString("Volume", "DeviceMic", Nothing)
         DeviceRequired = DeviceName
         WaveIn = New NAudio.Wave.WaveIn()
-        Dim TheCapPhoneName As String = NAudio.Wave.WaveIn.GetCapabilities(0).ProductName
+        Dim TheCapPhoneName As String = Nothing
+        If NAudio.Wave.WaveIn.DeviceCount > 0 Then TheCapPhoneName = NAudio.Wave.WaveIn.GetCapabilities(0).ProductName
         WaveIn.Dispose()
 
         If WinVerNo > 5 AndAlso Not TheCapPhoneName = DeviceRequired AndAlso WinVerNo > 5 Then

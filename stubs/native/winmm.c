@@ -2,7 +2,8 @@
    (open new … alias, set, record, pause, resume, stop, save <file>, close), and the calls that
    NAudio 1.10.0's WaveIn makes to list input devices (waveInGetNumDevs, waveInGetDevCapsA).
    There is no sound input here: "save" writes a WAV of silence as long as the recording ran
-   (wall clock, pauses left out). The one input device is named by $STANDIN_MIC_NAME. */
+   (wall clock, pauses left out). The one input device is named by $STANDIN_MIC_NAME;
+   $STANDIN_MICS=0 takes it away. */
 #include <stdint.h>
 #include <stdlib.h>
 #include <time.h>
@@ -104,6 +105,8 @@ int mciSendStringA(const char *command, char *ret, unsigned retlen, int callback
         }
         if (*rest == '"' && end > rest + 1 && end[-1] == '"')
             rest++, end[-1] = 0;
+        else if (strchr(rest, ' '))
+            return 259; /* MCIERR_UNRECOGNIZED_KEYWORD: an unquoted name ends at its first space */
         return save(rest);
     } else if (!strcasecmp(verb, "close"))
         dev.open = 0, dev.recording = 0;
@@ -112,9 +115,17 @@ int mciSendStringA(const char *command, char *ret, unsigned retlen, int callback
     return 0;
 }
 
+/* The number of input devices: $STANDIN_MICS, default 1. */
+static unsigned mics(void)
+{
+    const char *count = getenv("STANDIN_MICS");
+
+    return count ? (unsigned)atoi(count) : 1;
+}
+
 unsigned waveInGetNumDevs(void)
 {
-    return 1;
+    return mics();
 }
 
 /* WAVEINCAPS2A, as NAudio's WaveInCapabilities lays it out (Ansi on Mono). */
@@ -132,7 +143,7 @@ unsigned waveInGetDevCapsA(uintptr_t device, void *out, unsigned size)
     struct caps c = { 1, 101, 0x0a00, "", 0xfffff, 1, 0 }; /* as Windows' own WDM audio driver: MM_MICROSOFT, MM_MSFT_WDMAUDIO_WAVEIN, every standard format */
     const char *name = getenv("STANDIN_MIC_NAME");
 
-    if (device != 0 && device != (uintptr_t)-1) /* device 0 or WAVE_MAPPER */
+    if ((device != 0 && device != (uintptr_t)-1) || !mics()) /* device 0 or WAVE_MAPPER */
         return 2; /* MMSYSERR_BADDEVICEID */
     snprintf(c.name, sizeof c.name, "%s", name ? name : MIC_NAME);
     memcpy(out, &c, size < sizeof c ? size : sizeof c);

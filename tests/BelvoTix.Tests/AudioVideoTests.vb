@@ -46,7 +46,7 @@ Public Class AudioVideoTests
     Private Function Open(Kind As String, Media As String, LengthMs As Integer, Dtype As Integer, Attempts As String, Previews As Integer, ParamArray Triggers() As String) As Audio_Video
         If Not Media.Contains("//") Then Tone(Home & Media, LengthMs / 1000)
         Tone(Home & "cue.wav", 0.3)
-        Process.Start(New ProcessStartInfo("lame", "--quiet " & Home & "cue.wav " & Home & "cue.mp3") With {.UseShellExecute = False}).WaitForExit()
+        Process.Start(New ProcessStartInfo("lame", "--quiet """ & Home & "cue.wav"" """ & Home & "cue.mp3""") With {.UseShellExecute = False}).WaitForExit()
         Dim Lines As New List(Of String) From {"Exercise 4.0.0.0 ENGLISH Stretch=1", Kind, "Ex", "", Attempts, CStr(Previews), CStr(Dtype),
             If(Media.Contains("//"), Media, "media,SMITH\Ex\" & Media), "files,SMITH\Ex\", "", "", "", "", "", CStr(LengthMs), "", "",
             CStr(Triggers.Length), If(Kind = "audio", "AUDIO", "VIDEO"), "", "", "0", CStr(LengthMs), "Objects"}
@@ -179,23 +179,35 @@ Public Class AudioVideoTests
         Assert.That(WaitFor(Function() av.MyPlayer.playState = WMPLib.WMPPlayState.wmppsPaused, 2))
         Assert.That(av.MyPlayer.Ctlcontrols.currentPosition, [Is].InRange(2.25, 2.5))
         ' The knob dragged to a third of the scale (657 pixels from 70 for the 3 s) sets the player there.
-        CallPrivate(av, "Button_ChangePos_MouseDown", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Cursor.Position = av.PointToScreen(New Point(70 + 219, av.Button_ChangePos.Top + 15))
-        CallPrivate(av, "Button_ChangePos_MouseMove", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        CallPrivate(av, "Button_ChangePos_MouseUp", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Assert.That(av.Marker.Left, [Is].EqualTo(70 + 219))
-        Assert.That(WaitFor(Function() av.MyPlayer.playState = WMPLib.WMPPlayState.wmppsPaused, 2))
-        Assert.That(av.MyPlayer.Ctlcontrols.currentPosition, [Is].InRange(1.0, 1.2))
+        DragKnobTo(av, 70 + 219)
         Assert.That(av.Counter, [Is].EqualTo(0))
         av.Button_Play.PerformClick()
         Assert.That(WaitFor(Function() Log.Contains("text End Playing"), 3))
+        av.Dispose()
+
+        ' On a display 1.25 times as wide, the scale starts at 88 and is 821 pixels long.
+        ScaleW = 1.25
+        av = Open("audio", "audio.wav", 3000, 2, "1", 1, "2500,1,End,,")
+        Assert.That(Ready(av))
+        DragKnobTo(av, 88 + 274)
+    End Sub
+
+    ''' <summary>Drags the position knob to X: the marker stands there and the player pauses near 1 s.</summary>
+    Private Sub DragKnobTo(av As Audio_Video, X As Integer)
+        CallPrivate(av, "Button_ChangePos_MouseDown", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Cursor.Position = av.PointToScreen(New Point(X, av.Button_ChangePos.Top + 15))
+        CallPrivate(av, "Button_ChangePos_MouseMove", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        CallPrivate(av, "Button_ChangePos_MouseUp", av.Button_ChangePos, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.That(av.Marker.Left, [Is].EqualTo(X))
+        Assert.That(WaitFor(Function() av.MyPlayer.playState = WMPLib.WMPPlayState.wmppsPaused, 2))
+        Assert.That(av.MyPlayer.Ctlcontrols.currentPosition, [Is].InRange(1.0, 1.2))
     End Sub
 
     <Test>
     Public Sub GradedAttemptRunsEachTriggerTypeAsThePositionPassesIt()
-        Dim av = Open("audio", "audio.wav", 5000, 1, "2", 1, "300,1,Hello,,", "800,3,cue,600,Cue text", "1400,2,500,,Pause text",
+        Dim av = Open("audio", "audio.wav", 6000, 1, "2", 1, "300,1,Hello,,", "800,3,cue,600,Cue text", "1400,2,500,,Pause text",
                       "2000,6,cue,1000,Answer after the beep", "2100,4,1000,1,1", "2600,7,Repeat,1000", "2700,4,1000,2,1",
-                      "3500,1,Write,1000", "3600,5,3,2000", "4500,1,End,,")
+                      "3500,1,Write,1000", "3600,5,3,2000", "4500,7,Again,1000", "4600,5,4,1000", "5500,1,End,,")
         Assert.That(Ready(av))
         Log.Clear()
         Later(Function() Forms.Pad.Visible, Sub() Forms.Pad.RichTextBox_Pad.Text = "My answer")
@@ -206,10 +218,11 @@ Public Class AudioVideoTests
                 "player Paused", "text Answer after the beep Paused", "sound cue.mp3", "label Recording", "doors Get ready to speak.", "count 0", "light", "player Playing",
                 "label Repeat!", "text Repeat Playing", "doors Get ready to speak.", "count 0", "player Paused", "light", "player Playing",
                 "text Write Playing", "label Writing", "doors Get ready to write.", "count 0", "player Paused", "writing 00:02", "pad", "writing 00:00", "player Playing",
+                "label Repeat!", "text Again Playing", "doors Get ready to write.", "count 0", "player Paused", "writing 00:01", "writing 00:00", "player Playing",
                 "text End Playing", "player Stopped")
         Dim Answers As String = AttemptFolder() & "/"
         Assert.That(Directory.GetFiles(Answers).Select(Function(f) Path.GetFileName(f)),
-                    [Is].EquivalentTo({GetText(86, 0, True) & " 1.mp3", GetText(86, 0, True) & " 2.mp3", GetText(116, 0, True) & " 3.rtf"}))
+                    [Is].EquivalentTo({GetText(86, 0, True) & " 1.mp3", GetText(86, 0, True) & " 2.mp3", GetText(116, 0, True) & " 3.rtf", GetText(116, 0, True) & " 4.rtf"}))
         Assert.That(Mp3Seconds(Answers & GetText(86, 0, True) & " 1.mp3"), [Is].InRange(0.9, 2))
         Assert.That(Mp3Seconds(Answers & GetText(86, 0, True) & " 2.mp3"), [Is].InRange(0.9, 2))
         Assert.That(File.ReadAllText(Answers & GetText(116, 0, True) & " 3.rtf"), Does.StartWith("{\rtf").And.Contains("My answer"))
@@ -233,7 +246,7 @@ Public Class AudioVideoTests
     Public Sub OralAnswerIsPausedPlayedBackRedoneConvertedAndKept()
         ' An encoder that takes half a second, so that the conversion's progress shows.
         File.WriteAllText(Share & "slowlame", "#!/bin/sh" & vbLf & "sleep 0.5" & vbLf & "exec lame ""$@""" & vbLf)
-        Process.Start("chmod", "+x " & Share & "slowlame").WaitForExit()
+        Process.Start("chmod", "+x """ & Share & "slowlame""").WaitForExit()
         File.WriteAllText(Path.Combine(ProgramFolder, "Branelio.ini"), File.ReadAllText(Path.Combine(ProgramFolder, "Branelio.ini")).Replace("Encoder=lame", "Encoder=" & Share & "slowlame"))
         Dim av = Open("audio", "audio.wav", 2000, 1, "2", 1, "300,1,Say one,,", "400,4,,1,3", "800,1,Say two,,", "900,4,,2,2", "1100,1,Say three,,", "1200,4,,3,1", "1500,1,End,,")
         Assert.That(Ready(av))
@@ -317,6 +330,14 @@ Public Class AudioVideoTests
         Assert.That(PadText, [Is].EqualTo("Replay me True"))
         Assert.That(Log, Has.No.Member("light").And.No.Member("doors Get ready to speak."))
         Assert.That(Directory.GetFiles(AttemptFolder()).Length, [Is].EqualTo(3))
+        ' A written answer gone from the attempt is reported, and the replay goes on to its end.
+        File.Delete(AttemptFolder() & "/" & GetText(116, 0, True) & " 3.rtf")
+        Log.Clear()
+        Answer("&OK")
+        av.Button_Replay.PerformClick()
+        Assert.That(WaitFor(Function() Not Replay And av.Button_Start2.Enabled, 15))
+        Assert.That(Shown, Has.Count.EqualTo(1))
+        InOrder("text Write Playing", "player Paused", "player Playing", "player Stopped")
     End Sub
 
     <Test>
@@ -411,6 +432,17 @@ Public Class AudioVideoTests
         Assert.That(WaitFor(Function() Not File.Exists(Machine & "restart.ini"), 2))
         Assert.That(av.MyPlayer.playState, [Is].EqualTo(WMPLib.WMPPlayState.wmppsPlaying))
         Assert.That(av.MyPlayer.Ctlcontrols.currentPosition, [Is].InRange(At, At + 0.3))
+        av.Dispose()
+
+        ' Paused and played again from the player's own controls, a countdown goes on to its task.
+        av = Open("audio", "audio.wav", 6000, 1, "2", 1, "500,1,Speak,3000", "600,4,1000,1,1", "5500,1,End,,")
+        Assert.That(Ready(av))
+        Later(Function() Log.Contains("count 2"), Sub() av.MyPlayer.Ctlcontrols.pause())
+        Later(Function() Log.Contains("count 1"), Sub() av.MyPlayer.Ctlcontrols.play())
+        av.Button_Start2.PerformClick()
+        Assert.That(WaitFor(Function() Log.Contains("light"), 8))
+        InOrder("doors Get ready to speak.", "count 2", "player Paused", "count 1", "player Playing", "count 0", "light")
+        Assert.That(WaitFor(Function() av.Button_Start2.Enabled, 15))
     End Sub
 
     <Test>

@@ -92,10 +92,11 @@ Friend Module School
 
     ''' <summary>
     ''' A new shared folder laid out as the teacher's program leaves it (grade.dat, start.dat,
-    ''' machines, users), and the state Start_Load leaves behind the licence check.
+    ''' machines, users), and the state Start_Load leaves behind the licence check. Its path has a
+    ''' space, as a school's shared folder may.
     ''' </summary>
     Public Function NewSchool() As String
-        Dim Folder As String = Path.Combine(Path.GetTempPath(), "school-" & Guid.NewGuid.ToString("N").Substring(0, 8)) & "/"
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), "school " & Guid.NewGuid.ToString("N").Substring(0, 8)) & "/"
         Directory.CreateDirectory(Folder & "machines/PC1")
         Directory.CreateDirectory(Folder & "users")
         File.WriteAllText(Folder & "grade.dat", "00")

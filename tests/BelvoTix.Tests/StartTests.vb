@@ -111,6 +111,22 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub WithoutAnyMicrophoneTheSoundPanelOpensToo()
+        ClearHostLog()
+        Dim Expected As String = GetText(187).Replace("$", MicName & "...").Replace("£", "Sound")
+        Environment.SetEnvironmentVariable("STANDIN_MICS", "0")
+        Try
+            Answer("&OK")
+            CallPrivate(TheStart, "ClickToStart_Click", TheStart.Panel_Splash, EventArgs.Empty)
+            Assert.That(WaitFor(Function() TheStart.IsDisposed), [Is].True)
+        Finally
+            Environment.SetEnvironmentVariable("STANDIN_MICS", Nothing)
+        End Try
+        Assert.That(Shown, [Is].EqualTo({Expected}))
+        Assert.That(WaitFor(Function() HostLog().Contains("rundll32.exe")), [Is].True)
+    End Sub
+
+    <Test>
     Public Sub WithoutAMasterOrAnOpenClassStartSaysSo()
         File.Delete(Folder & "machines2/M1/ENGLISH_3A.opn")
         CallPrivate(TheStart, "Timer_GetSubjects_Tick", Nothing, EventArgs.Empty)
@@ -186,8 +202,12 @@ Public Class StartTests
         File.WriteAllText(ClassFolder & "Greetings.mdc", "")
         WritePassword("DUPONT Jean", "secret")
         ChooseClass("DUPONT Jean")
+        ' The hint blinks twenty times, again once the name is given.
+        Assert.That(WaitFor(Function() Not TheStart.Timer_Label_Click.Enabled, 6), [Is].True)
         Answer("=secret")
         Choose("DUPONT Jean")
+        Assert.That(TheStart.Timer_Label_Click.Enabled, [Is].True)
+        Assert.That(WaitFor(Function() Not TheStart.Timer_Label_Click.Enabled, 6), [Is].True)
         TheStart.Button_Record.PerformClick()
         Assert.That(TheStart.LightOn.Visible, [Is].True)
         WaitFor(Function() False, 1)

@@ -249,6 +249,11 @@ Public Class ToolTests
         ' The documents label opens a file dialog on the exercise's copied documents.
         OpenPersoFolder = School & "Documents" : ExName = "Greetings"
         Directory.CreateDirectory(OpenPersoFolder & "/Branelio Documents/Greetings")
+        ' A document opened before is not opened again when the dialog is cancelled.
+        Dim Before As String = OpenPersoFolder & "/Branelio Documents/Greetings/words.sh"
+        File.WriteAllText(Before, "#!/bin/sh" & vbLf & "touch ""$0.opened""" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x """ & Before & """") With {.UseShellExecute = False}).WaitForExit()
+        H.OpenFileDialog1.FileName = Before
         Dim Title As String = Nothing
         WhenShown(Function() H, Sub(f)
                                     WhenShown(AddressOf CommonDialog, Sub(d)
@@ -260,6 +265,8 @@ Public Class ToolTests
         CallPrivate(Forms.Images, "Button_Help_Click", NoArgs)
         Assert.That(Title, [Is].EqualTo(GetText(21, 1)))
         Assert.That(H.OpenFileDialog1.InitialDirectory, [Is].EqualTo(OpenPersoFolder & "\Branelio Documents\Greetings"))
+        WaitFor(Function() False, 0.5)
+        Assert.That(File.Exists(Before & ".opened"), [Is].False)
     End Sub
 
     ' ---- Volume_Controls, UserSelectList, RecordingHelp ----
@@ -351,6 +358,12 @@ Public Class ToolTests
         Answer("Cancel")
         Assert.That(ShowRequest("Three", "&Yes", "&No", "&Later"), [Is].EqualTo("Cancel"))
         Assert.That(Shown, [Is].EqualTo({"Three"}))
+        ' The box ticked in one request adds ";" to that answer only.
+        Dialogue.CheckBox1.Checked = True
+        Answer("&OK")
+        Assert.That(ShowRequest("Tick", , , , True), [Is].EqualTo("&OK;"))
+        Answer("&OK")
+        Assert.That(ShowRequest("One"), [Is].EqualTo("&OK"))
     End Sub
 
     <Test>
