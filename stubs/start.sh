@@ -7,7 +7,7 @@ set -e
 root=$(cd "$(dirname "$0")/.." && pwd)
 bash "$root/stubs/install.sh"
 dotnet build -nologo -v q "$root/stubs/Teacher/Teacher.vbproj"
-out=$root/002_BelvoTix/src/bin/Debug/net48
+out=$root/src/BelvoTix/bin/Debug/net48
 bash "$root/stubs/native/build.sh" "$out"
 share=${SHARE:-$HOME/branelio-share}
 host=$(hostname)
