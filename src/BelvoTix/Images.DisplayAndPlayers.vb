@@ -197,7 +197,7 @@ Partial Public Class Images
     Private Sub SoundPlayer_PlayStateChange(sender As Object, e As _WMPOCXEvents_PlayStateChangeEvent) Handles SoundPlayer.PlayStateChange
         ' playState 3 means playing. The first time this player plays, defaultA.mp3 is also
         ' started on Images2's player, once only.
-        If ISPlayerRun = False And SoundPlayer.playState = 3 Then
+        If ISPlayerRun = False And SoundPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then
             Label_ShowMessage_Shadow.Hide()
             Label_ShowMessage.Hide()
             Cursor = Cursors.Default
@@ -209,9 +209,9 @@ Partial Public Class Images
         ' A prompt counts as started only while Next is shown but disabled. The step after it is
         ' unlocked when that prompt stops.
         If Button_Next.Visible And Button_Next.Enabled = False Then
-            If SoundPlayer.playState = 3 And PlayStarted = False Then PlayStarted = True
+            If SoundPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying And PlayStarted = False Then PlayStarted = True
         End If
-        If PlayStarted = True And SoundPlayer.playState <> 3 Then
+        If PlayStarted = True And SoundPlayer.playState <> WMPLib.WMPPlayState.wmppsPlaying Then
             Cursor = Cursors.Default
             PlayStarted = False
             If Exercise Then
@@ -260,8 +260,8 @@ Partial Public Class Images
 
     Private Sub SoundPlayer2_PlayStateChange(sender As Object, e As _WMPOCXEvents_PlayStateChangeEvent) Handles SoundPlayer2.PlayStateChange
         ' PlayStarted is shared with SoundPlayer, so only one prompt should play at a time.
-        If SoundPlayer2.playState = 3 And PlayStarted = False Then PlayStarted = True
-        If PlayStarted = True And SoundPlayer2.playState <> 3 Then
+        If SoundPlayer2.playState = WMPLib.WMPPlayState.wmppsPlaying And PlayStarted = False Then PlayStarted = True
+        If PlayStarted = True And SoundPlayer2.playState <> WMPLib.WMPPlayState.wmppsPlaying Then
             Cursor = Cursors.Default
             PlayStarted = False
             If Exercise Then
