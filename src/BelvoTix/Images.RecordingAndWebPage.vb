@@ -12,7 +12,7 @@ Partial Public Class Images
     End Sub
     Private Sub Timer_Restart_Tick(sender As Object, e As EventArgs) Handles Timer_Restart.Tick
         ' This is a one-shot timer that disables itself before restarting the counter.
-        Timer_Restart.Enabled = 0
+        Timer_Restart.Enabled = False
         TimeDisplay_Shadow.Hide()
         TimeDisplay.Hide()
         Timer_Counter.Enabled = True
@@ -55,7 +55,7 @@ Partial Public Class Images
         Cursor = Cursors.Default
         Button_Record.Cursor = Cursors.Hand
     End Sub
-    Private Sub Timer_RunMPlayer_Tick(sender As Object, e As EventArgs) Handles Timer_RunSoundPlayer.Tick
+    Private Sub Timer_RunSoundPlayer_Tick(sender As Object, e As EventArgs) Handles Timer_RunSoundPlayer.Tick
         ' The timer is stopped first so the default sound plays only once per start.
         Timer_RunSoundPlayer.Stop()
         SoundPlayer.URL = Application.StartupPath & "\defaultA.mp3"
