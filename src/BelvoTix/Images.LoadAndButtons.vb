@@ -310,10 +310,10 @@ Partial Public Class Images
         ' The colour set when a recording starts must stay exactly this value.
         If Button_Record.BackColor = Color.FromArgb(255, 191, 255) Then
 
-            Dim tingn As Long = Environment.TickCount
+            Dim RecEnd As Long = Environment.TickCount
             ' Length in milliseconds with paused time removed. Started at 10000 and stopped at
             ' 26000 after a 2000 ms pause gives 14000.
-            Dim bn As Long = tingn - RecStart - PauseLength 'bn is the length of this record
+            Dim RecLength As Long = RecEnd - RecStart - PauseLength 'RecLength is the length of this record
             LightOff.Show() : LightOn.Hide()
             Button_Pause.Enabled = False
 
@@ -328,7 +328,7 @@ Partial Public Class Images
 
             ' A take under 15 seconds is played back (TaskNo 1). A longer take gets a message, its
             ' temporary mp3 is deleted and TaskNo 2 runs.
-            If bn < 15000 Then
+            If RecLength < 15000 Then
                 TaskNo = 1
                 Application.UseWaitCursor = True
                 ' RunWorkerAsync throws if the worker is still busy, so this must not be reached
@@ -395,7 +395,7 @@ Partial Public Class Images
         ' Pause state is kept in the button text: the PAUSE caption means recording is running and
         ' this click pauses it.
         If Button_Pause.Text = Module1.GetText(75, 0, False) Then
-            ' Record stays disabled while paused, so a recording is never stopped mid-pause and bn
+            ' Record stays disabled while paused, so a recording is never stopped mid-pause and RecLength
             ' never misses the current pause.
             Button_Record.Enabled = False
             Button_Pause.Text = Module1.GetText(90, 0, False)     ' RESUME

@@ -63,11 +63,11 @@ Partial Public Class Images
     End Sub
 #Region "Instructions"
     Private Sub Button_Start_MouseEnter1(sender As Object, e As EventArgs) Handles Button_Start1.MouseEnter, Button_Start2.MouseEnter
-        Dim Repl As String
+        Dim TheLanguage As String
         If UseLanguage = True Then
-            Repl = language
+            TheLanguage = language
         Else
-            Repl = DefaultLanguage
+            TheLanguage = DefaultLanguage
         End If
         Dim Txt As String
         ' Button_Start1 shows the previews hint and any other button shows the attempts hint. "$"
@@ -82,15 +82,15 @@ Partial Public Class Images
         If (InStr(sender.name, "1") > 0 And Previews = 1) Or (InStr(sender.name, "1") = 0 And Attempts = 1) Then
             ' When the count shown is 1, English turns "1 times" into "once", and Italian and
             ' Spanish switch the plural word to the singular.
-            If InStr(Repl, "ENGLISH") > 0 Then
+            If InStr(TheLanguage, "ENGLISH") > 0 Then
                 Txt = Txt.Replace("1 times", "once")
-            ElseIf Repl = "ITALIANO" Then
+            ElseIf TheLanguage = "ITALIANO" Then
                 Txt = Txt.Replace("volte", "volta")
-            ElseIf Repl = "ESPAÑOL" Then
+            ElseIf TheLanguage = "ESPAÑOL" Then
                 Txt = Txt.Replace("veces", "vez")
             End If
         End If
-        If Attempts = 2 Or Previews = 2 And InStr(Repl, "ENGLISH") > 0 Then Txt = Txt.Replace("2 times", "twice")
+        If Attempts = 2 Or Previews = 2 And InStr(TheLanguage, "ENGLISH") > 0 Then Txt = Txt.Replace("2 times", "twice")
         ToLeft = False
         ShowInstructions3(Txt, Buttons2.Top, sender.Left + ScaleUp(100, False))
     End Sub
