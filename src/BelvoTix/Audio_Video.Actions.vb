@@ -32,7 +32,7 @@ Partial Public Class Audio_Video
             If Not ActionType = 4 And Not ActionType = 5 Then
                 Repetition = False
                 If Preview Then
-                    UseABoolean = False
+                    TaskIsTimed = False
 
                 Else
                     SkipTrigger = False
@@ -304,7 +304,7 @@ Partial Public Class Audio_Video
                         SkipTrigger = True
                         Return 6
                     Else
-                        UseABoolean = True
+                        TaskIsTimed = True
                         Return 4
                     End If
                 Else
@@ -340,7 +340,7 @@ Partial Public Class Audio_Video
                         SkipTrigger = True
                         Return 6
                     Else
-                        UseABoolean = True
+                        TaskIsTimed = True
                         Return 5
                     End If
 

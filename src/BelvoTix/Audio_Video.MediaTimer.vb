@@ -150,10 +150,10 @@ Partial Public Class Audio_Video
                         End If
                     Else
                         If Dtype < 3 Then 'preview not possible for dictation from text
-                            If UseABoolean = False Then
+                            If TaskIsTimed = False Then
                                 TaskPreview(1)
                             Else
-                                UseABoolean = False 'used for answering activities only
+                                TaskIsTimed = False 'used for answering activities only
                                 TaskPreview(2)
                             End If
                         End If
@@ -178,10 +178,10 @@ Partial Public Class Audio_Video
                         End If
                     Else
                         If Dtype < 3 Then 'preview not possible for dictation from text
-                            If UseABoolean = False Then
+                            If TaskIsTimed = False Then
                                 TaskPreview(3)
                             Else
-                                UseABoolean = False 'used for answering activities only
+                                TaskIsTimed = False 'used for answering activities only
                                 TaskPreview(4)
                             End If
                         End If

@@ -176,10 +176,10 @@ Partial Public Class Audio_Video
                     If Dtype < 3 Then
                         ' When the flag is set, the second preview variant runs once and the flag
                         ' is cleared.
-                        If UseABoolean = False Then
+                        If TaskIsTimed = False Then
                             TaskPreview(1)  'Play audio
                         Else
-                            UseABoolean = False
+                            TaskIsTimed = False
                             TaskPreview(2)  'Play text file
                         End If
                     End If
@@ -207,10 +207,10 @@ Partial Public Class Audio_Video
 
                 Else
                     If Dtype < 3 Then
-                        If UseABoolean = False Then
+                        If TaskIsTimed = False Then
                             TaskPreview(3)  'Write
                         Else
-                            UseABoolean = False
+                            TaskIsTimed = False
                             TaskPreview(4)  'Write Delay
                         End If
                     End If

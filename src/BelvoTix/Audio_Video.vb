@@ -151,7 +151,7 @@ Partial Public Class Audio_Video
     Private FLV As Boolean
     Private Repetition As Boolean
     Private AutoStop As Boolean
-    Private UseABoolean As Boolean
+    Private TaskIsTimed As Boolean
     Private Preview As Boolean
     Private PadFocus As Boolean
     Private Loaded As Boolean
