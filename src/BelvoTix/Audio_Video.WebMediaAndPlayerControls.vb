@@ -315,12 +315,12 @@ Partial Public Class Audio_Video
                 If Dtype = 2 Or Dtype = 4 Then Button_ChangePos.Enabled = True
                 Exit Sub
             End If
-            Dim N As Integer
+            Dim NextTriggerTime As Integer
             ' Counter advances by at most one trigger per tick, and TriggersDone keeps DoAction
             ' from running twice for the same trigger.
             If Counter >= 0 AndAlso Counter < TriggerTotal Then
-                N = GetTrigger(Counter + 1, 1)
-                If MSecs > N Then
+                NextTriggerTime = GetTrigger(Counter + 1, 1)
+                If MSecs > NextTriggerTime Then
                     Counter = Counter + 1
                     If TriggersDone(Counter) = False Then
                         TriggersDone(Counter) = True
@@ -580,10 +580,9 @@ Partial Public Class Audio_Video
         Dim idx As Integer
         ' NewCounter is a Byte, so more than 255 counted triggers would overflow.
         Dim NewCounter As Byte
-        Dim n = TriggerTotal
         ' This counts the triggers from index 1 whose time is below MSecs. With trigger times of
         ' 5000 and 12000 and MSecs at 8000, Counter becomes 1.
-        For idx = 1 To n
+        For idx = 1 To TriggerTotal
             If GetTrigger(idx, 1) >= MSecs Then Exit For
             NewCounter += 1
         Next idx
@@ -591,11 +590,11 @@ Partial Public Class Audio_Video
         ResetDone(Counter)
     End Sub
 
-    Private Sub ResetDone(Start As Integer)
+    Private Sub ResetDone(FirstIndex As Integer)
         Dim idx As Integer
-        ' TriggersDone must hold indexes up to 99. Flags before Start are left as they are, so
+        ' TriggersDone must hold indexes up to 99. Flags before FirstIndex are left as they are, so
         ' earlier triggers do not fire again.
-        For idx = Start To 99
+        For idx = FirstIndex To 99
             TriggersDone(idx) = False
         Next idx
     End Sub
