@@ -24,7 +24,7 @@ Partial Public Class Audio_Video
         Dim TypeLine As String
         Dim fields() As String
         Dim MyRec As String
-        Dim Dummy As String
+        Dim FieldValue As String
         Dim Rec As Byte
         Dim templine As String = Nothing
         Dim aryLines() As String
@@ -209,14 +209,14 @@ Partial Public Class Audio_Video
                             ItemNo += 1
 
                             For j = 0 To fields.GetUpperBound(0)
-                                Dummy = fields(j).Trim
+                                FieldValue = fields(j).Trim
                                 ' Comparing with a number converts field 1 to a number, so field 1
                                 ' of every object line must be numeric. Objects of type 4 (spoken
                                 ' answer) or 5 (written answer) are counted into Rec.
-                                If j = 1 AndAlso (Dummy = 4 Or Dummy = 5) Then
+                                If j = 1 AndAlso (FieldValue = 4 Or FieldValue = 5) Then
                                     Rec += 1
                                 End If
-                                Triggers(ItemNo, j) = restoreCRLF(Dummy)
+                                Triggers(ItemNo, j) = restoreCRLF(FieldValue)
                             Next
 
                         End If
@@ -490,13 +490,13 @@ Partial Public Class Audio_Video
             ' On the last attempt, the recording is saved with the detail from item 4 of the
             ' recording object. That object is the current line if its type is 4, otherwise the
             ' next line.
-            Dim Dtype As Integer
+            Dim RecordNumber As Integer
             If GetTrigger(Counter, 2) = 4 Then
-                Dtype = GetTrigger(Counter, 4)
+                RecordNumber = GetTrigger(Counter, 4)
             Else
-                Dtype = GetTrigger(Counter + 1, 4)
+                RecordNumber = GetTrigger(Counter + 1, 4)
             End If
-            RecordMP3(Dtype, False)
+            RecordMP3(RecordNumber, False)
             FromStart = False
             StartPlayer()
         End If
@@ -606,20 +606,20 @@ Partial Public Class Audio_Video
     End Sub
     Private Sub ShowWritingTime(ByVal MyTime As String)
 
-        Dim Seconds As String
+        Dim TimeLabelText As String
         Dim WritingText As String = GetText(47, 0, False)
         If DefaultLanguage = "FRANÇAIS" Then
             ' The French text drops its first 5 characters and other languages drop 3, so text 47
             ' must be longer than that.
             WritingText = WritingText.Substring(5, WritingText.Length - 5)
-            Seconds = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & WritingText
+            TimeLabelText = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & WritingText
         Else
             WritingText = WritingText.Substring(3, WritingText.Length - 3)
-            Seconds = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & WritingText
+            TimeLabelText = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & WritingText
         End If
 
         Writing_Counter.Text = MyTime
-        Label_WritingTime.Text = Seconds
+        Label_WritingTime.Text = TimeLabelText
         Label_WritingTimeSeconds.Text = GetText(1, 0, False)
         Writing_Counter.Left = Label_WritingTime.Left + Label_WritingTime.Width
         Label_WritingTime.Show()
@@ -663,9 +663,7 @@ Partial Public Class Audio_Video
 
             WritingTime -= 1
 
-            Dim Atext As String = WritingTime.ToString
-
-            Writing_Counter.Text = SecondsToMinSec(Atext)
+            Writing_Counter.Text = SecondsToMinSec(WritingTime.ToString)
             Writing_Counter.Update()
 
             ' Focus is moved to the end of the pad text once per writing session. PadFocus is
