@@ -32,29 +32,27 @@ Partial Public Class Audio_Video
     Private Sub ShowHelp()
         Help.Buttons_AV2.Show()
         Help.Buttons_AV5.Show()
-        Dim URL As String
-        Dim str As String
+        Dim HelpText As String
         Dim MyArray As String()
         ' TextBox_Help holds the help text for every language, split by "§" in the order French,
         ' English, Italian, Spanish, German. It needs at least five parts, or the Spanish and
         ' German branches throw IndexOutOfRangeException. Any other language gets part 1.
         Dim Separators() As Char = New Char(0) {"§"}
-        URL = TextBox_Help.Text
-        str = URL
-        MyArray = str.Split(Separators)
+        HelpText = TextBox_Help.Text
+        MyArray = HelpText.Split(Separators)
         If DefaultLanguage = "FRANÇAIS" Then
-            URL = MyArray(0)
+            HelpText = MyArray(0)
         ElseIf DefaultLanguage = "ITALIANO" Then
-            URL = MyArray(2)
+            HelpText = MyArray(2)
         ElseIf DefaultLanguage = "ESPAÑOL" Then
-            URL = MyArray(3)
+            HelpText = MyArray(3)
         ElseIf DefaultLanguage = "DEUTSCH" Then
-            URL = MyArray(4)
+            HelpText = MyArray(4)
         Else
-            URL = MyArray(1)
+            HelpText = MyArray(1)
         End If
 
-        Help.Label_Txt.Text = URL
+        Help.Label_Txt.Text = HelpText
         ' The layout follows the wrapped label height. For a 100 px label, OK sits at 100 +
         ' ScaleUp(30) and the dialog is 100 + ScaleUp(130) tall.
         Help.Button_OK.Top = Help.Label_Txt.Height + ScaleUp(30)
@@ -146,11 +144,11 @@ Partial Public Class Audio_Video
         If PlayResponse = 1 And SoundPlayer.playState <> WMPLib.WMPPlayState.wmppsStopped Then
             PlayResponse = 2
         ElseIf SoundPlayer.playState = WMPLib.WMPPlayState.wmppsStopped Then
-            Dim X As String
-            X = SoundPlayer.URL
+            Dim StoppedUrl As String
+            StoppedUrl = SoundPlayer.URL
             ' Hide the text panel only when the cue that stopped isn't the defaultA.mp3 cue and
             ' the main player isn't paused. A pause of the lesson keeps the text on screen.
-            If InStr(X, "defaultA") = 0 AndAlso SoundPlayer.playState = WMPLib.WMPPlayState.wmppsStopped AndAlso MyPlayer.playState <> WMPLib.WMPPlayState.wmppsPaused AndAlso Panel_TextDisplay.Visible Then Panel_TextDisplay.Hide()
+            If InStr(StoppedUrl, "defaultA") = 0 AndAlso SoundPlayer.playState = WMPLib.WMPPlayState.wmppsStopped AndAlso MyPlayer.playState <> WMPLib.WMPPlayState.wmppsPaused AndAlso Panel_TextDisplay.Visible Then Panel_TextDisplay.Hide()
             If PlayResponse = 2 Then
                 PlayResponse = 0
                 FromStart = False
@@ -371,16 +369,16 @@ Partial Public Class Audio_Video
         GetProgress2()
         If IsYT Then
             ' Dividing ticks by 10,000,000 gives seconds since midnight, so 10:00:00 gives 36000.
-            If MyStartTime = 0 Then MyStartTime = TimeOfDay.Ticks \ 10000000
+            If MyStartTime = 0 Then MyStartTime = TimeOfDay.Ticks \ TimeSpan.TicksPerSecond
             If PlayerReady Then
                 If Loaded = False Then
                     If Not Browser.IsLoading Then Loaded = True
                 Else
-                    Dim Wait As Long
-                    Wait = TimeOfDay.Ticks \ 10000000 - MyStartTime
+                    Dim ElapsedSeconds As Long
+                    ElapsedSeconds = TimeOfDay.Ticks \ TimeSpan.TicksPerSecond - MyStartTime
                     ' The load command is sent once, within 20 seconds of the first poll. After
                     ' that, the state resets and loading restarts at a one-second interval.
-                    If Wait < 20 Then
+                    If ElapsedSeconds < 20 Then
                         If MediaLoaded = False Then
                             MediaLoaded = True
                             ' This waits a second before sending the command. It blocks the UI
