@@ -277,11 +277,11 @@ Public Class Pad
         Me.Text = CStr(GetText(63, 0, False))   'Bloc-notes
     End Sub
 
-    Private Sub RichTextBox1_GotFocus(sender As Object, e As EventArgs) Handles RichTextBox_Pad.GotFocus
+    Private Sub RichTextBox_Pad_GotFocus(sender As Object, e As EventArgs) Handles RichTextBox_Pad.GotFocus
         'Lose focus to prevent autoscrolling if a key is pressed
         If RichTextBox_Pad.ReadOnly = True Then Button1.Focus()
     End Sub
-    Private Sub RichTextBox1_KeyUp(sender As Object, e As KeyEventArgs) Handles RichTextBox_Pad.KeyUp
+    Private Sub RichTextBox_Pad_KeyUp(sender As Object, e As KeyEventArgs) Handles RichTextBox_Pad.KeyUp
         CharPos = RichTextBox_Pad.SelectionStart
     End Sub
     Private Sub RichTextBox1_MouseUp(sender As Object, e As MouseEventArgs) Handles RichTextBox_Pad.MouseUp
