@@ -406,7 +406,7 @@ Public Class Pad
             End If
 
             WritingTime -= 1
-            Audio_Video.Writing_Counter.Text = CStr(SecondsToMinSec(MyTime))
+            Audio_Video.Writing_Counter.Text = SecondsToMinSec(MyTime)
             Audio_Video.Writing_Counter.Update()
         Else
             ' Time up stops the countdown and restarts the player but does not close the pad;
@@ -426,21 +426,21 @@ Public Class Pad
         If Replay Then Exit Sub
 
         Dim MyIndicator As String = CStr(GetText(98, 0, False))
-        Dim IntentionWorks As String
+        Dim WritingTimeText As String
         If DefaultLanguage = "FRANÇAIS" Then
             ' GetText(98) must be at least 5 characters long in French and 3 in other languages,
             ' or Substring throws; that many leading characters are dropped.
             MyIndicator = MyIndicator.Substring(5, MyIndicator.Length - 5)
             ' ChrW(160) is a non-breaking space, so the colon never wraps onto a new line away
             ' from the preceding word.
-            IntentionWorks = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & MyIndicator
+            WritingTimeText = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & MyIndicator
         Else
             MyIndicator = MyIndicator.Substring(3, MyIndicator.Length - 3)
-            IntentionWorks = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & MyIndicator
+            WritingTimeText = GetText(116, 0, False) & ChrW(160) & ": " & GetText(121, 0, False).ToLower & " " & MyIndicator
         End If
 
         Audio_Video.Writing_Counter.Text = MyTime
-        Audio_Video.Label_WritingTime.Text = IntentionWorks
+        Audio_Video.Label_WritingTime.Text = WritingTimeText
         Audio_Video.Label_WritingTimeSeconds.Text = CStr(GetText(1, 0, False))
 
         Audio_Video.Writing_Counter.Left = Audio_Video.Label_WritingTime.Left + Audio_Video.Label_WritingTime.Width
