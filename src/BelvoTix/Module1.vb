@@ -174,14 +174,13 @@ Module Module1
             Dialogue.Button2.Text = "&Cancel"
         End If
         Dialogue.Button3.Hide()
-        '/---- Split These Part -----/
-        Dim div As Integer
+        Dim WidestButton As Integer
         If Dialogue.Button1.Width > Dialogue.Button2.Width Then
-            div = Dialogue.Button1.Width
-            Dialogue.Button2.Width = div
+            WidestButton = Dialogue.Button1.Width
+            Dialogue.Button2.Width = WidestButton
         Else
-            div = Dialogue.Button2.Width
-            Dialogue.Button1.Width = div
+            WidestButton = Dialogue.Button2.Width
+            Dialogue.Button1.Width = WidestButton
         End If
         ' Label1 already holds the question text, so its width here reflects that text.
         If Dialogue.Label1.Width > Dialogue.TextBox1.Width Then
@@ -202,15 +201,15 @@ Module Module1
             Dialogue.CheckBox1.Hide()
         End If
         ' Button1 ends 7 px left of the centre and Button2 starts 15 px after it. Example with
-        ' width 290 and buttons 75 wide: dif = 145 - 7 - 75 = 63, so Button2.Left = 153.
-        Dim dif As Integer = Dialogue.Width / 2
-        dif = dif - ScaleUp(7, False) - Dialogue.Button1.Width
+        ' width 290 and buttons 75 wide: Button1Left = 145 - 7 - 75 = 63, so Button2.Left = 153.
+        Dim Button1Left As Integer = Dialogue.Width / 2
+        Button1Left = Button1Left - ScaleUp(7, False) - Dialogue.Button1.Width
         ' When the captions are too wide the question text is replaced by this message, but the
         ' dialog is still laid out and shown.
-        If dif < ScaleUp(5, False) Then
+        If Button1Left < ScaleUp(5, False) Then
             Dialogue.Label1.Text = "ERROR: one or more captions too long."
         End If
-        Dialogue.Button1.Left = dif
+        Dialogue.Button1.Left = Button1Left
         Dialogue.Button2.Left = Dialogue.Button1.Left + Dialogue.Button1.Width + ScaleUp(15, False)
         Dialogue.Button3.Left = Dialogue.Button2.Left + Dialogue.Button2.Width + ScaleUp(15, False)
         ' Preselects any preset answer so that typing replaces it.
@@ -275,14 +274,12 @@ Module Module1
         Else
             Dialogue.Button1.Text = "&OK"
         End If
-        Dim button2shows As Boolean
         Dim button3shows As Boolean
         If Not text2 = Nothing Then
             Dialogue.Button2.Show()
             Dialogue.Button2.Text = text2
         Else
             Dialogue.Button2.Hide()
-            button2shows = True
         End If
         If Not text3 = Nothing Then
             button3shows = True
@@ -291,31 +288,30 @@ Module Module1
         Else
             Dialogue.Button3.Hide()
         End If
-        '/---- Split These Parts -----/
-        Dim div As Integer
+        Dim WidestButton As Integer
         If Not button3shows Then
             If Dialogue.Button1.Width > Dialogue.Button2.Width Then
-                div = Dialogue.Button1.Width
-                Dialogue.Button2.Width = div
+                WidestButton = Dialogue.Button1.Width
+                Dialogue.Button2.Width = WidestButton
             Else
-                div = Dialogue.Button2.Width
-                Dialogue.Button1.Width = div
+                WidestButton = Dialogue.Button2.Width
+                Dialogue.Button1.Width = WidestButton
             End If
         Else
             ' These are strict comparisons, so when two buttons tie for widest, the widths are
             ' left as they are.
             If Dialogue.Button1.Width > Dialogue.Button2.Width And Dialogue.Button1.Width > Dialogue.Button3.Width Then
-                div = Dialogue.Button1.Width
-                Dialogue.Button2.Width = div
-                Dialogue.Button3.Width = div
+                WidestButton = Dialogue.Button1.Width
+                Dialogue.Button2.Width = WidestButton
+                Dialogue.Button3.Width = WidestButton
             ElseIf Dialogue.Button2.Width > Dialogue.Button1.Width And Dialogue.Button2.Width > Dialogue.Button3.Width Then
-                div = Dialogue.Button2.Width
-                Dialogue.Button1.Width = div
-                Dialogue.Button3.Width = div
+                WidestButton = Dialogue.Button2.Width
+                Dialogue.Button1.Width = WidestButton
+                Dialogue.Button3.Width = WidestButton
             ElseIf Dialogue.Button3.Width > Dialogue.Button1.Width And Dialogue.Button3.Width > Dialogue.Button2.Width Then
-                div = Dialogue.Button3.Width
-                Dialogue.Button1.Width = div
-                Dialogue.Button2.Width = div
+                WidestButton = Dialogue.Button3.Width
+                Dialogue.Button1.Width = WidestButton
+                Dialogue.Button2.Width = WidestButton
             End If
         End If
         ' Provisional positions, used only to measure the span of the visible buttons. The buttons
@@ -323,29 +319,29 @@ Module Module1
         Dialogue.Button2.Left = Dialogue.Button1.Bounds.Right + ScaleUp(15, False)
         Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
 
-        Dim leftt As Integer
-        Dim rightt As Integer
+        Dim RowLeft As Integer
+        Dim RowRight As Integer
         If Not text3 = Nothing Then
-            leftt = Dialogue.Button1.Left
-            rightt = Dialogue.Button3.Bounds.Right
+            RowLeft = Dialogue.Button1.Left
+            RowRight = Dialogue.Button3.Bounds.Right
         ElseIf Not text2 = Nothing Then
-            leftt = Dialogue.Button1.Left
-            rightt = Dialogue.Button2.Bounds.Right
+            RowLeft = Dialogue.Button1.Left
+            RowRight = Dialogue.Button2.Bounds.Right
         Else
-            leftt = Dialogue.Button1.Left
-            rightt = Dialogue.Button1.Bounds.Right
+            RowLeft = Dialogue.Button1.Left
+            RowRight = Dialogue.Button1.Bounds.Right
         End If
-        Dialogue.Width = rightt - leftt + ScaleUp(30, False)
+        Dialogue.Width = RowRight - RowLeft + ScaleUp(30, False)
         If Dialogue.Width < Dialogue.Label1.Width + 30 Then
             Dialogue.Width = Dialogue.Label1.Width + ScaleUp(30, False)
         End If
-        Dim diff As Integer = rightt - leftt
-        ' This centres the button row. Example with ScaleW = 1: span 170 and width 300 give x =
+        Dim RowWidth As Integer = RowRight - RowLeft
+        ' This centres the button row. Example with ScaleW = 1: span 170 and width 300 give Button1Left =
         ' 150 - 85 = 65.
-        Dim x As Integer = Dialogue.Width / 2
-        Dim z As Integer = diff / 2
-        x = x - z
-        Dialogue.Button1.Left = x
+        Dim Button1Left As Integer = Dialogue.Width / 2
+        Dim HalfRowWidth As Integer = RowWidth / 2
+        Button1Left = Button1Left - HalfRowWidth
+        Dialogue.Button1.Left = Button1Left
         Dialogue.Button2.Left = Dialogue.Button1.Bounds.Right + ScaleUp(15, False)
         Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
 
@@ -410,13 +406,13 @@ Module Module1
     End Sub
     Public Function ReadThisFile(ByVal FileName As String, Optional IsDefault As Boolean = False)
         Dim data As String = ""
-        Dim ENdefault As System.Text.Encoding
+        Dim TheEncoding As System.Text.Encoding
         Try
             ' UTF-8 is the default; IsDefault switches to the system ANSI code page. This
             ' StreamReader constructor still honours a byte order mark if the file has one.
-            If IsDefault = False Then ENdefault = UTF8 Else ENdefault = Encoding.Default
+            If IsDefault = False Then TheEncoding = UTF8 Else TheEncoding = Encoding.Default
             Dim fs As New FileStream(FileName, FileMode.Open, FileAccess.Read)
-            Dim s As New StreamReader(fs, ENdefault)
+            Dim s As New StreamReader(fs, TheEncoding)
             data = s.ReadToEnd()
             fs.Close()
             s.Close()
@@ -429,13 +425,13 @@ Module Module1
         Try
             ' Encoding.UTF8 writes a byte order mark at the start of the file; IsDefault switches
             ' to the system ANSI code page.
-            Dim ENdefault As System.Text.Encoding = UTF8
-            If IsDefault Then ENdefault = Encoding.Default
+            Dim TheEncoding As System.Text.Encoding = UTF8
+            If IsDefault Then TheEncoding = Encoding.Default
             ' The delete is required, because FileMode.CreateNew throws IOException when the file
             ' already exists.
             If File.Exists(FileName) Then File.Delete(FileName)
             Dim fs As New FileStream(FileName, FileMode.CreateNew, FileAccess.Write)
-            Dim s As New StreamWriter(fs, ENdefault)
+            Dim s As New StreamWriter(fs, TheEncoding)
             s.Write(Contents)
             s.Close()
             fs.Close()
@@ -448,10 +444,10 @@ Module Module1
     Public Function WriteThisFile2(ByVal FileName As String, Optional Contents As String = "")
         Try
             ' ASCII encoding writes any character above 127 as "?".
-            Dim ENdefault As System.Text.Encoding = ASCII
+            Dim TheEncoding As System.Text.Encoding = ASCII
             If File.Exists(FileName) Then File.Delete(FileName)
             Dim fs As New FileStream(FileName, FileMode.CreateNew, FileAccess.Write)
-            Dim s As New StreamWriter(fs, ENdefault)
+            Dim s As New StreamWriter(fs, TheEncoding)
             s.Write(Contents)
             s.Close()
             fs.Close()
@@ -492,14 +488,9 @@ Module Module1
         ''' <param name="Default">If the key is not found, this will be returned.</param>
         ''' <returns>Value is returned as a string.</returns>
         Public Function GetString(ByVal Section As String, ByVal Key As String, ByVal [Default] As String) As String
-            Dim Result As Integer
-            Dim ResultINI As String
             ' Values longer than 255 characters come back truncated by the API.
             Dim sb As New StringBuilder(256)
-            Result = GetPrivateProfileString(Section, Key, [Default], sb, sb.Capacity, strFilename)
-            If Result > 0 Then
-                ResultINI = Left(sb.ToString, Result)
-            End If
+            GetPrivateProfileString(Section, Key, [Default], sb, sb.Capacity, strFilename)
             ' Returns the buffer contents, which is Default when the key is missing.
             Return sb.ToString
         End Function
