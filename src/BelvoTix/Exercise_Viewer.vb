@@ -6,7 +6,6 @@ Public Class Exercise_Viewer
         If Not IsNothing(pt) Then
             Dim itm As ListViewItem = ListView_Exercises.GetItemAt(pt.X, pt.Y)
             If Not IsNothing(itm) Then
-                Dim txt As String = itm.Text.Trim
                 Dim exmark As String = itm.SubItems(1).Text
                 ' These three mark texts stop loading with a message, before any console field is
                 ' touched.
@@ -29,12 +28,12 @@ Public Class Exercise_Viewer
                     End If
                     Teacher_Console.Label_Mark.Text = itm.SubItems(1).Text
                     Teacher_Console.SelectedExercise = itm.Text
-                    Dim labelsize As Integer
+                    Dim HalfWidth As Integer
                     Teacher_Console.Label_ExerciseName.Text = Teacher_Console.SelectedExercise
                     ' Integer assignment rounds the half width half to even, so the label centres
                     ' on x 470 scaled; a width of 101 gives 50.
-                    labelsize = Teacher_Console.Label_ExerciseName.Width / 2
-                    Teacher_Console.Label_ExerciseName.Left = ScaleUp(470, False) - labelsize
+                    HalfWidth = Teacher_Console.Label_ExerciseName.Width / 2
+                    Teacher_Console.Label_ExerciseName.Left = ScaleUp(470, False) - HalfWidth
                     ' The background is 26 wider and starts 13 to the left, leaving 13 on each
                     ' side of the label.
                     Teacher_Console.Button_ExerciseNameBackground.Width = Teacher_Console.Label_ExerciseName.Width + ScaleUp(26, False)
@@ -42,115 +41,115 @@ Public Class Exercise_Viewer
 
                     'affichage de l'exercice à évaluer
                     Teacher_Console.Label_Student.Text = Student
-                    labelsize = Teacher_Console.Label_Student.Width / 2
-                    Teacher_Console.Label_Student.Left = ScaleUp(470, False) - labelsize
+                    HalfWidth = Teacher_Console.Label_Student.Width / 2
+                    Teacher_Console.Label_Student.Left = ScaleUp(470, False) - HalfWidth
                     Teacher_Console.Button_StudentBackground.Width = Teacher_Console.Label_Student.Width + ScaleUp(26, False)
                     Teacher_Console.Button_StudentBackground.Left = Teacher_Console.Label_Student.Left - ScaleUp(13, False)
                     Teacher_Console.ExName.Text = Teacher_Console.SelectedExercise
-                    labelsize = Teacher_Console.ExName.Width / 2
-                    Teacher_Console.ExName.Left = ScaleUp(514, False) - labelsize
+                    HalfWidth = Teacher_Console.ExName.Width / 2
+                    Teacher_Console.ExName.Left = ScaleUp(514, False) - HalfWidth
                     Teacher_Console.ExFrame.Width = Teacher_Console.ExName.Width + ScaleUp(26, False)
                     Teacher_Console.ExFrame.Left = Teacher_Console.ExName.Left - ScaleUp(13, False)
 
 
-                    Dim dir As String = saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise & "\sol.hen"
-                    Dim la(2) As String
-                    Dim linea() As String
-                    Dim lb() As String
-                    Dim lc() As String
+                    Dim SolHenFile As String = saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise & "\sol.hen"
+                    Dim ItemTexts(2) As String
+                    Dim SolHenLines() As String
+                    Dim Mp3Files() As String
+                    Dim RtfFiles() As String
 
                     Dim content As String
-                    lb = Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise, "*.mp3")
+                    Mp3Files = Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise, "*.mp3")
 
-                    lc = Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise, "*.rtf")
+                    RtfFiles = Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Teacher_Console.SelectedExercise, "*.rtf")
 
                     ' One mark is expected for each rtf and mp3 file.
-                    Teacher_Console.ExercisesToMark = lc.Length + lb.Length
+                    Teacher_Console.ExercisesToMark = RtfFiles.Length + Mp3Files.Length
 
                     ' Without sol.hen the names are shown but both lists stay empty.
-                    If System.IO.File.Exists(dir) Then
-                        Dim exname, content2, solhentotal As String
-                        exname = ""
-                        content = ReadThisFile(dir)
+                    If System.IO.File.Exists(SolHenFile) Then
+                        Dim TheFileName, StoredTotal, solhentotal As String
+                        TheFileName = ""
+                        content = ReadThisFile(SolHenFile)
                         ' The string argument becomes its first character, so lines split on CR
                         ' only and the LF left in front of each following line is removed by Trim.
-                        linea = content.Split(vbCrLf)
-                        content2 = linea(0).Trim
+                        SolHenLines = content.Split(vbCrLf)
+                        StoredTotal = SolHenLines(0).Trim
                         ' The key is "X1" plus the first five letters, so "abcdefg" gives
                         ' "X1abcde"; names of four letters or fewer use the fixed key.
-                        If Student.Length > 4 Then content2 = psDecrypt(content2, "X1" & Student.Substring(0, 5)) Else content2 = psDecrypt(content2, "nunuche")
-                        solhentotal = GetSolHenTotal(linea)
+                        If Student.Length > 4 Then StoredTotal = psDecrypt(StoredTotal, "X1" & Student.Substring(0, 5)) Else StoredTotal = psDecrypt(StoredTotal, "nunuche")
+                        solhentotal = GetSolHenTotal(SolHenLines)
                         ' Both totals use "." before comparing, so the locale separator cannot
                         ' cause a mismatch; a mismatch only warns and loading goes on.
                         solhentotal = solhentotal.Replace(TheSeparator, ".")
-                        content2 = content2.Replace(TheSeparator, ".")
-                        If content2 <> solhentotal Then
+                        StoredTotal = StoredTotal.Replace(TheSeparator, ".")
+                        If StoredTotal <> solhentotal Then
                             ShowRequest(GetText(102, 0, False), "&OK", "", "", False, 0)
                         End If
 
                         Dim v As Integer = -1
-                        Dim ici As String = ""
-                        For i = 9 To (lc.GetUpperBound(0) * 10) + 9 Step 10
+                        Dim MarkText As String = ""
+                        For i = 9 To (RtfFiles.GetUpperBound(0) * 10) + 9 Step 10
                             v = v + 1
-                            exname = lc(v)
-                            exname = Path.GetFileName(exname)
-                            la(0) = exname
+                            TheFileName = RtfFiles(v)
+                            TheFileName = Path.GetFileName(TheFileName)
+                            ItemTexts(0) = TheFileName
                             Try
-                                content = linea(i).Trim
+                                content = SolHenLines(i).Trim
                                 ' The first two characters are dropped; a missing or too short
                                 ' line leaves the mark empty instead of stopping the load.
-                                ici = content.Substring(2, content.Length - 2)
-                                la(1) = ici.Replace(".", TheSeparator)
+                                MarkText = content.Substring(2, content.Length - 2)
+                                ItemTexts(1) = MarkText.Replace(".", TheSeparator)
                             Catch ex As Exception
-                                la(1) = Nothing
+                                ItemTexts(1) = Nothing
                             End Try
-                            Dim mark As New ListViewItem(la)
+                            Dim mark As New ListViewItem(ItemTexts)
 
                             Teacher_Console.ListView_WrittenWork.Items.Add(mark)
 
                         Next i
 
-                        Dim top As Integer
-                        If lc.GetUpperBound(0) <> -1 Then
+                        Dim FirstLine As Integer
+                        If RtfFiles.GetUpperBound(0) <> -1 Then
                             ' Recordings continue after the written work: three rtf files give v =
                             ' 2 and a first line of 39.
-                            top = (v + 1) * 10 + 10 - 1
+                            FirstLine = (v + 1) * 10 + 10 - 1
                         Else
-                            top = 9
+                            FirstLine = 9
                         End If
 
                         Dim limit As Integer
-                        If lc.GetUpperBound(0) <> -1 Then
-                            limit = top + ((lb.GetUpperBound(0) * 10) + 9)
+                        If RtfFiles.GetUpperBound(0) <> -1 Then
+                            limit = FirstLine + ((Mp3Files.GetUpperBound(0) * 10) + 9)
                         Else
-                            limit = (lb.GetUpperBound(0) * 10) + 9
+                            limit = (Mp3Files.GetUpperBound(0) * 10) + 9
                         End If
 
                         v = -1
-                        For i = top To limit Step 10
+                        For i = FirstLine To limit Step 10
                             v = v + 1
-                            exname = lb(v)
-                            exname = Path.GetFileName(exname)
-                            la(0) = exname
+                            TheFileName = Mp3Files(v)
+                            TheFileName = Path.GetFileName(TheFileName)
+                            ItemTexts(0) = TheFileName
                             Try
-                                content = linea(i).Trim
-                                ici = content.Substring(2, content.Length - 2)
-                                la(1) = ici.Replace(".", TheSeparator)
+                                content = SolHenLines(i).Trim
+                                MarkText = content.Substring(2, content.Length - 2)
+                                ItemTexts(1) = MarkText.Replace(".", TheSeparator)
                             Catch ex As Exception
-                                la(1) = Nothing
+                                ItemTexts(1) = Nothing
                             End Try
-                            Dim mark As New ListViewItem(la)
+                            Dim mark As New ListViewItem(ItemTexts)
 
                             Teacher_Console.ListView_Recordings.Items.Add(mark)
                         Next i
 
                         ' Moving the viewer above the screen keeps it open, so FormClosed does not
                         ' clear the exercise list.
-                        Dim z As Integer = 1000
-                        z = ScaleUp(z, True)
-                        z = -z
+                        Dim OffScreenTop As Integer = 1000
+                        OffScreenTop = ScaleUp(OffScreenTop, True)
+                        OffScreenTop = -OffScreenTop
 
-                        Me.Top = z
+                        Me.Top = OffScreenTop
 
                         'close all
                         Start.Transition(0)

@@ -15,17 +15,17 @@ Public Class Teacher_Console
     Public Sub ShowExercises()
         Exercise_Viewer.ListView_Exercises.Items.Clear()
         For Each Attempt As String In IO.Directory.GetDirectories(StudentFolder())
-            Dim la(1) As String
-            la(0) = IO.Path.GetFileName(Attempt)
+            Dim ItemTexts(1) As String
+            ItemTexts(0) = IO.Path.GetFileName(Attempt)
             If IO.File.Exists(Attempt & "\sol.hen") Then
                 ' The total on sol.hen's first line, with the key Exercise_Viewer checks it with.
-                la(1) = ReadThisFile(Attempt & "\sol.hen").Split(vbCrLf)(0).Trim
-                If Student.Length > 4 Then la(1) = psDecrypt(la(1), "X1" & Student.Substring(0, 5)) Else la(1) = psDecrypt(la(1), "nunuche")
-                la(1) = la(1).Replace(".", TheSeparator)
+                ItemTexts(1) = ReadThisFile(Attempt & "\sol.hen").Split(vbCrLf)(0).Trim
+                If Student.Length > 4 Then ItemTexts(1) = psDecrypt(ItemTexts(1), "X1" & Student.Substring(0, 5)) Else ItemTexts(1) = psDecrypt(ItemTexts(1), "nunuche")
+                ItemTexts(1) = ItemTexts(1).Replace(".", TheSeparator)
             Else
-                la(1) = GradeSystem
+                ItemTexts(1) = GradeSystem
             End If
-            Exercise_Viewer.ListView_Exercises.Items.Add(New ListViewItem(la))
+            Exercise_Viewer.ListView_Exercises.Items.Add(New ListViewItem(ItemTexts))
         Next
         ' Exercise_Viewer places itself from this window's position, which is Start's.
         Location = New Point(TheLeft, TheTop)
