@@ -77,14 +77,14 @@ Public Class Help
     Private Sub ShowVideo()
         ' The page suffix is the first two letters of the language name, e.g. "FRANÇAIS" gives
         ' "FR" and "DEUTSCH" gives "DE".
-        Dim Language As String = DefaultLanguage.Chars(0) & DefaultLanguage.Chars(1)
+        Dim LanguageCode As String = DefaultLanguage.Chars(0) & DefaultLanguage.Chars(1)
         Using hg As New HourGlass
             ' Audio_Video is checked first, so its anchor wins when both forms are visible. When
             ' neither is visible no page opens.
             If Audio_Video.Visible Then
-                Process.Start("http://www.help-site.example/Help/MDCS_" + Language + ".html#audio_video")
+                Process.Start("http://www.help-site.example/Help/MDCS_" + LanguageCode + ".html#audio_video")
             ElseIf Images.Visible Then
-                Process.Start("http://www.help-site.example/Help/MDCS_" + Language + ".html#images")
+                Process.Start("http://www.help-site.example/Help/MDCS_" + LanguageCode + ".html#images")
             End If
             ' The UI thread is held here for 1000 ms before hg is disposed.
             Sleep(1000)
@@ -96,9 +96,9 @@ Public Class Help
         OpenFileDialog1.InitialDirectory = OpenPersoFolder & "\Branelio Documents\" & ExName
         ' A cancelled dialog opens nothing. Any error from Start is caught and ignored.
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim wkey As String = OpenFileDialog1.FileName
+        Dim TheDocument As String = OpenFileDialog1.FileName
         Try
-            Process.Start(wkey)
+            Process.Start(TheDocument)
         Catch ex As Exception
 
         End Try

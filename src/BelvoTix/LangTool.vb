@@ -22,7 +22,7 @@ Public Class LangTool
         WebForward.Enabled = WebBrowser1.CanGoForward
     End Sub
 
-    Private Sub WebTool_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub LangTool_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Stops any page still loading as the window closes.
         WebBrowser1.Stop()
     End Sub
