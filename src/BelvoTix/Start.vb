@@ -273,8 +273,8 @@ Public Class Start
         End If
         If MonthSeparator > 0 Then
             Dim Year1 As String = ThisYear.Substring(2, 2)
-            Dim Third_Month = unedate.Month
-            If Third_Month <= MonthSeparator Then ThisYear = ThisYear - 1
+            Dim ThisMonth = unedate.Month
+            If ThisMonth <= MonthSeparator Then ThisYear = ThisYear - 1
             Year1 = ThisYear.Substring(2, 2)
             Year1 = Year1 + 1
             If Year1.Length = 1 Then Year1 = "0" & Year1 Else If Year1.Length = 3 Then Year1 = Year1.Substring(1, 2)
@@ -489,9 +489,9 @@ Public Class Start
                     End If
                 Next i
 
-                Dim Myyear As String = Thetime1.Month : If Myyear.Length = 1 Then Myyear = "0" & Myyear
-                Dim Mymonth As String = Thetime1.Day : If Mymonth.Length = 1 Then Mymonth = "0" & Mymonth
-                Dim day As String = Thetime1.Year & "-" & Myyear & "-" & Mymonth
+                Dim MyMonth As String = Thetime1.Month : If MyMonth.Length = 1 Then MyMonth = "0" & MyMonth
+                Dim MyDay As String = Thetime1.Day : If MyDay.Length = 1 Then MyDay = "0" & MyDay
+                Dim day As String = Thetime1.Year & "-" & MyMonth & "-" & MyDay
                 Dim CurrentTimeH As String = Thetime1.TimeOfDay.ToString
                 CurrentTimeH = CurrentTimeH.Substring(0, 5) : CurrentTimeH = CurrentTimeH.Replace(":", "-")
                 MyExerciseFolder = saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student & "\" & Exercise & "-¤¤_" & day & "_" & CurrentTimeH
