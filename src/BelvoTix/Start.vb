@@ -412,9 +412,9 @@ Public Class Start
             If ListBox_Subjects.Items.Count > 0 Then
                 Timer_GetSubjects.Enabled = False
 
-                Dim VeryClass As String = ListBox_Subjects.SelectedItem
-                If Not VeryClass = Nothing Then
-                    Dim parts() As String = VeryClass.Split("_")
+                Dim SelectedClass As String = ListBox_Subjects.SelectedItem
+                If Not SelectedClass = Nothing Then
+                    Dim parts() As String = SelectedClass.Split("_")
                     language = parts(0) : ClassName = parts(1)
                     Dim subdirs() As String = IO.Directory.GetDirectories(saverep & language & "\" & CurrentYear & "\classes\" & ClassName)
                     Dim chemin As String
@@ -539,11 +539,11 @@ Public Class Start
 
     Private Sub BackgroundWorker_Docs_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_Docs.DoWork
         IO.Directory.CreateDirectory(OpenPersoFolder & "\Branelio Documents") : My.Computer.FileSystem.CopyDirectory(DocDir, PersoDir)
-        Dim MydiskExercise As String
+        Dim DocFile As String
         Dim subdirs4() As String = IO.Directory.GetFiles(PersoDir, "*.*")
         For i As Integer = 0 To subdirs4.GetUpperBound(0)
-            MydiskExercise = subdirs4(i).Trim
-            IO.File.SetAttributes(MydiskExercise, IO.FileAttributes.Normal)
+            DocFile = subdirs4(i).Trim
+            IO.File.SetAttributes(DocFile, IO.FileAttributes.Normal)
         Next i
     End Sub
 
@@ -634,9 +634,9 @@ Public Class Start
         Label_Message.Text = GetText(67)
         Label_Message_Shadow.Width = Label_Message.Width : Label_Message_Shadow.Height = Label_Message.Height
         Button_OpenExercises.Text = GetText(91) : Button_Record.Text = GetText(134)
-        Dim ProtectMe As String = LinkLabel_Video.Text
-        ProtectMe = GetText(45) & vbCrLf & ProtectMe
-        LinkLabel_Video.Text = ProtectMe
+        Dim VideoLinkText As String = LinkLabel_Video.Text
+        VideoLinkText = GetText(45) & vbCrLf & VideoLinkText
+        LinkLabel_Video.Text = VideoLinkText
     End Sub
 
     Private Sub Label_Message_TextChanged(sender As Object, e As EventArgs) Handles Label_Message.TextChanged
@@ -652,7 +652,7 @@ Public Class Start
             Exit Sub
         End If
 
-        Dim VeryClass As String
+        Dim ExerciseFile As String
         Dim Exercise As String
 
         Label_Click.Text = GetText(22)
@@ -660,8 +660,8 @@ Public Class Start
         If Not subdirs1.GetUpperBound(0) = -1 Then
             ListBox_Subjects.Items.Clear()
             For i As Integer = 0 To subdirs1.GetUpperBound(0)
-                VeryClass = subdirs1(i).Trim
-                Exercise = IO.Path.GetFileNameWithoutExtension(VeryClass) 'gets rid of path etc - does NOT handle filenames having more than one period '.'
+                ExerciseFile = subdirs1(i).Trim
+                Exercise = IO.Path.GetFileNameWithoutExtension(ExerciseFile) 'gets rid of path etc - does NOT handle filenames having more than one period '.'
                 ListBox_Subjects.Items.Add(Exercise)
             Next i : ListDisplay = 2
             Label_Click.Text = GetText(22) & "..." : Button_AddName.Hide() : Button_OpenExercises.Show()
