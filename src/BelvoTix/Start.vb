@@ -755,8 +755,7 @@ Public Class Start
         Dim x As Integer
         Timer_SetVol.Stop()
         Dim p2 As New IniFile(Application.StartupPath & "\MWA_Vol.ini")
-        Dim DeviceName As String = p2.GetString("Volume", "DeviceMic", Nothing)
-        DeviceRequired = DeviceName
+        DeviceRequired = p2.GetString("Volume", "DeviceMic", Nothing)
         WaveIn = New NAudio.Wave.WaveIn()
         Dim TheCapPhoneName As String = Nothing
         If NAudio.Wave.WaveIn.DeviceCount > 0 Then TheCapPhoneName = NAudio.Wave.WaveIn.GetCapabilities(0).ProductName
@@ -956,7 +955,6 @@ Public Class Start
     End Sub
 
     Public Sub SetCursors()
-        Dim p2 As New IniFile(Application.StartupPath & "\MWA_vol.ini")
         Me.Cursor = Cursors.Default
         Panel_Splash.Cursor = Cursors.Hand : Panel_Splash_Shadow.Cursor = Cursors.Hand : Label_Title.Cursor = Cursors.Hand
         Label_Details.Cursor = Cursors.Hand : Label_Distribution.Cursor = Cursors.Hand : Label_ClickToStart.Cursor = Cursors.Hand
