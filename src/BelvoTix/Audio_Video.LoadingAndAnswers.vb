@@ -472,10 +472,10 @@ Partial Public Class Audio_Video
                 Label_ShowMessage.Show()
                 Label_ShowMessage_Shadow.Show()
 
-                If File.Exists(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3") Then
+                If File.Exists(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3") Then
                     ' The attributes are cleared first, so a read-only file can still be deleted.
-                    File.SetAttributes(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3", FileAttributes.Normal)
-                    File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3")
+                    File.SetAttributes(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3", FileAttributes.Normal)
+                    File.Delete(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3")
                 End If
                 TaskNo = 3
                 Button_StopRecord.Cursor = Cursors.Hand

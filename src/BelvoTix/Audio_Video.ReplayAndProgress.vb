@@ -82,13 +82,13 @@ Partial Public Class Audio_Video
             File.Delete(MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3")
         End If
         If IsMP3 = False Then 'not an imported file. Convert to MP3 but it must be recreated every time
-            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3")
+            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3")
             Label_ShowMessage.Hide()
             Label_ShowMessage_Shadow.Hide()
         Else 'imported MP3. Copy it to the MP3 file
             ' Overwrite is on, so an earlier imported MP3 with the same number is replaced.
-            File.Copy(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3", True)
-            File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".wav")
+            File.Copy(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3", True)
+            File.Delete(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav")
             Label_ShowMessage.Hide()
             Label_ShowMessage_Shadow.Hide()
         End If
@@ -167,7 +167,7 @@ Partial Public Class Audio_Video
         ' TaskNo 3 only converts the temporary WAV on the worker thread, while Timer_Loading shows
         ' the progress and then plays the result.
         If TaskNo = 3 Then
-            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", saverep & "machines\" & ComputerName & "\" & Temp & ".mp3")
+            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav", saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3")
         Else
             PlayRecord()
         End If
@@ -264,7 +264,7 @@ Partial Public Class Audio_Video
             EndProgress()
             Label_ShowMessage.Hide()
             Label_ShowMessage_Shadow.Hide()
-            SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"
+            SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"
             Panel_Player.Show()
             Button_PlayerShadow.Show()
             Sleep(100)

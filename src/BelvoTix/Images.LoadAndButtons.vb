@@ -346,11 +346,11 @@ Partial Public Class Images
                 Label_ShowMessage.Show()
                 Label_ShowMessage_Shadow.Show()
 
-                Dim strMP3 As String = saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"
+                Dim strMP3 As String = saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"
                 If File.Exists(strMP3) Then
                     ' Attributes are reset first because File.Delete refuses a read-only file.
-                    File.SetAttributes((saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"), FileAttributes.Normal)
-                    File.Delete((saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"))
+                    File.SetAttributes((saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"), FileAttributes.Normal)
+                    File.Delete((saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"))
                 End If
 
                 TaskNo = 2

@@ -44,10 +44,10 @@ Partial Public Class Images
             Label_ShowMessage.Show()
             Label_ShowMessage_Shadow.Show()
             Update()
-            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3")
+            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3")
         Else
-            System.IO.File.Copy(saverep & "machines\" & ComputerName & "\" & Temp & ".mp3", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3", True)
-            System.IO.File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".wav")
+            System.IO.File.Copy(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3", MyExerciseFolder & "\" & GetText(86, 0, True) & " " & RecordingNumber & ".mp3", True)
+            System.IO.File.Delete(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav")
         End If
 
         Label_ShowMessage.Hide()
@@ -172,7 +172,7 @@ Partial Public Class Images
         If TaskNo = 1 Then
             PlayRecord()
         Else
-            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", saverep & "machines\" & ComputerName & "\" & Temp & ".mp3")
+            ConvertToMP3(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav", saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3")
         End If
     End Sub
     Private Sub BackgroundWorker_PlayRecord_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker_PlayRecord.RunWorkerCompleted
@@ -225,7 +225,7 @@ Partial Public Class Images
             EndProgress()
             Label_ShowMessage.Hide()
             Label_ShowMessage_Shadow.Hide()
-            SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"
+            SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"
             ' While the web page is shown, playback goes to the player on Images2 rather than this
             ' form's hidden player.
             If WebTool.Visible = False Then
@@ -234,7 +234,7 @@ Partial Public Class Images
                 Sleep(100)
                 SoundPlayer.Ctlcontrols.play()
             Else
-                Images2.SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & Temp & ".mp3"
+                Images2.SoundPlayer.URL = saverep & "machines\" & ComputerName & "\" & TakeNumber & ".mp3"
                 Images2.Panel_ShowPlayer.Show()
                 Images2.Height = Images2.Panel_ShowPlayer.Height
                 Images2.Update()

@@ -28,7 +28,7 @@ Module Module1
     Public DefaultLanguage As String
 
     Public saverep As String
-    Public Temp As Integer
+    Public TakeNumber As Integer
     Public ScaleW As Double
     Public ScaleH As Double
     Public IsXP As Boolean
@@ -113,13 +113,13 @@ Module Module1
     End Function
     Public Sub StartRecord()
         ' saverep must end with a path separator, because "machines\" is appended to it directly.
-        If File.Exists(saverep & "machines\" & ComputerName & "\" & Temp & ".wav") Then
-            File.Delete(saverep & "machines\" & ComputerName & "\" & Temp & ".wav")
+        If File.Exists(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav") Then
+            File.Delete(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav")
         End If
         ' The old file for the current number is deleted first, then the number moves on, so the
-        ' new take is saved under Temp + 1. EndRecord and PlayRecord build the same path from
-        ' Temp, so nothing may change Temp between StartRecord, EndRecord and PlayRecord.
-        Temp += 1
+        ' new take is saved under TakeNumber + 1. EndRecord and PlayRecord build the same path from
+        ' TakeNumber, so nothing may change TakeNumber between StartRecord, EndRecord and PlayRecord.
+        TakeNumber += 1
         ' The alias "nouveau" ties this open to the set, record, stop, save and close commands.
         ' The alias is only released by the close in EndRecord.
         mciSendString("open new type waveAudio alias nouveau buffer 6 wait", Nothing, 0, 0)
@@ -137,13 +137,13 @@ Module Module1
         ' next StartRecord can open it again.
         mciSendString("stop nouveau wait", Nothing, 0, 0)
         ' The file name is quoted, so a shared folder whose path has spaces still takes the save.
-        mciSendString("save nouveau """ & saverep & "machines\" & ComputerName & "\" & Temp & ".wav"" wait", Nothing, 0, 0)
+        mciSendString("save nouveau """ & saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav"" wait", Nothing, 0, 0)
         mciSendString("close nouveau wait", Nothing, 0, 0)
         Cursor.Current = SaveCursor
     End Sub
     Public Sub PlayRecord()
         ' WaitToComplete blocks the calling thread until playback ends.
-        My.Computer.Audio.Play(saverep & "machines\" & ComputerName & "\" & Temp & ".wav", AudioPlayMode.WaitToComplete)
+        My.Computer.Audio.Play(saverep & "machines\" & ComputerName & "\" & TakeNumber & ".wav", AudioPlayMode.WaitToComplete)
     End Sub
     Public Function ShowAsk(ByVal Question As String, Optional ByVal ButtonText2 As String = "", Optional ByVal Answer As String = "", Optional ByVal ShowCheckBox As Boolean = False, Optional IsPassword As Boolean = False)
         ' Returns Nothing while the shared dialog is already showing, so a second caller cannot

@@ -284,7 +284,7 @@ Public Class Pad
     Private Sub RichTextBox_Pad_KeyUp(sender As Object, e As KeyEventArgs) Handles RichTextBox_Pad.KeyUp
         CharPos = RichTextBox_Pad.SelectionStart
     End Sub
-    Private Sub RichTextBox1_MouseUp(sender As Object, e As MouseEventArgs) Handles RichTextBox_Pad.MouseUp
+    Private Sub RichTextBox_Pad_MouseUp(sender As Object, e As MouseEventArgs) Handles RichTextBox_Pad.MouseUp
         CharPos = RichTextBox_Pad.SelectionStart
     End Sub
 

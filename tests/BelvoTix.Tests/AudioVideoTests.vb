@@ -250,14 +250,14 @@ Public Class AudioVideoTests
         File.WriteAllText(Path.Combine(ProgramFolder, "Branelio.ini"), File.ReadAllText(Path.Combine(ProgramFolder, "Branelio.ini")).Replace("Encoder=lame", "Encoder=" & Share & "slowlame"))
         Dim av = Open("audio", "audio.wav", 2000, 1, "2", 1, "300,1,Say one,,", "400,4,,1,3", "800,1,Say two,,", "900,4,,2,2", "1100,1,Say three,,", "1200,4,,3,1", "1500,1,End,,")
         Assert.That(Ready(av))
-        Dim T As Integer = Temp
+        Dim T As Integer = TakeNumber
         Dim Takes As String = Share & "machines/PC1/"
         Answer("&OK", "&No", "&OK", "&Yes", "&OK", "&Yes", "&OK")
         av.Button_Start2.PerformClick()
-        Assert.That(WaitFor(Function() Temp = T + 1, 5))
+        Assert.That(WaitFor(Function() TakeNumber = T + 1, 5))
         PausedTake(av)
         ' The short take is played back, then recorded again (No).
-        Assert.That(WaitFor(Function() Temp = T + 2, 10))
+        Assert.That(WaitFor(Function() TakeNumber = T + 2, 10))
         ' A take of 15 s or more (the last take's pause not counted) is converted, then played in
         ' the panel and kept through Next.
         RecStart -= 15000
@@ -269,10 +269,10 @@ Public Class AudioVideoTests
         Dim Kept() As Byte = File.ReadAllBytes(Takes & (T + 2) & ".mp3")
         av.Button_Next.PerformClick()
         ' The second task: a take paused then resumed, kept (Yes) after it is played back.
-        Assert.That(WaitFor(Function() Temp = T + 3, 10))
+        Assert.That(WaitFor(Function() TakeNumber = T + 3, 10))
         PausedTake(av)
         ' The third task allows one take: kept as soon as it stops.
-        Assert.That(WaitFor(Function() Temp = T + 4, 10))
+        Assert.That(WaitFor(Function() TakeNumber = T + 4, 10))
         WaitFor(Function() False, 0.3)
         av.Button_StopRecord.PerformClick()
         Assert.That(WaitFor(Function() av.Button_Start2.Enabled, 10))

@@ -184,7 +184,7 @@ Public Class ImagesTests
         RecStart -= 15000
         Im.Button_Record.PerformClick()
         Assert.That(WaitFor(Function() Im.Panel_Player.Visible), [Is].True)
-        Assert.That(Played.Last, [Is].EqualTo(Temp & ".mp3"))
+        Assert.That(Played.Last, [Is].EqualTo(TakeNumber & ".mp3"))
         Answer(GetText(117))
         Im.Button_Next.PerformClick()
         Assert.That(WaitFor(Function() Forms.Pad.Visible), [Is].True)
@@ -219,7 +219,7 @@ Public Class ImagesTests
         RecStart -= 15000
         Im.Button_Record.PerformClick()
         Assert.That(WaitFor(Function() Forms.Images2.Panel_ShowPlayer.Visible), [Is].True)
-        Assert.That(WaitFor(Function() Played.Last = Temp & ".mp3"), [Is].True)
+        Assert.That(WaitFor(Function() Played.Last = TakeNumber & ".mp3"), [Is].True)
         Answer(GetText(117))
         Im.Button_Next.PerformClick()
         Assert.That(WaitFor(Function() Im.Buttons1.Visible), [Is].True)

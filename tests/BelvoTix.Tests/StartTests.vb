@@ -212,7 +212,7 @@ Public Class StartTests
         Assert.That(TheStart.LightOn.Visible, [Is].True)
         WaitFor(Function() False, 1)
         CallPrivate(TheStart, "Timer_StopRecording_Tick", Nothing, EventArgs.Empty)
-        Dim Recording As New FileInfo(Folder & "machines/PC1/" & Temp & ".wav")
+        Dim Recording As New FileInfo(Folder & "machines/PC1/" & TakeNumber & ".wav")
         Assert.That(Recording.Exists, [Is].True)
         Assert.That(Recording.Length, [Is].InRange(44 + 88200, 44 + 88200 * 2))
         Assert.That(Tested And Not TheStart.LightOn.Visible, [Is].True)

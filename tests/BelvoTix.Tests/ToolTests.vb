@@ -210,12 +210,12 @@ Public Class ToolTests
         Dim Box = P.RichTextBox_Pad
         Box.Text = "Oui"
         ' The student clicks after the word.
-        Box.Select(3, 0) : CallPrivate(P, "RichTextBox1_MouseUp", Box, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Box.Select(3, 0) : CallPrivate(P, "RichTextBox_Pad_MouseUp", Box, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         K.FQuestionMark.PerformClick()
         K.FExclamationMark.PerformClick()
         Assert.That(Box.Text, [Is].EqualTo("Oui" & ChrW(160) & "?" & ChrW(160) & "!"))
         Assert.That(Box.SelectionStart, [Is].EqualTo(7))
-        Box.Select(0, 0) : CallPrivate(P, "RichTextBox1_MouseUp", Box, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Box.Select(0, 0) : CallPrivate(P, "RichTextBox_Pad_MouseUp", Box, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         K.FLGuillemet.PerformClick()
         K.FÉ.PerformClick()
         Process.Start("xdotool", "keydown shift").WaitForExit()
