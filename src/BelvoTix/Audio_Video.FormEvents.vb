@@ -36,7 +36,7 @@ Partial Public Class Audio_Video
         ' A title of the form "title|status" splits into MyTitle and MyStatus, e.g. "clip|playing"
         ' gives "clip" and "playing"; any further pipe-separated parts are dropped.
         If InStr(MyTitle, "|") > 0 Then
-            Dim Title() As String = MyTitle.Split(New Char() {CType("|", Char)})
+            Dim Title() As String = MyTitle.Split("|"c)
             MyTitle = Title(0)
             MyStatus = Title(1)
         Else

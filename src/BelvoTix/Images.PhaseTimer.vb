@@ -257,7 +257,7 @@ Partial Public Class Images
                         Label_Reload.Hide()
                         ShowPicture()
                     End If
-                    OpenDoors(GetText(36, 0, False) & " " & CStr(Nombre) & " - " & GetText(71, 0, False))
+                    OpenDoors(GetText(36, 0, False) & " " & Nombre & " - " & GetText(71, 0, False))
                     ShowMyText()
                     Cursor = Cursors.Default
                     ' "xxxx" as a duration means the phase has no clock. The timer stops and the
@@ -338,7 +338,7 @@ Partial Public Class Images
                     p = Pdetails(Nombre - 1, 0)
                     p = RecNameFromImageName(p) & PhaseNumber & ".mp3"
                     If Pdetails(Nombre - 1, 4) = "xxxx" Then
-                        OpenDoors(GetText(36, 0, False) & " " & CStr(Nombre) & " - " & GetText(86, 0, False))
+                        OpenDoors(GetText(36, 0, False) & " " & Nombre & " - " & GetText(86, 0, False))
                         ShowMyText()
                         Button_Record.Show()
                         Button_Pause.Show()
@@ -382,7 +382,7 @@ Partial Public Class Images
                             CountDown = 0
                             Timer_Counter.Enabled = True
                         Else
-                            OpenDoors(GetText(36, 0, False) & " " & CStr(Nombre) & " - " & GetText(86, 0, False))
+                            OpenDoors(GetText(36, 0, False) & " " & Nombre & " - " & GetText(86, 0, False))
                             ShowMyText()
                             If Exercise = True Then
                                 If WebTool.Visible = True Then
@@ -425,7 +425,7 @@ Partial Public Class Images
                     p = Pdetails(Nombre - 1, 0)
                     p = RecNameFromImageName(p) & PhaseNumber & ".mp3"
                     If Pdetails(Nombre - 1, 5) = "xxxx" Then
-                        OpenDoors(GetText(36, 0, False) & " " & CStr(Nombre) & " - " & GetText(115, 0, False))
+                        OpenDoors(GetText(36, 0, False) & " " & Nombre & " - " & GetText(115, 0, False))
                         ShowMyText()
                         Button_Record.Hide()
                         Button_Pause.Hide()
@@ -447,7 +447,7 @@ Partial Public Class Images
                                 End If
                                 ' Notes are saved as one .rtf per item in MyExerciseFolder, with
                                 ' the item number ending the name, so item 3 gives "... 3.rtf".
-                                Pad.FileToSave = MyExerciseFolder & "\" & GetText(116, 0, True) & " " & CStr(Nombre) & ".rtf"
+                                Pad.FileToSave = MyExerciseFolder & "\" & GetText(116, 0, True) & " " & Nombre & ".rtf"
                                 Pad.Owner = Me
                                 Pad.Top = ScaleUp(250, True)
                                 Pad.Height = ScaleUp(466, True)
@@ -463,7 +463,7 @@ Partial Public Class Images
                             CountDown = 0
                             Timer_Counter.Enabled = True
                         Else
-                            OpenDoors(GetText(36, 0, False) & " " & CStr(Nombre) & " - " & GetText(115, 0, False))
+                            OpenDoors(GetText(36, 0, False) & " " & Nombre & " - " & GetText(115, 0, False))
                             ShowMyText()
                             If Exercise = True Then
                                 CountDown = Pdetails(Nombre - 1, 5) + 2
@@ -485,7 +485,7 @@ Partial Public Class Images
                                     TimeLeft.Show()
                                     Update()
                                     Pad.Button_ClosePad.BackColor = Color.FromArgb(192, 220, 192)
-                                    Pad.FileToSave = MyExerciseFolder & "\" & GetText(116, 0, True) & " " & CStr(Nombre) & ".rtf"
+                                    Pad.FileToSave = MyExerciseFolder & "\" & GetText(116, 0, True) & " " & Nombre & ".rtf"
                                     Pad.Owner = Me
                                     Pad.Top = ScaleUp(250, True)
                                     Pad.Height = ScaleUp(390, True)

@@ -121,7 +121,7 @@ Public Class Pad
         If RichTextBox_Pad.Text = Nothing Then
             ' Only the button whose text equals GetText(117) counts as agreement; any other answer
             ' returns the learner to the pad.
-            Dim Answer As String = CStr(ShowRequest(GetText(122, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0))
+            Dim Answer As String = ShowRequest(GetText(122, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0)
             If Not Answer = GetText(117, 0, False) Then
                 RichTextBox_Pad.Focus()
                 Exit Sub
@@ -182,7 +182,7 @@ Public Class Pad
             'If user hasn't got the option of saving this pad to an answer file, ignore the text
             If NoConfirmation = False Then
                 If RichTextBox_Pad.Text = Nothing Then
-                    Dim Answer As String = CStr(ShowRequest(GetText(122, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0))
+                    Dim Answer As String = ShowRequest(GetText(122, 0, False), GetText(117, 0, False), GetText(70, 0, False), "", False, 0)
                     If Not Answer = GetText(117, 0, False) Then
                         ' Declined: the pad stays open and is shown again.
                         e.Cancel = True : Opacity = 1
@@ -269,12 +269,12 @@ Public Class Pad
             Police.Enabled = False
         End If
 
-        Button_ClosePad.Text = CStr(GetText(17, 0, False)) 'Quand vous avez fini d'écrire
+        Button_ClosePad.Text = GetText(17, 0, False) 'Quand vous avez fini d'écrire
         'Start up with cursor positioned at end of text. Switch cursors (media) if mouse moves beyond PadText while writing
         RichTextBox_Pad.SelectionStart = RichTextBox_Pad.TextLength
         ' CharPos is kept in step with the caret after every key or mouse release below.
         CharPos = RichTextBox_Pad.SelectionStart
-        Me.Text = CStr(GetText(63, 0, False))   'Bloc-notes
+        Me.Text = GetText(63, 0, False)   'Bloc-notes
     End Sub
 
     Private Sub RichTextBox_Pad_GotFocus(sender As Object, e As EventArgs) Handles RichTextBox_Pad.GotFocus
@@ -360,21 +360,21 @@ Public Class Pad
     Private Sub SetButtons()
         'Labels and tooltips
         If Teacher_Console.Visible = False Then OpenDefaultPage.Visible = True
-        SpecialCharacters.Text = CStr(GetText(97, 0, False))
-        Edition.Text = CStr(GetText(37, 0, False))
-        Orientation.Text = CStr(GetText(53, 0, False))
-        Help.Text = CStr(GetText(45, 0, False))
-        Cutter.Text = CStr(GetText(32, 0, False))
-        Copier.Text = CStr(GetText(30, 0, False))
-        Paster.Text = CStr(GetText(74, 0, False))
-        Deleter.Text = CStr(GetText(33, 0, False))
-        SelectAllText.Text = CStr(GetText(94, 0, False))
-        Police.Text = CStr(GetText(42, 0, False))
-        RightLeft.Text = CStr(GetText(92, 0, False))
-        LeftRight.Text = CStr(GetText(53, 0, False))
-        OpenDefaultPage.Text = CStr(GetText(57, 0, False))
-        SelectionOnly.Text = CStr(GetText(95, 0, False))
-        CompleteText.Text = CStr(GetText(14, 0, False))
+        SpecialCharacters.Text = GetText(97, 0, False)
+        Edition.Text = GetText(37, 0, False)
+        Orientation.Text = GetText(53, 0, False)
+        Help.Text = GetText(45, 0, False)
+        Cutter.Text = GetText(32, 0, False)
+        Copier.Text = GetText(30, 0, False)
+        Paster.Text = GetText(74, 0, False)
+        Deleter.Text = GetText(33, 0, False)
+        SelectAllText.Text = GetText(94, 0, False)
+        Police.Text = GetText(42, 0, False)
+        RightLeft.Text = GetText(92, 0, False)
+        LeftRight.Text = GetText(53, 0, False)
+        OpenDefaultPage.Text = GetText(57, 0, False)
+        SelectionOnly.Text = GetText(95, 0, False)
+        CompleteText.Text = GetText(14, 0, False)
     End Sub
 
     'Open a language website to clarify certain points of grammar, read translation dictionaries and display participles
@@ -425,7 +425,7 @@ Public Class Pad
     Private Sub ShowWritingTime(MyTime As String)
         If Replay Then Exit Sub
 
-        Dim MyIndicator As String = CStr(GetText(98, 0, False))
+        Dim MyIndicator As String = GetText(98, 0, False)
         Dim WritingTimeText As String
         If DefaultLanguage = "FRANÇAIS" Then
             ' GetText(98) must be at least 5 characters long in French and 3 in other languages,
@@ -441,7 +441,7 @@ Public Class Pad
 
         Audio_Video.Writing_Counter.Text = MyTime
         Audio_Video.Label_WritingTime.Text = WritingTimeText
-        Audio_Video.Label_WritingTimeSeconds.Text = CStr(GetText(1, 0, False))
+        Audio_Video.Label_WritingTimeSeconds.Text = GetText(1, 0, False)
 
         Audio_Video.Writing_Counter.Left = Audio_Video.Label_WritingTime.Left + Audio_Video.Label_WritingTime.Width
         Audio_Video.Label_WritingTimeSeconds.Left = Audio_Video.Writing_Counter.Left + Audio_Video.Writing_Counter.Width
