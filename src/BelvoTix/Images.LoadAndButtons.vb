@@ -4,10 +4,6 @@ Imports System.ComponentModel
 Partial Public Class Images
     Inherits System.Windows.Forms.Form
 
-    '=========================================================================
-    ' This file contains the main user form.
-    '=========================================================================
-
     Sub LoadFile(ContentsOfFile As String)
 
         Label_Branelio.Visible = False
@@ -218,19 +214,19 @@ Partial Public Class Images
         Dim helps As String = TextBox_Help.Text
         ' Sections are separated by § in the order French, default, Italian, Spanish, German. The
         ' text needs five sections, or the German choice throws.
-        Dim helpz = helps.Split("§")
+        Dim HelpParts = helps.Split("§")
 
         If DefaultLanguage = "FRANÇAIS" Then
             Help.Height = ScaleUp(550, True)
-            helps = helpz(0)
+            helps = HelpParts(0)
         ElseIf DefaultLanguage = "ITALIANO" Then
-            helps = helpz(2)
+            helps = HelpParts(2)
         ElseIf DefaultLanguage = "ESPAÑOL" Then
-            helps = helpz(3)
+            helps = HelpParts(3)
         ElseIf DefaultLanguage = "DEUTSCH" Then
-            helps = helpz(4)
+            helps = HelpParts(4)
         Else
-            helps = helpz(1)
+            helps = HelpParts(1)
         End If
 
         Help.Button_StartI.Show()

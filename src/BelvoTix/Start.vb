@@ -122,8 +122,8 @@ Public Class Start
         End If
 
         Dim p2 As New IniFile(Application.StartupPath & "\MWA_vol.ini")
-        Dim p3 As String = p2.GetString("Volume", "InputVol", Nothing)
-        If p3 = Nothing Then
+        Dim InputVol As String = p2.GetString("Volume", "InputVol", Nothing)
+        If InputVol = Nothing Then
             ShowRequest(GetText(40), "&OK")
             CloseStart = True : Me.Close()
             Exit Sub
@@ -472,13 +472,13 @@ Public Class Start
                 Dim MyDocumentSelectedStudent As String = saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Exercise & ".mdc"
                 If Not IO.File.Exists(MyDocumentSelectedStudent) Then ShowRequest(GetText(39), "&OK") : Exit Sub
                 Dim Thetime1 As DateTime = Date.Now()
-                Dim subdirs3() As String = IO.Directory.GetDirectories(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student)
-                For i As Integer = 0 To subdirs3.GetUpperBound(0)
-                    Dim UserFolders2 As String = subdirs3(i)
-                    Dim UserExercise As String = UserFolders2.Substring(0, UserFolders2.Length - 20)
+                Dim AttemptFolders() As String = IO.Directory.GetDirectories(saverep & language & "\" & CurrentYear & "\classes\" & ClassName & "\" & Student)
+                For i As Integer = 0 To AttemptFolders.GetUpperBound(0)
+                    Dim AttemptFolder As String = AttemptFolders(i)
+                    Dim UserExercise As String = AttemptFolder.Substring(0, AttemptFolder.Length - 20)
                     UserExercise = IO.Path.GetFileName(UserExercise)
                     If UserExercise = Exercise Then
-                        Dim TheDate2 As DateTime = IO.Directory.GetCreationTime(UserFolders2)
+                        Dim TheDate2 As DateTime = IO.Directory.GetCreationTime(AttemptFolder)
                         TheDate2 = TheDate2.AddMinutes(50)
                         Select Case DateTime.Compare(TheDate2, Thetime1)
                             Case Is > 0
@@ -540,9 +540,9 @@ Public Class Start
     Private Sub BackgroundWorker_Docs_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_Docs.DoWork
         IO.Directory.CreateDirectory(OpenPersoFolder & "\Branelio Documents") : My.Computer.FileSystem.CopyDirectory(DocDir, PersoDir)
         Dim DocFile As String
-        Dim subdirs4() As String = IO.Directory.GetFiles(PersoDir, "*.*")
-        For i As Integer = 0 To subdirs4.GetUpperBound(0)
-            DocFile = subdirs4(i).Trim
+        Dim DocFiles() As String = IO.Directory.GetFiles(PersoDir, "*.*")
+        For i As Integer = 0 To DocFiles.GetUpperBound(0)
+            DocFile = DocFiles(i).Trim
             IO.File.SetAttributes(DocFile, IO.FileAttributes.Normal)
         Next i
     End Sub
@@ -656,11 +656,11 @@ Public Class Start
         Dim Exercise As String
 
         Label_Click.Text = GetText(22)
-        Dim subdirs1() As String = IO.Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName, "*.mdc")
-        If Not subdirs1.GetUpperBound(0) = -1 Then
+        Dim ExerciseFiles() As String = IO.Directory.GetFiles(saverep & language & "\" & CurrentYear & "\classes\" & ClassName, "*.mdc")
+        If Not ExerciseFiles.GetUpperBound(0) = -1 Then
             ListBox_Subjects.Items.Clear()
-            For i As Integer = 0 To subdirs1.GetUpperBound(0)
-                ExerciseFile = subdirs1(i).Trim
+            For i As Integer = 0 To ExerciseFiles.GetUpperBound(0)
+                ExerciseFile = ExerciseFiles(i).Trim
                 Exercise = IO.Path.GetFileNameWithoutExtension(ExerciseFile) 'gets rid of path etc - does NOT handle filenames having more than one period '.'
                 ListBox_Subjects.Items.Add(Exercise)
             Next i : ListDisplay = 2
